@@ -1,0 +1,150 @@
+Public Class form_xuanhao
+    Private class_selectno As SelectNo
+    Public max As Integer
+    Public ball_name As String
+    Public select_number As String = ""
+    Public select_enable As Boolean = True
+    Public select_dan_str As String = ""
+    Private Sub form_xuanhao_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' max, select_number, select_enable and select_dan_str must be set before the form loads.
+        ' max is narrowed to Int16 here.
+        redball(max, "x", Panel_redball)
+        ' Created after drawing; the pre-check colour handler does not use it.
+        class_selectno = New SelectNo
+        Label_ballname.Text = ball_name
+    End Sub
+    ''' <summary>
+    ''' 头区画球
+    ''' </summary>
+    ''' <param name="ball_count"></param>
+    ''' <param name="flag"></param>
+    ''' <param name="Panel_redball"></param>
+    ''' <remarks></remarks>
+    Private Sub redball(ByVal ball_count As Int16, ByVal flag As String, ByVal Panel_redball As Panel)
+        Dim yhang As Integer = 0
+        Dim i1hang As Integer = 0
+        '循环创建件数
+        For i = 1 To ball_count
+            '创建
+            Dim BB_LINSHI_ha As New CheckBox()
+            '控件名称
+            BB_LINSHI_ha.Name = flag & Format(i, "00")
+            BB_LINSHI_ha.TabIndex = i
+            '计算横向位置
+            If 27 * i1hang + 25 >= Panel_redball.Width Then
+                i1hang = 1
+                yhang = yhang + 1
+            Else
+                i1hang = i1hang + 1
+            End If
+            BB_LINSHI_ha.Left = 27 * (i1hang - 1)
+            '计算纵向位置
+            BB_LINSHI_ha.Top = 3 + 27 * yhang
+            '设置按钮字体
+            BB_LINSHI_ha.Font = New System.Drawing.Font("宋体", 9, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CByte(134))
+            '设置按钮居中
+            BB_LINSHI_ha.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+            '设置按钮外观
+            BB_LINSHI_ha.Appearance = Appearance.Button
+            '设置按钮大小
+            BB_LINSHI_ha.Size = New System.Drawing.Size(25, 24)
+            '设置按钮字体颜色
+            BB_LINSHI_ha.ForeColor = Color.Black
+            BB_LINSHI_ha.Cursor = Cursors.Hand
+            '设置按钮值
+            BB_LINSHI_ha.Text = Format(i, "00")
+            '画出按钮
+            Panel_redball.Controls.Add(BB_LINSHI_ha)
+            ' The handler is attached before the pre-checks below, so pre-selected boxes are
+            ' recoloured at once.
+            AddHandler BB_LINSHI_ha.CheckedChanged, AddressOf ckboxArray_checkchange
+            ' Matches only exact two-digit text split on single spaces, so "05" matches and "5"
+            ' does not. When select_enable is False a match is disabled and left unchecked, which
+            ' locks it out.
+            If Array.IndexOf(select_number.Split(" "), BB_LINSHI_ha.Text) <> -1 Then
+                If select_enable Then
+                    BB_LINSHI_ha.Checked = True
+                Else
+                    BB_LINSHI_ha.Enabled = False
+                End If
+            End If
+            ' This box is checked whenever its text occurs anywhere in select_dan_str, even when
+            ' select_enable is False.
+            If select_dan_str.IndexOf(BB_LINSHI_ha.Text) <> -1 Then
+                BB_LINSHI_ha.Checked = True
+            End If
+        Next
+    End Sub
+    ''' <summary>
+    ''' 改变按钮颜色
+    ''' </summary>
+    ''' <param name="sender"></param>
+    ''' <param name="e"></param>
+    ''' <remarks></remarks>
+    Private Sub ckboxArray_checkchange(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        If sender.checked Then
+            ' Boxes in this form are named with "x", so a checked box here is always blue.
+            If CType(sender, CheckBox).Name.ToString.IndexOf("r") = 0 Then
+                sender.ForeColor = Color.Red
+            Else
+                sender.ForeColor = Color.Blue
+            End If
+        Else
+            sender.ForeColor = Color.Black
+        End If
+    End Sub
+    ''' <summary>
+    ''' 全选
+    ''' </summary>
+    ''' <param name="sender"></param>
+    ''' <param name="e"></param>
+    ''' <remarks></remarks>
+    Private Sub Button_redball_all_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_redball_all.Click
+        class_selectno.fun_select_all(Panel_redball)
+    End Sub
+    ''' <summary>
+    ''' 清除全部
+    ''' </summary>
+    ''' <param name="sender"></param>
+    ''' <param name="e"></param>
+    ''' <remarks></remarks>
+    Private Sub Button_redball_clear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_redball_clear.Click
+        class_selectno.fun_select_clear(Panel_redball)
+    End Sub
+    ''' <summary>
+    ''' 反选
+    ''' </summary>
+    ''' <param name="sender"></param>
+    ''' <param name="e"></param>
+    ''' <remarks></remarks>
+    Private Sub Button_redball_Instead_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_redball_Instead.Click
+        class_selectno.fun_select_fun(Panel_redball)
+    End Sub
+    ''' <summary>
+    ''' 机选
+    ''' </summary>
+    ''' <param name="sender"></param>
+    ''' <param name="e"></param>
+    ''' <remarks></remarks>
+    Private Sub Button_redball_Stochastic_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_redball_Stochastic.Click
+        class_selectno.fun_select_jixuan(Panel_redball)
+    End Sub
+    ''' <summary>
+    ''' 录入
+    ''' </summary>
+    ''' <param name="sender"></param>
+    ''' <param name="e"></param>
+    ''' <remarks></remarks>
+    Private Sub TextBox_redball_input_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox_redball_input.TextChanged
+        class_selectno.fun_luru(TextBox_redball_input, Panel_redball)
+    End Sub
+    ''' <summary>
+    ''' 录入用时
+    ''' </summary>
+    ''' <param name="sender"></param>
+    ''' <param name="e"></param>
+    ''' <remarks></remarks>
+    Private Sub Button_redball_input_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_redball_input.Click
+        class_selectno.fun_input_no("前区", Panel_redball)
+    End Sub
+End Class

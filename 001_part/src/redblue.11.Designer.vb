@@ -1,0 +1,66 @@
+Partial Public Class redblue
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents tiaojianname_13 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox_select_13 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_error12 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_blue12 As System.Windows.Forms.CheckBox
+    Friend WithEvents ComboBox_max_12 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox_min_12 As System.Windows.Forms.ComboBox
+    Friend WithEvents tiaojianname_12 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox_select_12 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_error11 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_blue11 As System.Windows.Forms.CheckBox
+    Friend WithEvents ComboBox_max_11 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox_min_11 As System.Windows.Forms.ComboBox
+    Friend WithEvents tiaojianname_11 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox_select_11 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_error10 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_blue10 As System.Windows.Forms.CheckBox
+    Friend WithEvents ComboBox_max_10 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox_min_10 As System.Windows.Forms.ComboBox
+    Friend WithEvents tiaojianname_10 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox_select_10 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_error9 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_blue9 As System.Windows.Forms.CheckBox
+    Friend WithEvents ComboBox_max_9 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox_min_9 As System.Windows.Forms.ComboBox
+    Friend WithEvents tiaojianname_9 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox_select_9 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_error8 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_blue8 As System.Windows.Forms.CheckBox
+    Friend WithEvents ComboBox_max_8 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox_min_8 As System.Windows.Forms.ComboBox
+    Friend WithEvents tiaojianname_8 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox_select_8 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_error7 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_blue7 As System.Windows.Forms.CheckBox
+    Friend WithEvents ComboBox_max_7 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox_min_7 As System.Windows.Forms.ComboBox
+    Friend WithEvents tiaojianname_7 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox_select_7 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_error6 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_blue6 As System.Windows.Forms.CheckBox
+    Friend WithEvents ComboBox_max_6 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox_min_6 As System.Windows.Forms.ComboBox
+    Friend WithEvents tiaojianname_6 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox_select_6 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_error5 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_blue5 As System.Windows.Forms.CheckBox
+    Friend WithEvents ComboBox_max_5 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox_min_5 As System.Windows.Forms.ComboBox
+    Friend WithEvents tiaojianname_5 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox_select_5 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_error4 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_blue4 As System.Windows.Forms.CheckBox
+    Friend WithEvents ComboBox_max_4 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox_min_4 As System.Windows.Forms.ComboBox
+    Friend WithEvents tiaojianname_4 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox_select_4 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_error3 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_blue3 As System.Windows.Forms.CheckBox
+    Friend WithEvents ComboBox_max_3 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox_min_3 As System.Windows.Forms.ComboBox
+    Friend WithEvents tiaojianname_3 As System.Windows.Forms.Label
+
+End Class
