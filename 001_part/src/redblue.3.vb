@@ -76,26 +76,26 @@ Partial Public Class redblue
         ' Conditions 1 to 30 must each have CheckBox_select_, ComboBox_min_, ComboBox_max_,
         ' CheckBox_blue and CheckBox_error controls inside TabControl3, or the cast access fails.
         For i As Integer = 1 To 30
-            If CType(findcontrol("CheckBox_select_" & i, TabControl3), CheckBox).Checked = True Then
-                CType(findcontrol("ComboBox_min_" & i, TabControl3), ComboBox).Enabled = True
-                CType(findcontrol("ComboBox_max_" & i, TabControl3), ComboBox).Enabled = True
+            If CType(s_c.findcontrol("CheckBox_select_" & i, TabControl3), CheckBox).Checked = True Then
+                CType(s_c.findcontrol("ComboBox_min_" & i, TabControl3), ComboBox).Enabled = True
+                CType(s_c.findcontrol("ComboBox_max_" & i, TabControl3), ComboBox).Enabled = True
                 ' tiaojian_blue_not_Enabled holds two-digit strings, so the index is padded first,
                 ' turning 7 into "07".
                 If Array.IndexOf(tiaojian_blue_not_Enabled, i.ToString("00")) = -1 Then
-                    CType(findcontrol("CheckBox_blue" & i, TabControl3), CheckBox).Enabled = True
+                    CType(s_c.findcontrol("CheckBox_blue" & i, TabControl3), CheckBox).Enabled = True
                 Else
-                    CType(findcontrol("CheckBox_blue" & i, TabControl3), CheckBox).Enabled = False
+                    CType(s_c.findcontrol("CheckBox_blue" & i, TabControl3), CheckBox).Enabled = False
                 End If
                 If CheckBox_allerror.Checked = True Then
-                    CType(findcontrol("CheckBox_error" & i, TabControl3), CheckBox).Enabled = True
+                    CType(s_c.findcontrol("CheckBox_error" & i, TabControl3), CheckBox).Enabled = True
                 Else
-                    CType(findcontrol("CheckBox_error" & i, TabControl3), CheckBox).Enabled = False
+                    CType(s_c.findcontrol("CheckBox_error" & i, TabControl3), CheckBox).Enabled = False
                 End If
             Else
-                CType(findcontrol("ComboBox_min_" & i, TabControl3), ComboBox).Enabled = False
-                CType(findcontrol("ComboBox_max_" & i, TabControl3), ComboBox).Enabled = False
-                CType(findcontrol("CheckBox_blue" & i, TabControl3), CheckBox).Enabled = False
-                CType(findcontrol("CheckBox_error" & i, TabControl3), CheckBox).Enabled = False
+                CType(s_c.findcontrol("ComboBox_min_" & i, TabControl3), ComboBox).Enabled = False
+                CType(s_c.findcontrol("ComboBox_max_" & i, TabControl3), ComboBox).Enabled = False
+                CType(s_c.findcontrol("CheckBox_blue" & i, TabControl3), CheckBox).Enabled = False
+                CType(s_c.findcontrol("CheckBox_error" & i, TabControl3), CheckBox).Enabled = False
             End If
         Next
 
@@ -237,9 +237,9 @@ Partial Public Class redblue
         If (CType(sender, CheckBox).Checked) Then
             ' The paired text box is found by name, so CheckBox_redball_3 highlights
             ' TextBox_redball_3. The names must stay in step.
-            CType(findcontrol(CType(sender, CheckBox).Name.Replace("CheckBox", "TextBox"), TabControl_xuanhao), TextBox).BackColor = SystemColors.ActiveCaptionText
+            CType(s_c.findcontrol(CType(sender, CheckBox).Name.Replace("CheckBox", "TextBox"), TabControl_xuanhao), TextBox).BackColor = SystemColors.ActiveCaptionText
         Else
-            CType(findcontrol(CType(sender, CheckBox).Name.Replace("CheckBox", "TextBox"), TabControl_xuanhao), TextBox).BackColor = SystemColors.Control
+            CType(s_c.findcontrol(CType(sender, CheckBox).Name.Replace("CheckBox", "TextBox"), TabControl_xuanhao), TextBox).BackColor = SystemColors.Control
         End If
 
 
@@ -333,25 +333,25 @@ Partial Public Class redblue
         If CType(sender, CheckBox).Checked = True Then
             ' Each select checkbox's TabIndex must equal its condition number, because it names
             ' the paired controls.
-            CType(findcontrol("ComboBox_min_" & CType(sender, CheckBox).TabIndex, TabControl3), ComboBox).Enabled = True
-            CType(findcontrol("ComboBox_max_" & CType(sender, CheckBox).TabIndex, TabControl3), ComboBox).Enabled = True
+            CType(s_c.findcontrol("ComboBox_min_" & CType(sender, CheckBox).TabIndex, TabControl3), ComboBox).Enabled = True
+            CType(s_c.findcontrol("ComboBox_max_" & CType(sender, CheckBox).TabIndex, TabControl3), ComboBox).Enabled = True
             If Array.IndexOf(tiaojian_blue_not_Enabled, CType(sender, CheckBox).TabIndex.ToString("00")) = -1 Then
-                CType(findcontrol("CheckBox_blue" & CType(sender, CheckBox).TabIndex, TabControl3), CheckBox).Enabled = True
+                CType(s_c.findcontrol("CheckBox_blue" & CType(sender, CheckBox).TabIndex, TabControl3), CheckBox).Enabled = True
             Else
-                CType(findcontrol("CheckBox_blue" & CType(sender, CheckBox).TabIndex, TabControl3), CheckBox).Enabled = False
+                CType(s_c.findcontrol("CheckBox_blue" & CType(sender, CheckBox).TabIndex, TabControl3), CheckBox).Enabled = False
             End If
 
             If CheckBox_allerror.Checked = True Then
-                CType(findcontrol("CheckBox_error" & CType(sender, CheckBox).TabIndex, TabControl3), CheckBox).Enabled = True
+                CType(s_c.findcontrol("CheckBox_error" & CType(sender, CheckBox).TabIndex, TabControl3), CheckBox).Enabled = True
             Else
-                CType(findcontrol("CheckBox_error" & CType(sender, CheckBox).TabIndex, TabControl3), CheckBox).Enabled = False
+                CType(s_c.findcontrol("CheckBox_error" & CType(sender, CheckBox).TabIndex, TabControl3), CheckBox).Enabled = False
             End If
 
         Else
-            CType(findcontrol("ComboBox_min_" & CType(sender, CheckBox).TabIndex, TabControl3), ComboBox).Enabled = False
-            CType(findcontrol("ComboBox_max_" & CType(sender, CheckBox).TabIndex, TabControl3), ComboBox).Enabled = False
-            CType(findcontrol("CheckBox_blue" & CType(sender, CheckBox).TabIndex, TabControl3), CheckBox).Enabled = False
-            CType(findcontrol("CheckBox_error" & CType(sender, CheckBox).TabIndex, TabControl3), CheckBox).Enabled = False
+            CType(s_c.findcontrol("ComboBox_min_" & CType(sender, CheckBox).TabIndex, TabControl3), ComboBox).Enabled = False
+            CType(s_c.findcontrol("ComboBox_max_" & CType(sender, CheckBox).TabIndex, TabControl3), ComboBox).Enabled = False
+            CType(s_c.findcontrol("CheckBox_blue" & CType(sender, CheckBox).TabIndex, TabControl3), CheckBox).Enabled = False
+            CType(s_c.findcontrol("CheckBox_error" & CType(sender, CheckBox).TabIndex, TabControl3), CheckBox).Enabled = False
         End If
     End Sub
 
@@ -364,11 +364,11 @@ Partial Public Class redblue
         ' select handler.
         For i As Integer = 1 To 30
 
-            If CType(findcontrol("CheckBox_select_" & i, TabControl3), CheckBox).Checked = True Then
+            If CType(s_c.findcontrol("CheckBox_select_" & i, TabControl3), CheckBox).Checked = True Then
                 If CheckBox_allerror.Checked = True Then
-                    CType(findcontrol("CheckBox_error" & i, TabControl3), CheckBox).Enabled = True
+                    CType(s_c.findcontrol("CheckBox_error" & i, TabControl3), CheckBox).Enabled = True
                 Else
-                    CType(findcontrol("CheckBox_error" & i, TabControl3), CheckBox).Enabled = False
+                    CType(s_c.findcontrol("CheckBox_error" & i, TabControl3), CheckBox).Enabled = False
                 End If
             End If
 
@@ -394,7 +394,7 @@ Partial Public Class redblue
             For i = count_start To count_end
                 ' If every condition in the range is already checked, the whole range is cleared
                 ' below. Otherwise every condition is checked.
-                If CType(findcontrol("CheckBox_select_" & i, TabControl3), CheckBox).Checked = False Then
+                If CType(s_c.findcontrol("CheckBox_select_" & i, TabControl3), CheckBox).Checked = False Then
                     is_select = False
                 End If
             Next
@@ -407,46 +407,46 @@ Partial Public Class redblue
         '设置标记：False 时设置为选中，TRUE时设置为未选择
         For i = count_start To count_end
             If is_select = True Then
-                CType(findcontrol("CheckBox_select_" & i, TabControl3), CheckBox).Checked = False
+                CType(s_c.findcontrol("CheckBox_select_" & i, TabControl3), CheckBox).Checked = False
             Else
                 ' Changing Checked also raises that condition's own CheckedChanged handler. This
                 ' loop then sets the same enabled states again.
-                CType(findcontrol("CheckBox_select_" & i, TabControl3), CheckBox).Checked = True
+                CType(s_c.findcontrol("CheckBox_select_" & i, TabControl3), CheckBox).Checked = True
             End If
 
-            If CType(findcontrol("CheckBox_select_" & i, TabControl3), CheckBox).Checked = True Then
+            If CType(s_c.findcontrol("CheckBox_select_" & i, TabControl3), CheckBox).Checked = True Then
                 ' Indices above 30 have a TextBox_ control instead of min/max combos and a blue
                 ' checkbox.
                 If i > 30 Then
                     '针对任三，任四指定的条件按钮可用
-                    CType(findcontrol("TextBox_" & i, TabControl3), TextBox).Enabled = True
+                    CType(s_c.findcontrol("TextBox_" & i, TabControl3), TextBox).Enabled = True
                 Else
-                    CType(findcontrol("ComboBox_min_" & i, TabControl3), ComboBox).Enabled = True
-                    CType(findcontrol("ComboBox_max_" & i, TabControl3), ComboBox).Enabled = True
+                    CType(s_c.findcontrol("ComboBox_min_" & i, TabControl3), ComboBox).Enabled = True
+                    CType(s_c.findcontrol("ComboBox_max_" & i, TabControl3), ComboBox).Enabled = True
                     If Array.IndexOf(tiaojian_blue_not_Enabled, i.ToString("00")) = -1 Then
-                        CType(findcontrol("CheckBox_blue" & i, TabControl3), CheckBox).Enabled = True
+                        CType(s_c.findcontrol("CheckBox_blue" & i, TabControl3), CheckBox).Enabled = True
                     Else
-                        CType(findcontrol("CheckBox_blue" & i, TabControl3), CheckBox).Enabled = False
+                        CType(s_c.findcontrol("CheckBox_blue" & i, TabControl3), CheckBox).Enabled = False
                     End If
                 End If
 
                 If CheckBox_allerror.Checked = True Then
-                    CType(findcontrol("CheckBox_error" & i, TabControl3), CheckBox).Enabled = True
+                    CType(s_c.findcontrol("CheckBox_error" & i, TabControl3), CheckBox).Enabled = True
                 Else
-                    CType(findcontrol("CheckBox_error" & i, TabControl3), CheckBox).Enabled = False
+                    CType(s_c.findcontrol("CheckBox_error" & i, TabControl3), CheckBox).Enabled = False
                 End If
             Else
 
                 If i > 30 Then
                     '针对任三，任四指定的条件按钮可用
-                    CType(findcontrol("TextBox_" & i, TabControl3), TextBox).Enabled = True
+                    CType(s_c.findcontrol("TextBox_" & i, TabControl3), TextBox).Enabled = True
                 Else
-                    CType(findcontrol("ComboBox_min_" & i, TabControl3), ComboBox).Enabled = False
-                    CType(findcontrol("ComboBox_max_" & i, TabControl3), ComboBox).Enabled = False
-                    CType(findcontrol("CheckBox_blue" & i, TabControl3), CheckBox).Enabled = False
+                    CType(s_c.findcontrol("ComboBox_min_" & i, TabControl3), ComboBox).Enabled = False
+                    CType(s_c.findcontrol("ComboBox_max_" & i, TabControl3), ComboBox).Enabled = False
+                    CType(s_c.findcontrol("CheckBox_blue" & i, TabControl3), CheckBox).Enabled = False
                 End If
 
-                CType(findcontrol("CheckBox_error" & i, TabControl3), CheckBox).Enabled = False
+                CType(s_c.findcontrol("CheckBox_error" & i, TabControl3), CheckBox).Enabled = False
             End If
 
         Next
@@ -461,7 +461,7 @@ Partial Public Class redblue
 
         '查找蓝球，判定当前是选择还是非选择
         For i = count_start To count_end
-            If CType(findcontrol("CheckBox_blue" & i, TabControl3), CheckBox).Checked = False Then
+            If CType(s_c.findcontrol("CheckBox_blue" & i, TabControl3), CheckBox).Checked = False Then
                 ' Conditions listed in tiaojian_blue_not_Enabled are ignored when deciding whether
                 ' all are selected, and they are always left unchecked.
                 If Array.IndexOf(tiaojian_blue_not_Enabled, i.ToString("00")) = -1 Then
@@ -473,12 +473,12 @@ Partial Public Class redblue
         '设置蓝球全选
         For i = count_start To count_end
             If is_select = True Then
-                CType(findcontrol("CheckBox_blue" & i, TabControl3), CheckBox).Checked = False
+                CType(s_c.findcontrol("CheckBox_blue" & i, TabControl3), CheckBox).Checked = False
             Else
                 If Array.IndexOf(tiaojian_blue_not_Enabled, i.ToString("00")) = -1 Then
-                    CType(findcontrol("CheckBox_blue" & i, TabControl3), CheckBox).Checked = True
+                    CType(s_c.findcontrol("CheckBox_blue" & i, TabControl3), CheckBox).Checked = True
                 Else
-                    CType(findcontrol("CheckBox_blue" & i, TabControl3), CheckBox).Checked = False
+                    CType(s_c.findcontrol("CheckBox_blue" & i, TabControl3), CheckBox).Checked = False
                 End If
             End If
         Next

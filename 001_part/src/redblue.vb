@@ -43,10 +43,8 @@ Partial Public Class redblue
     ''' </summary>
     Public blue_ary As ArrayList
     Public red_ary As ArrayList
-    Public fushi_tz As Boolean
 
 
-    Private blue_str As String
 
     ''' <summary>
     ''' These counters are form-level, not local, so every method and thread that uses them sees one

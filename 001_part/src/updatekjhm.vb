@@ -12,7 +12,7 @@ Public Class updatekjhm
     Private Sub kjhm()
         Dim sSqlQuery As String
         sSqlQuery = "select sqh as 开奖期号,redballkj as 前区号码,blueballkj as 后区号码 from skj order by sqh desc"
-        Dim cmd As New OleDbCommand(sSqlQuery, conn)
+        Dim cmd As New OleDbCommand(sSqlQuery, redblue.conn)
         Dim ds As DataSet = New DataSet()
         Dim da As OleDbDataAdapter = New OleDbDataAdapter(cmd)
         da.Fill(ds)
@@ -53,7 +53,7 @@ Public Class updatekjhm
         Dim myReader As OleDbDataReader
         Dim Tmp As Array
         sSqlQuery = "select sqh from skj where sqh=?"
-        cmd = New OleDbCommand(sSqlQuery, conn)
+        cmd = New OleDbCommand(sSqlQuery, redblue.conn)
         cmd.Parameters.AddWithValue("@sqh", kjqh.Text)
         myReader = cmd.ExecuteReader
         ' A period that already exists is refused. The reader is closed on both paths before the
@@ -87,14 +87,14 @@ Public Class updatekjhm
             ' "05".
             sNotInQuery = "update ylvalue set rbcount = rbcount + 1 where rblue not in (" & strRQuery & ")"
             sInQuery = "update ylvalue set rbcount = 0 where rblue in (" & strRQuery & ")"
-            cmd = New OleDbCommand(sSqlQuery, conn)
+            cmd = New OleDbCommand(sSqlQuery, redblue.conn)
             cmd.Parameters.AddWithValue("@sqh", kjqh.Text)
             cmd.Parameters.AddWithValue("@redballkj", redball.Text)
             cmd.Parameters.AddWithValue("@blueballkj", blueball.Text)
             cmd.ExecuteNonQuery()
-            cmd = New OleDbCommand(sNotInQuery, conn)
+            cmd = New OleDbCommand(sNotInQuery, redblue.conn)
             cmd.ExecuteNonQuery()
-            cmd = New OleDbCommand(sInQuery, conn)
+            cmd = New OleDbCommand(sInQuery, redblue.conn)
             cmd.ExecuteNonQuery()
             cmd.Dispose()
             call kjhm()
@@ -107,7 +107,7 @@ Public Class updatekjhm
         Dim myReader As OleDbDataReader
         Dim Tmp As Array
         sSqlQuery = "select sqh from skj where sqh=?"
-        cmd = New OleDbCommand(sSqlQuery, conn)
+        cmd = New OleDbCommand(sSqlQuery, redblue.conn)
         cmd.Parameters.AddWithValue("@sqh", kjqh.Text)
         myReader = cmd.ExecuteReader
         If Not myReader.Read() Then
@@ -126,7 +126,7 @@ Public Class updatekjhm
             ' and old period both come from kjqh, so this changes only the numbers and never the
             ' period.
             sSqlQuery = "update skj set sqh=?,redballkj=?,blueballkj=? where sqh=?"
-            cmd = New OleDbCommand(sSqlQuery, conn)
+            cmd = New OleDbCommand(sSqlQuery, redblue.conn)
             cmd.Parameters.AddWithValue("@sqh", kjqh.Text)
             cmd.Parameters.AddWithValue("@redballkj", redball.Text)
             cmd.Parameters.AddWithValue("@blueballkj", blueball.Text)
@@ -145,7 +145,7 @@ Public Class updatekjhm
         Dim sSqlQuery As String
         Dim myReader As OleDbDataReader
         sSqlQuery = "select sqh from skj where sqh=?"
-        cmd = New OleDbCommand(sSqlQuery, conn)
+        cmd = New OleDbCommand(sSqlQuery, redblue.conn)
         cmd.Parameters.AddWithValue("@sqh", kjqh.Text)
         myReader = cmd.ExecuteReader
         If Not myReader.Read() Then
@@ -155,7 +155,7 @@ Public Class updatekjhm
             myReader.Close()
             ' Deleting a draw leaves the ylvalue counts unchanged.
             sSqlQuery = "delete from skj where sqh=?"
-            cmd = New OleDbCommand(sSqlQuery, conn)
+            cmd = New OleDbCommand(sSqlQuery, redblue.conn)
             cmd.Parameters.AddWithValue("@sqh", kjqh.Text)
             cmd.ExecuteNonQuery()
             cmd.Dispose()
