@@ -1,0 +1,19 @@
+#!/usr/bin/env bash
+# Builds every part and runs all tests under Mono, in Xvfb (the tests open Windows Forms).
+set -eo pipefail
+cd "$(dirname "$0")"
+dotnet build 001_part/tests/part.Tests.vbproj -nologo -v q
+status=0
+for dll in 001_part/tests/bin/Debug/part.Tests.dll; do
+  dir=$(dirname "$dll")
+  (cd "$dir" && xvfb-run -a env MONO_IOMAP=all mono xunit.console.exe "$(basename "$dll")" -parallel none -xml results.xml) || status=1
+done
+python3 - 001_part/tests/bin/Debug/results.xml <<'PY'
+import sys, xml.etree.ElementTree as ET
+p = f = 0
+for path in sys.argv[1:]:
+    for a in ET.parse(path).getroot().iter("assembly"):
+        p += int(a.get("passed")); f += int(a.get("failed")) + int(a.get("errors", 0))
+print(f"{p} passed, {f} failed")
+PY
+exit $status
