@@ -1,0 +1,65 @@
+Imports 大乐透中奖王
+
+''' <summary>
+''' Drives the program as a user does: the main window built as Module_soft.Main builds it, and
+''' the modal windows (MessageBox, the program's dialogs) answered in turn from a Forms timer.
+''' </summary>
+Module Ui
+    Private ReadOnly pending As New Queue(Of Action(Of Form))
+    ''' <summary>The text of each MessageBox answered, in order.</summary>
+    Public ReadOnly Messages As New List(Of String)
+
+    ''' <summary>Builds the main window with no saved settings and runs its Load.</summary>
+    Function OpenMain(Optional ByVal keepConfig As Boolean = False) As redblue
+        If Not keepConfig Then IO.File.Delete(IO.Path.Combine(Application.StartupPath, "cofig.cfg"))
+        Messages.Clear()
+        Dim main As New redblue
+        main.Show()
+        Application.DoEvents()
+        Return main
+    End Function
+
+    ''' <summary>Runs SQL on data\daletou.mdb beside the program and returns the first column of the first row.</summary>
+    Function Sql(ByVal text As String) As Object
+        Using db As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & IO.Path.Combine(Application.StartupPath, "data", "daletou.mdb") & ";Pooling=False")
+            db.Open()
+            Return New Mono.Data.Sqlite.SqliteCommand(text, db).ExecuteScalar()
+        End Using
+    End Function
+
+    ''' <summary>Queues what to do with each modal window that the code under test opens next.</summary>
+    Sub Answer(ByVal ParamArray actions() As Action(Of Form))
+        For Each a In actions
+            pending.Enqueue(a)
+        Next
+        Dim ticker As New Timer With {.Interval = 30}
+        AddHandler ticker.Tick, AddressOf Tick
+        ticker.Start()
+    End Sub
+
+    ''' <summary>Closes a modal window with the given result, noting a MessageBox's text.</summary>
+    Function Reply(ByVal result As DialogResult) As Action(Of Form)
+        Return Sub(f)
+                   Dim text = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                   If text IsNot Nothing Then Messages.Add(CStr(text.GetValue(f)))
+                   f.DialogResult = result
+               End Sub
+    End Function
+
+    ''' <summary>Runs an action in a modal window of type T, then closes it with the result.</summary>
+    Function InDialog(Of T As Form)(ByVal act As Action(Of T), Optional ByVal result As DialogResult = DialogResult.OK) As Action(Of Form)
+        Return Sub(f)
+                   act(CType(f, T))
+                   If f.Visible Then f.DialogResult = result
+               End Sub
+    End Function
+
+    Private Sub Tick(ByVal sender As Object, ByVal e As EventArgs)
+        If pending.Count = 0 Then CType(sender, Timer).Dispose() : Exit Sub
+        Dim top As Form = Nothing
+        For Each f As Form In Application.OpenForms
+            If f.Modal AndAlso f.Visible Then top = f
+        Next
+        If top IsNot Nothing Then pending.Dequeue()(top)
+    End Sub
+End Module
