@@ -1021,6 +1021,21 @@ namespace AxMSVidCtlLib
     ///<summary>Handler for _IMSVidCtlEvents_KeyPress</summary>
     public delegate void _IMSVidCtlEvents_KeyPressEventHandler(object sender, AxMSVidCtlLib._IMSVidCtlEvents_KeyPressEvent e);
 
+    ///<summary>Handler for _IMSVidCtlEvents_StateChange</summary>
+    public delegate void _IMSVidCtlEvents_StateChangeEventHandler(object sender, AxMSVidCtlLib._IMSVidCtlEvents_StateChangeEvent e);
+
+    ///<summary>Handler for _IMSVidCtlEvents_MouseUp</summary>
+    public delegate void _IMSVidCtlEvents_MouseUpEventHandler(object sender, AxMSVidCtlLib._IMSVidCtlEvents_MouseUpEvent e);
+
+    ///<summary>Handler for _IMSVidCtlEvents_MouseMove</summary>
+    public delegate void _IMSVidCtlEvents_MouseMoveEventHandler(object sender, AxMSVidCtlLib._IMSVidCtlEvents_MouseMoveEvent e);
+
+    ///<summary>Handler for _IMSVidCtlEvents_MouseDown</summary>
+    public delegate void _IMSVidCtlEvents_MouseDownEventHandler(object sender, AxMSVidCtlLib._IMSVidCtlEvents_MouseDownEvent e);
+
+    ///<summary>Handler for _IMSVidCtlEvents_KeyUp</summary>
+    public delegate void _IMSVidCtlEvents_KeyUpEventHandler(object sender, AxMSVidCtlLib._IMSVidCtlEvents_KeyUpEvent e);
+
     ///<summary> Event multicaster implementation</summary>
     public class AxMSVidCtlEventMulticaster : MSVidCtlLib._IMSVidCtlEvents
     {
