@@ -3,12 +3,14 @@
 set -eo pipefail
 cd "$(dirname "$0")"
 dotnet build 001_part/tests/part.Tests.vbproj -nologo -v q
+dotnet build 002_AxMSVidCtlLib/tests/AxMSVidCtlLib.Tests.csproj -nologo -v q
+dotnet build 002_AxMSVidCtlLib/example/Example.csproj -nologo -v q
 status=0
-for dll in 001_part/tests/bin/Debug/part.Tests.dll; do
+for dll in 001_part/tests/bin/Debug/part.Tests.dll 002_AxMSVidCtlLib/tests/bin/Debug/AxMSVidCtlLib.Tests.dll; do
   dir=$(dirname "$dll")
   (cd "$dir" && xvfb-run -a env MONO_IOMAP=all mono xunit.console.exe "$(basename "$dll")" -parallel none -xml results.xml) || status=1
 done
-python3 - 001_part/tests/bin/Debug/results.xml <<'PY'
+python3 - 001_part/tests/bin/Debug/results.xml 002_AxMSVidCtlLib/tests/bin/Debug/results.xml <<'PY'
 import sys, xml.etree.ElementTree as ET
 p = f = 0
 for path in sys.argv[1:]:
