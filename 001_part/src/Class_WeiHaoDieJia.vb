@@ -111,7 +111,6 @@ Public Class Class_WeiHaoDieJia
                     Dim getCount As Short = zhushu(j2)
                     getdate(arr_value, arr_other, arr_zu, max_other, min_other, j1, j2 + 1, index_nos, maxs, mins, j5, zhushu, str1)
                     zhushu(j2) = getCount
-                    j2 = 0
                 End If
 
                 If zhushu(j2) < maxs(j2) Then
@@ -128,8 +127,8 @@ Public Class Class_WeiHaoDieJia
             End If
         End If
         ' Only a full five-number line whose every group count lies within its min-max range is
-        ' kept.
-        If j5 = 5 Then
+        ' kept, once: at the step of the last group.
+        If j5 = 5 And j2 = arr_zu.Length - 1 Then
             Dim flag As Boolean = True
             For y As Short = 0 To arr_zu.Length - 1
                 If zhushu(y) < mins(y) Or zhushu(y) > maxs(y) Then flag = False : Exit For

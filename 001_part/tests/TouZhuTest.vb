@@ -115,18 +115,24 @@ Public Class TouZhuTest
     End Sub
 
     <Fact>
-    Public Sub WeiHaoDieJiaKeepsTheCountOfATailDigit()
+    Public Sub WeiHaoDieJiaKeepsEveryTailRuleAtOnce()
         Pick("胆拖", w.RadioButton_weihao_diejia, Seven)
         Answer(InDialog(Of Form_WeiHaoDieJia)(Sub(f)
                                                  f.ListBox1.Items.Clear()
-                                                 f.CheckedListBox1.SetItemChecked(3, True)
-                                                 f.ComboBox_min.Text = "2"
-                                                 f.ComboBox_max.Text = "3"
-                                                 f.Button_add.PerformClick()
+                                                 For Each rule In {"3:2-3", "89:0-1"}
+                                                     f.Button_AllClear.PerformClick()
+                                                     For Each d In rule.Split(":"c)(0)
+                                                         f.CheckedListBox1.SetItemChecked(Val(d), True)
+                                                     Next
+                                                     f.ComboBox_min.Text = rule(rule.Length - 3)
+                                                     f.ComboBox_max.Text = rule(rule.Length - 1)
+                                                     f.Button_add.PerformClick()
+                                                 Next
                                              End Sub))
         w.Button_weihao_diejia.PerformClick()
-        Assert.Equal("3:2-3", w.TextBox_weihao_diejia.Text)
-        Assert.Equal(Fives(Seven, Function(t) t.Count(Function(x) x.EndsWith("3")) >= 2 And t.Count(Function(x) x.EndsWith("3")) <= 3), Touzhu())
+        Assert.Equal("3:2-3;89:0-1", w.TextBox_weihao_diejia.Text)
+        Dim tails = Function(t As String(), d As String) t.Count(Function(x) d.Contains(x(1)))
+        Assert.Equal(Fives(Seven, Function(t) tails(t, "3") >= 2 And tails(t, "3") <= 3 And tails(t, "89") <= 1), Touzhu())
     End Sub
 
     <Fact>
