@@ -67,5 +67,12 @@ Public Class PickTest
         w.Button_blueball_1.PerformClick()
         Assert.Equal("03 11", w.TextBox_blueball_1.Text)
         Assert.True(w.CheckBox_blueball_1.Checked)
+        ' Opened again, the window shows the position's numbers; an empty pick leaves them.
+        Answer(InDialog(Of form_xuanhao)(Sub(f)
+                                            Assert.Equal({"03", "11"}, Picked(f.Panel_redball))
+                                            f.Button_redball_clear.PerformClick()
+                                        End Sub))
+        w.Button_blueball_1.PerformClick()
+        Assert.Equal("03 11", w.TextBox_blueball_1.Text)
     End Sub
 End Class
