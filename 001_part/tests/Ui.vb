@@ -46,6 +46,26 @@ Module Ui
                End Sub
     End Function
 
+    ''' <summary>Answers a file dialog (under Mono a form of its own): types the path as the file name and presses its OK button.</summary>
+    Function FileName(ByVal path As String) As Action(Of Form)
+        Return Sub(f)
+                   For Each c As Control In f.Controls
+                       If TypeOf c Is ComboBox AndAlso CType(c, ComboBox).DropDownStyle = ComboBoxStyle.DropDown Then c.Text = path
+                   Next
+                   CType(f.AcceptButton, Button).PerformClick()
+               End Sub
+    End Function
+
+    ''' <summary>Toggles the main window's number buttons so that just these front and back numbers are picked.</summary>
+    Sub Pick(ByVal main As redblue, ByVal front As String, ByVal back As String)
+        For Each cb As CheckBox In main.Panel_redball.Controls
+            cb.Checked = Array.IndexOf(front.Split(" "c), cb.Text.Trim) >= 0
+        Next
+        For Each cb As CheckBox In main.Panel_blueball.Controls
+            cb.Checked = Array.IndexOf(back.Split(" "c), cb.Text.Trim) >= 0
+        Next
+    End Sub
+
     ''' <summary>Runs an action in a modal window of type T, then closes it with the result.</summary>
     Function InDialog(Of T As Form)(ByVal act As Action(Of T), Optional ByVal result As DialogResult = DialogResult.OK) As Action(Of Form)
         Return Sub(f)
