@@ -16,6 +16,7 @@ Public Class Class_PuTongDanTuo
     ''' </summary>
     Public Function start(ByVal select_nos As ArrayList, ByVal dan_nos As String) As ArrayList
         select_reds = select_nos
+        get_array = New ArrayList
 
         progress.Label.Text = "现正在进行普通胆拖投注，请投注完成后，再进行其它操作！！"
         progress.Show()

@@ -11,6 +11,7 @@ Public Class Class_ZhuShui
     ''' fanweimax selected reds.
     ''' </summary>
     Public Function biaozhun_zhushui(ByVal select_reds As ArrayList, ByVal no_select_reds As ArrayList, ByVal int_fanwei_min As Short, ByVal int_fanwei_max As Short) As ArrayList
+        get_array = New ArrayList
         selectreds = select_reds
         noselectreds = no_select_reds
         fanweimax = int_fanwei_max
@@ -34,6 +35,7 @@ Public Class Class_ZhuShui
         Return get_array
     End Function
     Public Function lenghao_zhushui(ByVal select_reds As ArrayList, ByVal no_select_reds As ArrayList, ByVal int_fanwei_min As Short, ByVal int_fanwei_max As Short) As ArrayList
+        get_array = New ArrayList
         selectreds = select_reds
         noselectreds = no_select_reds
         fanweimax = int_fanwei_max

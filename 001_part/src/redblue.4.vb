@@ -87,7 +87,7 @@ Partial Public Class redblue
         Dim tzfs_1 As Int16 = 5
         For Each cb As CheckBox In Panel_redball.Controls
             If cb.Checked = True Then
-                gzc_.Add(cb.Text.Trim)
+                gzc_.Add(cb.Text.Trim, cb.Text.Trim)
             End If
 
         Next

@@ -36,7 +36,7 @@ Partial Public Class redblue
             Dim danma As String = ""
             For Each cc In form_xuanhao.Panel_redball.Controls
                 If cc.Checked = True And cc.Enabled = True Then
-                    If hm > 2 Then
+                    If hm >= 2 Then
                         MessageBox.Show("本系统最多支持两个胆码!!请你重新选择!!", "系统提示", MessageBoxButtons.OK, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button1)
                         Exit For
                     Else
@@ -267,12 +267,12 @@ Partial Public Class redblue
                     lu = 1
                     Dim stringArray As String()
                     If parts.Length > 1 Then
-                        stringArray = (parts(1).ToString.Split(" "))
+                        stringArray = (parts(1).ToString.Split(","))
                         zhongzhushuo = zhongzhushuo + lu * stringArray.Length
                     Else
                         zhongzhushuo = zhongzhushuo + lu
                     End If
-                    If ball.Length = 6 Then
+                    If ball.Length = 5 Then
                         arrList.Add(s)
                     End If
                 Next
@@ -516,13 +516,13 @@ Partial Public Class redblue
             Else
             End If
         Next
-        If rbshuo > 5 Then
-            For i = rbshuo - 5 To rbshuo
+        If rbshuo > 4 Then
+            For i = rbshuo - 4 To rbshuo
                 fzshuo = fzshuo * i
             Next i
         End If
-        fzshuo = CInt(fzshuo / 720)
-        If sbshuo > 1 Then fzshuo = fzshuo * sbshuo
+        fzshuo = CInt(fzshuo / 120)
+        If sbshuo > 1 Then fzshuo = fzshuo * sbshuo * (sbshuo - 1) / 2
 
         ToolStripStatusLabel_选号模式.Text = "原式：" & rbshuo & "个前区号码，" & sbshuo & "个后区号码，共" & fzshuo & "注"
     End Sub
