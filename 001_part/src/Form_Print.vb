@@ -203,13 +203,13 @@ Public Class Form_Print
         Dim tarr As Array
         arrList = New ArrayList
         Dim i As Int16 = 0
-        ' An entry such as "A|1 2" becomes "A|1" and "A|2". Entries without "|" are kept as they
-        ' are.
+        ' An entry such as "A|1 2,1 3" becomes "A|1 2" and "A|1 3", one line per back pair.
+        ' Entries without "|" are kept as they are.
         For Each st As Object In arr1
             tem = st
             tarr = tem.Split(New Char() {"|"c})
             If tarr.Length > 1 Then
-                Dim z As Array = tarr(1).ToString.Split(New Char() {" "c})
+                Dim z As Array = tarr(1).ToString.Split(New Char() {","c})
                 For i = 0 To z.Length - 1
                     arrList.Add(tarr(0) & "|" & z(i))
                 Next

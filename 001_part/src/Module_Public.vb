@@ -28,29 +28,20 @@ Module Module_Public
     Function fun_zhu(ByVal str As String) As Integer
         'str 要计算的 号码 格式"01 02 03 04 + 05"
         Dim arrstr() As String = str.Split("|+".ToCharArray)
-        Dim red_count As Short = 0
-        Dim blue_count As Short = 0
+        Dim red_count As Short = get_nos_count(arrstr(0))
+        Dim blue_count As Short = 1
         Dim zhushu As Integer = 1
         Dim i As Short
         If arrstr.Length > 1 Then
-            red_count = get_nos_count(arrstr(0))
-            blue_count = get_nos_count(arrstr(1))
+            blue_count = arrstr(1).Split(",").Length
         End If
 
-        ' This yields C(red_count, 6) times blue_count, so 8 and 2 give 8*7/(1*2)*2 = 56. Without
-        ' a "+" or "|" separator both counts stay 0, giving 0.
-        If red_count > 5 And blue_count > 0 Then
-            For i = 7 To red_count
-                zhushu *= i
-            Next
-            For i = 1 To red_count - 6
-                zhushu /= i
-            Next
-            zhushu *= blue_count
-        Else
-            zhushu = 0
-        End If
-        Return zhushu
+        ' This yields C(red_count, 5) times the comma-separated back pairs, so 7 numbers and
+        ' "01 02,01 03" give 21*2 = 42. Without a "+" or "|" separator the back pairs count as 1.
+        For i = 1 To 5
+            zhushu = zhushu * (red_count - 5 + i) / i
+        Next
+        Return zhushu * blue_count
     End Function
     Function fun_arr_string(ByRef arr As ArrayList) As String
         Dim result As String = ""

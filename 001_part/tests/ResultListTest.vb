@@ -1,0 +1,102 @@
+Imports System.Linq
+Imports System.Reflection
+Imports 大乐透中奖王
+
+' The result list (job 10): its menu items on the tickets of a 全排 投注.
+Public Class ResultListTest
+    ' 全排 of 6 front numbers with 3 back numbers: 6 lines, each with the 3 back pairs, 18 tickets.
+    Private Shared Function Bet() As redblue
+        Dim main = OpenMain()
+        Pick(main, "01 02 03 04 05 06", "01 02 03")
+        main.TabControl2.SelectedIndex = 3
+        Answer(Reply(DialogResult.OK))
+        main.Button_touzhu.PerformClick()
+        Assert.Equal("18注", main.Label_allzhushuo.Text)
+        Return main
+    End Function
+
+    Private Shared Function Lines(ByVal grid As DataGridView) As String()
+        Return (From r As DataGridViewRow In grid.Rows Select CStr(r.Cells(1).Value)).ToArray()
+    End Function
+
+    <Fact>
+    Public Sub SplitEditCopyAndDeleteTickets()
+        Dim main = Bet()
+        Dim grid = main.DataGridView_touzhu
+        main.分解复式ToolStripMenuItem.PerformClick()
+        Assert.Equal(18, grid.Rows.Count)
+        Assert.Equal({"01 02 03 04 05|01 02", "01 02 03 04 06|01 02"}, Lines(grid).Take(2))
+        ' Double-click the first ticket; in Form_Edit_JieGuo 05 becomes 09 and back number 03 is added.
+        Answer(InDialog(Of Form_Edit_JieGuo)(Sub(f)
+                                                 CType(f.Panel_redball.Controls("r05"), CheckBox).Checked = False
+                                                 CType(f.Panel_redball.Controls("r09"), CheckBox).Checked = True
+                                                 CType(f.Panel_blueball.Controls("b03"), CheckBox).Checked = True
+                                                 f.Button1.PerformClick()
+                                             End Sub))
+        GetType(DataGridView).GetMethod("OnCellMouseDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid,
+            {New DataGridViewCellMouseEventArgs(1, 0, 1, 1, New MouseEventArgs(MouseButtons.Left, 2, 1, 1, 0))})
+        Assert.Equal("01 02 03 04 09|01 02,01 03,02 03", grid.Rows(0).Cells(1).Value)
+        Assert.Equal("20注", main.Label_allzhushuo.Text)
+        grid.ClearSelection()
+        grid.Rows(0).Selected = True : grid.Rows(1).Selected = True
+        main.复制选中注ToolStripMenuItem.PerformClick()
+        Assert.Equal({"01 02 03 04 06|01 02", "01 02 03 04 09|01 02,01 03,02 03"}, Clipboard.GetText().Split({vbCrLf, vbLf}, StringSplitOptions.None).OrderBy(Function(s) s))
+        main.删除选中注ToolStripMenuItem.PerformClick()
+        Assert.Equal("16注", main.Label_allzhushuo.Text)   ' 20 less 3 and 1
+        Assert.Equal(16, grid.Rows.Count)
+        main.Close()
+    End Sub
+
+    <Fact>
+    Public Sub DistributionRandomPickAndDeleteAll()
+        Dim main = Bet()
+        Dim text = ""
+        Answer(InDialog(Of Form_HaoMaFenBuTongJi)(Sub(f) text = f.TextBox1.Text))
+        main.号码分布统计ToolStripMenuItem.PerformClick()
+        Assert.Contains(String.Format("  {0}   出现{1,10:G}次，出现率{2,2:F}%", "06", 5, 500 / 30), text)   ' in 5 of the 6 lines
+        Assert.Contains(String.Format("  {0}   出现{1,10:G}次，出现率{2,2:F}%", "03", 12, 1200 / 36), text)  ' in 2 of each line's 3 pairs
+        Answer(InDialog(Of Form)(Sub(f) f.Controls.OfType(Of TextBox)().Single().Text = "5"))
+        main.机选号码ToolStripMenuItem.PerformClick()
+        Assert.Equal("5注", main.Label_allzhushuo.Text)
+        Assert.Equal(5, Lines(main.DataGridView_touzhu).Sum(Function(l) l.Split("|"c)(1).Split(","c).Length))
+        main.全部删除ToolStripMenuItem.PerformClick()
+        Assert.Equal(0, main.DataGridView_touzhu.Rows.Count)
+        Assert.Equal("0注", main.Label_allzhushuo.Text)
+        main.Close()
+    End Sub
+
+    <Fact>
+    Public Sub SavedResultsLoadBack()
+        Dim main = Bet()
+        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "slips.txt")
+        IO.File.Delete(file)
+        Answer(FileName(file))
+        main.保存投注结果ToolStripMenuItem.PerformClick()
+        Dim saved = IO.File.ReadAllLines(file)
+        Assert.Equal(6, saved.Length)
+        main.全部删除ToolStripMenuItem.PerformClick()
+        Answer(FileName(file))
+        main.调出投注结果ToolStripMenuItem.PerformClick()
+        Assert.Equal(saved, Lines(main.DataGridView_touzhu))
+        Assert.Equal("18注", main.Label_allzhushuo.Text)
+        main.Close()
+    End Sub
+
+    <Fact>
+    Public Sub PrintPreviewHasALinePerTicket()
+        Dim main = Bet()
+        Dim printed As ArrayList = Nothing, pages = 0
+        Answer(InDialog(Of Form_Print)(Sub(f)
+                                           printed = GetType(Form_Print).GetField("arrList", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)
+                                           While f.ToolStripComboBox_pageIndex.Items.Count = 0   ' until the preview has drawn its pages
+                                               Application.DoEvents()
+                                           End While
+                                           pages = f.ToolStripComboBox_pageIndex.Items.Count
+                                       End Sub))
+        main.打印ToolStripMenuItem.PerformClick()
+        Assert.Equal(18, printed.Count)
+        Assert.Equal({"01 02 03 04 05|01 02", "01 02 03 04 05|01 03", "01 02 03 04 05|02 03"}, printed.Cast(Of String).Take(3))
+        Assert.Equal(1, pages)
+        main.Close()
+    End Sub
+End Class
