@@ -143,9 +143,8 @@ Public Class Class_FangAn
                 form1.TabControl_xuanhao.SelectedIndex = 1
                 For 每一位红球 As Int16 = 1 To 6
                     Dim 红球选框 As CheckBox = selectcontrol.findcontrol("CheckBox_redball_" + 每一位红球.ToString(), form1.TabControl_xuanhao)
-                    ' Element names come from the checkbox text, so CheckBox_redball_N must read
-                    ' 红球一 to 红球六, the names written on save.
-                    Dim 位势位数 As XmlNode = 选号.SelectSingleNode(红球选框.Text.Trim())
+                    ' Save writes 红球一 to 红球六; the checkbox text reads 前区一 to 前区六.
+                    Dim 位势位数 As XmlNode = 选号.SelectSingleNode(红球选框.Text.Trim().Replace("前区", "红球"))
 
                     If 位势位数 Is Nothing = False Then
                         红球选框.Checked = True
