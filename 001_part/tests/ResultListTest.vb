@@ -68,7 +68,7 @@ Public Class ResultListTest
     <Fact>
     Public Sub SavedResultsLoadBack()
         Dim main = Bet()
-        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "slips.txt")
+        Dim file = IO.Path.Combine(Application.StartupPath, "tickets.txt")
         IO.File.Delete(file)
         Answer(FileName(file))
         main.保存投注结果ToolStripMenuItem.PerformClick()

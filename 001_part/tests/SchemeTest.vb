@@ -4,7 +4,7 @@ Imports 大乐透中奖王
 ' Schemes (job 12): .fan files through the 方案 menu items, and cofig.cfg from one start to the next.
 Public Class SchemeTest
     Private Shared Function Fan(ByVal name As String) As String
-        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), name & ".fan")
+        Dim file = IO.Path.Combine(Application.StartupPath, name & ".fan")
         IO.File.Delete(file)
         Return file
     End Function
