@@ -1,0 +1,104 @@
+Imports System.Linq
+Imports 大乐透中奖王
+
+' Jobs 7–9: 过滤 with the condition panel, its block buttons, and a condition's chart.
+Public Class FilterTest
+    Private Shared Function Lines(ByVal main As redblue) As List(Of String)
+        Return (From r As DataGridViewRow In main.DataGridView_touzhu.Rows Select CStr(r.Cells(1).Value)).ToList()
+    End Function
+
+    Private Shared Function Count(ByVal numbers As String, ByVal keep As Func(Of Integer, Boolean)) As Integer
+        Return numbers.Split(" "c).Count(Function(x) keep(CInt(x)))
+    End Function
+
+    <Fact>
+    Public Sub FilterKeepsTheTicketsAndBackPairsWithinTheConditions()
+        Dim main = OpenMain()
+        Sql("delete from skj; insert into skj(sqh, redballkj, blueballkj) values ('2009001', '10 12 14 16 18', '01 02'), ('2009002', '01 03 05 20 30', '04 09')")
+        ' 全排 of seven front numbers with three back numbers: 21 tickets, each with the pairs 03 08, 03 11, 08 11.
+        main.TabControl2.SelectedTab = main.TabPage6
+        For Each cb As CheckBox In main.Panel_redball.Controls
+            cb.Checked = {"01", "02", "03", "04", "05", "06", "07"}.Contains(cb.Text)
+        Next
+        For Each cb As CheckBox In main.Panel_blueball.Controls
+            cb.Checked = {"03", "08", "11"}.Contains(cb.Text)
+        Next
+        Answer(Reply(DialogResult.OK))
+        main.Button_touzhu.PerformClick()
+        Dim before = Lines(main)
+        Assert.Equal(21, before.Count)
+
+        ' 2 ≤ odd numbers (back pair counted) ≤ 4, and 1 ≤ numbers repeated from the newest draw ≤ 2.
+        main.清空过滤条件ToolStripMenuItem.PerformClick()
+        main.CheckBox_select_1.Checked = True : main.ComboBox_min_1.Text = "2" : main.ComboBox_max_1.Text = "4" : main.CheckBox_blue1.Checked = True
+        main.CheckBox_select_23.Checked = True : main.ComboBox_min_23.Text = "1" : main.ComboBox_max_23.Text = "2"
+
+        ' Unregistered, 过滤 asks to register; answered No, the result stays as it was.
+        redblue.reg_succ = 0
+        Answer(Reply(DialogResult.No))
+        main.Button_guolv.PerformClick()
+        Assert.Contains("软件没有注册", Messages.Last())
+        Assert.Equal(before, Lines(main))
+
+        redblue.reg_succ = 1    ' the test begins behind the registration check
+        main.Button_guolv.PerformClick()
+        Dim until = Now.AddSeconds(30)
+        While Application.OpenForms.OfType(Of progress)().Any() And Now < until
+            Application.DoEvents() : Threading.Thread.Sleep(10)
+        End While
+
+        Dim drawn = {"01", "03", "05", "20", "30"}
+        Dim expected As New List(Of String)
+        For Each line In before
+            Dim front = line.Split("|"c)(0)
+            Dim pairs = line.Split("|"c)(1).Split(","c).Where(Function(p) Count(front & " " & p, Function(x) x Mod 2 = 1) <= 4 And Count(front & " " & p, Function(x) x Mod 2 = 1) >= 2).ToList()
+            Dim repeats = front.Split(" "c).Count(Function(x) drawn.Contains(x))
+            If pairs.Count > 0 And repeats >= 1 And repeats <= 2 Then expected.Add(front & "|" & String.Join(",", pairs))
+        Next
+        Assert.Equal(15, expected.Count)
+        Assert.Equal(expected, Lines(main))
+        Assert.Equal(expected.Sum(Function(l) l.Split(","c).Length) & "注", main.Label_allzhushuo.Text)
+        main.Close()
+    End Sub
+
+    <Fact>
+    Public Sub BlockButtonsToggleTheirFifteenConditions()
+        Dim main = OpenMain()
+        Dim c = Function(name As String, i As Integer) main.s_c.findcontrol(name & i, main.TabControl3)
+        Dim checkedOf = Function(name As String) Enumerable.Range(1, 30).Where(Function(i) CType(c(name, i), CheckBox).Checked).ToArray()
+        Dim enabledOf = Function(name As String) Enumerable.Range(1, 30).Where(Function(i) c(name, i).Enabled).ToArray()
+        Dim first = Enumerable.Range(1, 15).ToArray()
+        Dim withBack = {1, 3, 4, 6, 7, 8, 9, 15}    ' the block's conditions that can count the back numbers
+        Assert.Equal({1}, checkedOf("CheckBox_select_"))
+
+        main.Button_cga_select.PerformClick()
+        Assert.Equal(first, checkedOf("CheckBox_select_"))
+        Assert.Equal(first, enabledOf("ComboBox_min_"))
+        Assert.Equal(withBack, enabledOf("CheckBox_blue"))
+        main.Button_cga_blueball.PerformClick()
+        Assert.Equal(withBack, checkedOf("CheckBox_blue"))
+        main.Button_cga_blueball.PerformClick()
+        Assert.Empty(checkedOf("CheckBox_blue"))
+
+        ' 全部出错 opens the error boxes of the chosen conditions and the error range.
+        Assert.Empty(enabledOf("CheckBox_error"))
+        main.CheckBox_allerror.Checked = True
+        Assert.Equal(first, enabledOf("CheckBox_error"))
+        Assert.True(main.ComboBox_error_min.Enabled And main.ComboBox_error_max.Enabled)
+        main.Button_cga_error.PerformClick()
+        Assert.Equal(first, checkedOf("CheckBox_error"))
+        main.Button_cga_error.PerformClick()
+        Assert.Empty(checkedOf("CheckBox_error"))
+
+        ' Pressed again with its block all chosen, 选择 clears it; the other block has its own button.
+        main.Button_cga_select.PerformClick()
+        main.TabControl3.SelectedTab = main.TabPage8    ' 常规B
+        main.Button_cgb_select.PerformClick()
+        Assert.Equal(Enumerable.Range(16, 15).ToArray(), checkedOf("CheckBox_select_"))
+        Assert.Equal(Enumerable.Range(16, 15).ToArray(), enabledOf("ComboBox_max_"))
+        main.清空过滤条件ToolStripMenuItem.PerformClick()
+        Assert.Empty(checkedOf("CheckBox_select_"))
+        Assert.Empty(enabledOf("ComboBox_min_"))
+        main.Close()
+    End Sub
+End Class
