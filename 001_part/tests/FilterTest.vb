@@ -101,4 +101,39 @@ Public Class FilterTest
         Assert.Empty(enabledOf("ComboBox_min_"))
         main.Close()
     End Sub
+
+    <Fact>
+    Public Sub ChartShowsAConditionOverThe21NewestDrawsAndWritesTheRangeBack()
+        Dim main = OpenMain()
+        Sql("delete from skj")
+        For k = 1 To 25
+            Dim red = Enumerable.Range(0, 5).Select(Function(j) (k * 3 + j * 7) Mod 35 + 1).OrderBy(Function(x) x).Select(Function(x) x.ToString("00"))
+            Sql(String.Format("insert into skj(sqh, redballkj, blueballkj) values ('{0}', '{1}', '{2:00} {3:00}')", 2009000 + k, String.Join(" ", red), k Mod 6 + 1, k Mod 6 + 7))
+        Next
+        main.CheckBox_select_3.Checked = True : main.CheckBox_blue3.Checked = True    ' 号码和值, back numbers counted
+        Answer(InDialog(Of tubiao_K)(
+            Sub(f)
+                Dim sums = (From r As DataGridViewRow In f.DataGridView.Rows Select CInt(r.Cells(3).Value)).ToList()
+                Assert.Equal("2009005", f.DataGridView.Rows(0).Cells(0).Value)
+                Assert.Equal(21, sums.Count)
+                For Each r As DataGridViewRow In f.DataGridView.Rows
+                    Assert.Equal((CStr(r.Cells(1).Value) & " " & CStr(r.Cells(2).Value)).Split(" "c).Sum(Function(x) CInt(x)), CInt(r.Cells(3).Value))
+                Next
+                Assert.Contains("最大值为：" & sums.Max() & Environment.NewLine & "最小值为：" & sums.Min(), f.TextBox_tiaojian_say.Text)
+                f.ComboBox_min_n.Text = "60" : f.ComboBox_max_n.Text = "110"
+                f.Button_set.PerformClick()
+            End Sub))
+        Dim click = Sub() GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(main.tiaojianname_3, {EventArgs.Empty})
+        click()
+        Assert.Equal({"60", "110"}, {main.ComboBox_min_3.Text, main.ComboBox_max_3.Text})
+        ' 关闭 leaves the range as it was.
+        Answer(InDialog(Of tubiao_K)(
+            Sub(f)
+                f.ComboBox_min_n.Text = "70"
+                f.Button_close.PerformClick()
+            End Sub))
+        click()
+        Assert.Equal({"60", "110"}, {main.ComboBox_min_3.Text, main.ComboBox_max_3.Text})
+        main.Close()
+    End Sub
 End Class
