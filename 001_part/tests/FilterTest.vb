@@ -28,10 +28,13 @@ Public Class FilterTest
         Dim before = Lines(main)
         Assert.Equal(21, before.Count)
 
-        ' 2 ≤ odd numbers (back pair counted) ≤ 4, and 1 ≤ numbers repeated from the newest draw ≤ 2.
+        ' 2 ≤ odd numbers (back pair counted) ≤ 4, and 1 ≤ numbers repeated from the newest draw ≤ 2;
+        ' 1 ≤ big numbers, which every ticket misses, is let pass as one error (全部出错 allows 0–1).
         main.清空过滤条件ToolStripMenuItem.PerformClick()
         main.CheckBox_select_1.Checked = True : main.ComboBox_min_1.Text = "2" : main.ComboBox_max_1.Text = "4" : main.CheckBox_blue1.Checked = True
         main.CheckBox_select_23.Checked = True : main.ComboBox_min_23.Text = "1" : main.ComboBox_max_23.Text = "2"
+        main.CheckBox_allerror.Checked = True
+        main.CheckBox_select_2.Checked = True : main.ComboBox_min_2.Text = "1" : main.CheckBox_error2.Checked = True
 
         ' Unregistered, 过滤 asks to register; answered No, the result stays as it was.
         redblue.reg_succ = 0
