@@ -1,0 +1,92 @@
+Imports 大乐透中奖王
+
+''' <summary>开奖数据下载 and 在线升级 against the stand-in of the maker's site (stubs/webserver), reached through http_proxy.</summary>
+Public Class DownloadTest
+    Private ReadOnly site As String = IO.Path.Combine(IO.Path.GetTempPath(), "lotto-site-" & Guid.NewGuid().ToString("N"))
+    Private server As Process
+
+    ''' <summary>Starts the stand-in on a free loopback port, serving the folder site, and points http_proxy at it.</summary>
+    Private Sub Serve()
+        IO.Directory.CreateDirectory(IO.Path.Combine(site, "dltsoft"))
+        Dim free As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        free.Start()
+        Dim port = CType(free.LocalEndpoint, Net.IPEndPoint).Port
+        free.Stop()
+        server = Process.Start(New ProcessStartInfo("python3", """" & IO.Path.Combine(Application.StartupPath, "server.py") & """ " & port & " """ & site & """") With {.UseShellExecute = False, .RedirectStandardError = True})
+        For i = 1 To 100
+            Try
+                Using c As New Net.Sockets.TcpClient("127.0.0.1", port)
+                End Using
+                Exit For
+            Catch
+                Threading.Thread.Sleep(50)
+            End Try
+        Next
+        Environment.SetEnvironmentVariable("http_proxy", "http://127.0.0.1:" & port)
+        ' Mono reads http_proxy once, at the first request of the process; read it again.
+        Net.WebRequest.DefaultWebProxy = Net.WebRequest.GetSystemWebProxy()
+    End Sub
+
+    Private Sub StopServing(ByVal main As redblue)
+        main.Close()
+        If Not server.HasExited Then server.Kill()
+        Environment.SetEnvironmentVariable("http_proxy", Nothing)
+        Net.WebRequest.DefaultWebProxy = Net.WebRequest.GetSystemWebProxy()
+        IO.Directory.Delete(site, True)
+    End Sub
+
+    <Fact>
+    Public Sub DownloadReplacesTheDatabaseWithTheServedOne()
+        Dim main = OpenMain()
+        Serve()
+        Try
+            ' The served daletou.zip holds the program's database with one draw that the local one lacks.
+            Dim zipped = IO.Path.Combine(site, "mdb")
+            IO.Directory.CreateDirectory(zipped)
+            Sql("delete from skj; insert into skj(sqh, redballkj, blueballkj) values('2009050', '02 11 17 28 33', '03 09')")
+            IO.File.Copy(IO.Path.Combine(Application.StartupPath, "data", "daletou.mdb"), IO.Path.Combine(zipped, "daletou.mdb"))
+            Sql("delete from skj")
+            Call New zipUnzip.ZipFileManager(zipped, IO.Path.Combine(site, "dltsoft", "daletou.zip")).CompressFolder(False)
+
+            Answer(Reply(DialogResult.OK))
+            main.ToolStripButton_开奖数据下载.PerformClick()
+            Assert.Contains("下载成功", Messages(0))
+            Assert.Equal({"02", "11", "17", "28", "33"}, New Class_kjhm_yilou().kjhm_new())
+
+            ' No server: the download reports the failure and the database stays.
+            server.Kill() : server.WaitForExit()
+            Answer(Reply(DialogResult.OK))
+            main.ToolStripButton_开奖数据下载.PerformClick()
+            Assert.Contains("下载数据过程中出错", Messages(1))
+            Assert.Equal({"02", "11", "17", "28", "33"}, New Class_kjhm_yilou().kjhm_new())
+        Finally
+            StopServing(main)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub UpgradeCheckTellsANewerVersionFromAnEqualOneAndReportsAFailedDownload()
+        Dim main = OpenMain()
+        Serve()
+        Try
+            Dim served = IO.Path.Combine(site, "dltsoft", "update.xml")
+            IO.File.WriteAllText(served, "<?xml version=""1.0"" encoding=""utf-8""?><update><版本>1.02</版本></update>")
+            Answer(Reply(DialogResult.No))
+            main.ToolStripButton_在线升级.PerformClick()
+            Assert.Contains("是否升级", Messages(0))
+
+            IO.File.Copy(IO.Path.Combine(Application.StartupPath, "update.xml"), served, True)
+            Answer(Reply(DialogResult.OK))
+            main.ToolStripButton_在线升级.PerformClick()
+            Assert.Contains("不需要升级", Messages(1))
+
+            IO.File.Delete(served)   ' the server answers 404
+            Answer(Reply(DialogResult.OK))
+            main.ToolStripButton_在线升级.PerformClick()
+            Assert.Contains("获取升级信息失败", Messages(2))
+            Assert.Equal(3, Messages.Count)
+        Finally
+            StopServing(main)
+        End Try
+    End Sub
+End Class
