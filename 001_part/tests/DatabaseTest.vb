@@ -1,5 +1,3 @@
-Imports 大乐透中奖王
-
 Public Class DatabaseTest
     Private Shared Sub Enter(ByVal f As updatekjhm, ByVal sqh As String, ByVal red As String, ByVal blue As String)
         f.kjqh.Text = sqh : f.redball.Text = red : f.blueball.Text = blue

@@ -1,5 +1,3 @@
-Imports 大乐透中奖王
-
 Public Class HaoMaFenBuTongJiTest
     <Fact>
     Public Sub ShowsTheDistributionOfTheTicketLines()

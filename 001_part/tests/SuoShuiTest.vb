@@ -1,36 +1,14 @@
-Imports System.Linq
-Imports System.Reflection
-Imports 大乐透中奖王
-
 Public Class SuoShuiTest
     Implements IDisposable
-    Private said As New List(Of String)
-    Private w As New redblue
+    Private w As redblue = OpenMain()
 
     Public Sub Dispose() Implements IDisposable.Dispose
         w.Close()
     End Sub
 
-    ' The main window as Module_soft.Main builds it, with Load run and the 缩水 tab set as a user sets it:
-    ' the picks toggled, 标准 or 复式 chosen with its option, 胆码 picked through 加胆's window.
+    ' The 缩水 tab set as a user sets it: the picks toggled, 标准 or 复式 chosen with its option,
+    ' 胆码 picked through 加胆's window.
     Private Sub Touzhu(picks As String(), fushi As String, zhongbao As String, dans As String())
-        w.Show()
-        Dim answer As New Timer With {.Interval = 50}
-        AddHandler answer.Tick, Sub()
-                                    For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                        If TypeOf f Is form_xuanhao Then
-                                            For Each cb As CheckBox In CType(f, form_xuanhao).Panel_redball.Controls
-                                                cb.Checked = dans.Contains(cb.Text)
-                                            Next
-                                            f.DialogResult = DialogResult.OK
-                                        ElseIf f.GetType.Name = "MessageBoxForm" Then
-                                            said.Add(f.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f))
-                                            f.DialogResult = DialogResult.OK
-                                            f.Close()
-                                        End If
-                                    Next
-                                End Sub
-        answer.Start()
         w.TabControl_xuanhao.SelectedIndex = 0
         w.TabControl2.SelectedIndex = 0
         For Each cb As CheckBox In w.Panel_redball.Controls
@@ -44,9 +22,16 @@ Public Class SuoShuiTest
         If fushi <> "" Then w.ComboBox_fushi.Text = fushi
         CType(If(fushi = "", w.ComboBox_base_suoshui, w.ComboBox_fushi_suoshui), ComboBox).Text = zhongbao
         w.CheckBox_add_danma.Checked = dans.Length > 0
-        If dans.Length > 0 Then w.Button_add_danma.PerformClick()
+        If dans.Length > 0 Then
+            Answer(InDialog(Of form_xuanhao)(Sub(f)
+                                                 For Each cb As CheckBox In f.Panel_redball.Controls
+                                                     cb.Checked = dans.Contains(cb.Text)
+                                                 Next
+                                             End Sub))
+            w.Button_add_danma.PerformClick()
+        End If
+        Answer(Reply(DialogResult.OK))
         w.Button_touzhu.PerformClick()
-        answer.Dispose()
     End Sub
 
     <Theory>
@@ -61,7 +46,7 @@ Public Class SuoShuiTest
         Dim z = CInt(zhongbao.Substring(1, 1)), b = CInt(zhongbao.Substring(3, 1))
         Assert.NotEmpty(tickets)
         Assert.Equal(tickets.Count * bets & "注", w.Label_allzhushuo.Text)
-        Assert.StartsWith("处理后共：" & w.Label_allzhushuo.Text, said.Single())
+        Assert.StartsWith("处理后共：" & w.Label_allzhushuo.Text, Messages.Single())
         For Each t In tickets
             Assert.Equal(k, t.Distinct().Count())
             Assert.True(t.All(Function(x) picks.Contains(x) Or dans.Contains(x)) And dans.All(Function(x) t.Contains(x)))
@@ -77,7 +62,7 @@ Public Class SuoShuiTest
     <Fact>
     Public Sub MoreThanTwelvePicksHaveNoTable()
         Touzhu({"01", "02", "03", "04", "05", "06", "07", "08", "09", "10", "11", "12", "13"}, "", "中4保4", {})
-        Assert.Equal({"对不起，该组合无法进行缩水或缩水库文件丢失"}, said)
+        Assert.Equal({"对不起，该组合无法进行缩水或缩水库文件丢失"}, Messages)
         Assert.Equal(0, w.DataGridView_touzhu.Rows.Count)
     End Sub
 End Class

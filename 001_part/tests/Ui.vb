@@ -1,5 +1,3 @@
-Imports 大乐透中奖王
-
 ''' <summary>
 ''' Drives the program as a user does: the main window built as Module_soft.Main builds it, and
 ''' the modal windows (MessageBox, the program's dialogs) answered in turn from a Forms timer.
