@@ -1,5 +1,3 @@
-Imports 大乐透中奖王
-
 ''' <summary>开奖数据下载 and 在线升级 against the stand-in of the maker's site (stubs/webserver), reached through http_proxy.</summary>
 Public Class DownloadTest
     Private ReadOnly site As String = IO.Path.Combine(IO.Path.GetTempPath(), "lotto-site-" & Guid.NewGuid().ToString("N"))

@@ -1,5 +1,3 @@
-Imports 大乐透中奖王
-
 ''' <summary>用户注册 (the reg window and the check at the next start) and 关闭系统.</summary>
 Public Class RegisterAndCloseTest
     <Fact>
