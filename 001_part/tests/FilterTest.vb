@@ -7,10 +7,6 @@ Public Class FilterTest
         Return (From r As DataGridViewRow In main.DataGridView_touzhu.Rows Select CStr(r.Cells(1).Value)).ToList()
     End Function
 
-    Private Shared Function Count(ByVal numbers As String, ByVal keep As Func(Of Integer, Boolean)) As Integer
-        Return numbers.Split(" "c).Count(Function(x) keep(CInt(x)))
-    End Function
-
     <Fact>
     Public Sub FilterKeepsTheTicketsAndBackPairsWithinTheConditions()
         Dim main = OpenMain()
@@ -51,10 +47,11 @@ Public Class FilterTest
         End While
 
         Dim drawn = {"01", "03", "05", "20", "30"}
+        Dim odd = Function(numbers As String) numbers.Split(" "c).Count(Function(x) CInt(x) Mod 2 = 1)
         Dim expected As New List(Of String)
         For Each line In before
             Dim front = line.Split("|"c)(0)
-            Dim pairs = line.Split("|"c)(1).Split(","c).Where(Function(p) Count(front & " " & p, Function(x) x Mod 2 = 1) <= 4 And Count(front & " " & p, Function(x) x Mod 2 = 1) >= 2).ToList()
+            Dim pairs = line.Split("|"c)(1).Split(","c).Where(Function(p) odd(front & " " & p) >= 2 And odd(front & " " & p) <= 4).ToList()
             Dim repeats = front.Split(" "c).Count(Function(x) drawn.Contains(x))
             If pairs.Count > 0 And repeats >= 1 And repeats <= 2 Then expected.Add(front & "|" & String.Join(",", pairs))
         Next
