@@ -9,11 +9,11 @@ Public Class tubiao_K
 
     ''' <summary>
     ''' These counters keep running from one row to the next. Index i stands for number i+1, giving
-    ''' 33 slots for the front area and 16 for the back. Cases 17 and 20 depend on rows arriving
+    ''' 35 slots for the front area and 12 for the back. Cases 17 and 20 depend on rows arriving
     ''' oldest first.
     ''' </summary>
-    Dim redball(32) As Integer
-    Dim blueball(15) As Integer
+    Dim redball(34) As Integer
+    Dim blueball(11) As Integer
     Dim tiaojian_say As String = ""
     Dim tiaojian As New System.Text.StringBuilder
 
@@ -344,7 +344,7 @@ Public Class tubiao_K
                 If blue Then
                     For i = 0 To blueball.Length - 1
                         blueball(i) += 1
-                        If Val(row.Cells(2).Value) = i + 1 Then
+                        If Array.IndexOf(CStr(row.Cells(2).Value).Split(" "c), (i + 1).ToString("00")) <> -1 Then
                             vali += blueball(i)
                             blueball(i) = 0
                         End If

@@ -136,4 +136,23 @@ Public Class FilterTest
         Assert.Equal({"60", "110"}, {main.ComboBox_min_3.Text, main.ComboBox_max_3.Text})
         main.Close()
     End Sub
+
+    <Fact>
+    Public Sub ChartOfMissesCountsEveryFrontAndBackNumber()
+        Dim main = OpenMain()
+        Sql("delete from skj")
+        For k = 1 To 21
+            Dim red = If(k = 1, "31 32 33 34 35", If(k = 21, "06 07 08 09 35", "01 02 03 04 05"))
+            Sql(String.Format("insert into skj(sqh, redballkj, blueballkj) values ('{0}', '{1}', '01 02')", 2009000 + k, red))
+        Next
+        main.CheckBox_blue17.Checked = True    ' 遗漏总值, back numbers counted
+        Dim values As List(Of Double) = Nothing
+        Answer(InDialog(Of tubiao_K)(Sub(f) values = (From r As DataGridViewRow In f.DataGridView.Rows Select CDbl(r.Cells(3).Value)).ToList(), DialogResult.Cancel))
+        main.TabControl3.SelectedIndex = 1
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(main.tiaojianname_17, {EventArgs.Empty})
+        ' First draw: five front and two back numbers, each one draw since the start; last draw:
+        ' 06-09 never drawn (21 each), 35 twenty draws ago, the back pair the draw before.
+        Assert.Equal({7.0, 106.0}, {values.First(), values.Last()})
+        main.Close()
+    End Sub
 End Class
