@@ -1,6 +1,4 @@
-Imports System.Linq
 Imports System.Reflection
-Imports 大乐透中奖王
 
 ' The result list (job 10): its menu items on the tickets of a 全排 投注.
 Public Class ResultListTest

@@ -1,6 +1,3 @@
-Imports System.Linq
-Imports 大乐透中奖王
-
 ' Schemes (job 12): .fan files through the 方案 menu items, and cofig.cfg from one start to the next.
 Public Class SchemeTest
     Private Shared Function Fan(ByVal name As String) As String

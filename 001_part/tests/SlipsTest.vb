@@ -1,5 +1,3 @@
-Imports 大乐透中奖王
-
 ' Picking and 投注 on the 标准选号 tab: the status-bar count, repeated runs, the 胆码 checks (issue 7).
 Public Class SlipsTest
     <Fact>
