@@ -1,6 +1,3 @@
-Imports System.Linq
-Imports 大乐透中奖王
-
 ' Jobs 7–9: 过滤 with the condition panel, its block buttons, and a condition's chart.
 Public Class FilterTest
     Private Shared Function Lines(ByVal main As redblue) As List(Of String)

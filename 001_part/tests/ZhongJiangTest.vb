@@ -1,21 +1,10 @@
-Imports System.Linq
-Imports 大乐透中奖王
-
 ' Job 11: 中奖查询 checks a ticket file against a chosen draw.
 Public Class ZhongJiangTest
-    ' Types the path into the file dialog's name box and presses its open button, as a user does.
-    Private Shared Function OpenFile(ByVal path As String) As Action(Of Form)
-        Return Sub(f)
-                   f.Controls.OfType(Of ComboBox)().Single(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = path
-                   CType(f.AcceptButton, Button).PerformClick()
-               End Sub
-    End Function
-
     <Fact>
     Public Sub ChecksATicketFileAgainstTheChosenDraw()
         Dim main = OpenMain()
         Sql("delete from skj; insert into skj(sqh, redballkj, blueballkj) values ('2009001', '02 04 06 08 10', '01 02'), ('2009002', '01 03 05 07 09', '03 04')")
-        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "zhongjiang.txt")
+        Dim file = IO.Path.Combine(Application.StartupPath, "zhongjiang.txt")
         ' 4 front + 1 back of 2009001 (五等奖), and a miss.
         IO.File.WriteAllLines(file, {"02 04 06 08 12|01 03", "", "13 15 17 19 21|05 06"})
         Dim said As String() = Nothing
@@ -24,7 +13,7 @@ Public Class ZhongJiangTest
                 Assert.Equal({"2009002", "2009001"}, f.ComboBox_qihao.Items.Cast(Of String)())
                 f.ComboBox_qihao.SelectedIndex = 1
                 Assert.Equal({"02 04 06 08 10", "01 02"}, {f.TextBox_reds.Text, f.TextBox_blue.Text})
-                Answer(OpenFile(file))
+                Answer(FileName(file))
                 f.Button1.PerformClick()
                 Assert.Equal(2, f.DataGridView_touZhu.Rows.Count - If(f.DataGridView_touZhu.AllowUserToAddRows, 1, 0))
                 f.Button2.PerformClick()
