@@ -1,5 +1,3 @@
-Imports 大乐透中奖王
-
 ''' <summary>
 ''' Drives the program as a user does: the main window built as Module_soft.Main builds it, and
 ''' the modal windows (MessageBox, the program's dialogs) answered in turn from a Forms timer.
@@ -45,6 +43,26 @@ Module Ui
                    f.DialogResult = result
                End Sub
     End Function
+
+    ''' <summary>Answers a file dialog (under Mono a form of its own): types the path as the file name and presses its OK button.</summary>
+    Function FileName(ByVal path As String) As Action(Of Form)
+        Return Sub(f)
+                   For Each c As Control In f.Controls
+                       If TypeOf c Is ComboBox AndAlso CType(c, ComboBox).DropDownStyle = ComboBoxStyle.DropDown Then c.Text = path
+                   Next
+                   CType(f.AcceptButton, Button).PerformClick()
+               End Sub
+    End Function
+
+    ''' <summary>Toggles the main window's number buttons so that just these front and back numbers are picked.</summary>
+    Sub Pick(ByVal main As redblue, ByVal front As String, ByVal back As String)
+        For Each cb As CheckBox In main.Panel_redball.Controls
+            cb.Checked = Array.IndexOf(front.Split(" "c), cb.Text.Trim) >= 0
+        Next
+        For Each cb As CheckBox In main.Panel_blueball.Controls
+            cb.Checked = Array.IndexOf(back.Split(" "c), cb.Text.Trim) >= 0
+        Next
+    End Sub
 
     ''' <summary>Runs an action in a modal window of type T, then closes it with the result.</summary>
     Function InDialog(Of T As Form)(ByVal act As Action(Of T), Optional ByVal result As DialogResult = DialogResult.OK) As Action(Of Form)
