@@ -1,15 +1,10 @@
-Imports System.Linq
-Imports 大乐透中奖王
-
 ' Job 6: paging through a 投注 result of three pages (100 lines a page).
 Public Class PagingTest
     <Fact>
     Public Sub PagesThroughTheResult()
         Dim w = OpenMain()
         w.TabControl2.SelectedTab = w.TabControl2.TabPages.Cast(Of TabPage).Single(Function(p) p.Text = "全排")
-        For Each cb As CheckBox In w.Panel_redball.Controls
-            cb.Checked = CInt(cb.Text) <= 10
-        Next
+        Pick(w, "01 02 03 04 05 06 07 08 09 10", "")
         Answer(Reply(DialogResult.OK))
         w.Button_touzhu.PerformClick()          ' C(10,5) = 252 tickets
         Assert.Equal("3页", w.Label_allpage.Text)

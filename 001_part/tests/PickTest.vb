@@ -1,6 +1,3 @@
-Imports System.Linq
-Imports 大乐透中奖王
-
 ' Jobs 2–4: picking numbers on 标准选号 with the grid helpers and the 投注操作 menu, and a position pick on 位势选号.
 Public Class PickTest
     Implements IDisposable
@@ -27,7 +24,7 @@ Public Class PickTest
         w.Button_redball_Instead.PerformClick()
         Assert.Equal(34, Picked(w.Panel_redball).Length)
         Assert.DoesNotContain("07", Picked(w.Panel_redball))
-        ' The status bar names the picks (its ticket count is issue 7's).
+        ' The status bar names the picks.
         Assert.StartsWith("原式：34个前区号码，0个后区号码", w.ToolStripStatusLabel_选号模式.Text)
 
         Answer(InDialog(Of Form_ShuRu)(Sub(f)

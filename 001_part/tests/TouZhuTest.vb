@@ -1,6 +1,3 @@
-Imports System.Linq
-Imports 大乐透中奖王
-
 ' Jobs 5c–5i: 投注 in the 注水, 胆拖, 全排 and 位势选号 modes on a small pick, each mode's rule set through its own
 ' window, and the input checks of Button_touzhu_Click.
 Public Class TouZhuTest
@@ -13,15 +10,10 @@ Public Class TouZhuTest
     End Sub
 
     ' Picks the numbers on 标准选号 and chooses the mode's tab and option, as a user does.
-    Private Sub Pick(ByVal tab As String, ByVal opt As RadioButton, ByVal picks As String(), Optional ByVal backs As String() = Nothing)
+    Private Sub PickFor(ByVal tab As String, ByVal opt As RadioButton, ByVal picks As String(), Optional ByVal backs As String() = Nothing)
         w.TabControl2.SelectedTab = w.TabControl2.TabPages.Cast(Of TabPage).Single(Function(p) p.Text = tab)
         If opt IsNot Nothing Then opt.Checked = True
-        For Each cb As CheckBox In w.Panel_redball.Controls
-            cb.Checked = picks.Contains(cb.Text)
-        Next
-        For Each cb As CheckBox In w.Panel_blueball.Controls
-            cb.Checked = backs IsNot Nothing AndAlso backs.Contains(cb.Text)
-        Next
+        Pick(w, String.Join(" ", picks), If(backs Is Nothing, "", String.Join(" ", backs)))
     End Sub
 
     ' Checks the given numbers in a dialog's number panel.
@@ -51,7 +43,7 @@ Public Class TouZhuTest
     <Fact>
     Public Sub BiaoZhunZhuShuiKeepsTicketsWithinTheRangeOfPicks()
         Dim picks = Seven.Take(6).ToArray()
-        Pick("注水", w.RadioButton_biaozhun_zhushui, picks)
+        PickFor("注水", w.RadioButton_biaozhun_zhushui, picks)
         w.ComboBox_biaozhun_min.Text = "4"
         w.ComboBox_biaozhun_max.Text = "5"
         Dim page = Touzhu()
@@ -69,7 +61,7 @@ Public Class TouZhuTest
     <Fact>
     Public Sub LengHaoZhuShuiAddsTheColdNumbersWithinTheirRange()
         Dim picks = Seven.Take(5).ToArray(), cold = {"20", "30"}
-        Pick("注水", w.RadioButton_lenghao_zhushui, picks)
+        PickFor("注水", w.RadioButton_lenghao_zhushui, picks)
         Answer(InDialog(Of Form_LengZhuShui)(Sub(f)
                                                 Assert.False(f.Panel_redball.Controls("r03").Enabled)   ' a pick is no cold number
                                                 Check(f.Panel_redball, cold)
@@ -84,7 +76,7 @@ Public Class TouZhuTest
 
     <Fact>
     Public Sub PuTongDanTuoPutTheDanInEveryTicket()
-        Pick("胆拖", w.RadioButton_putong_dantuo, Seven)
+        PickFor("胆拖", w.RadioButton_putong_dantuo, Seven)
         Answer(InDialog(Of Form_PuTongDanTuo)(Sub(f)
                                                  Check(f.Panel_redball, "07", "23")
                                                  f.Button1.PerformClick()
@@ -97,7 +89,7 @@ Public Class TouZhuTest
     <Fact>
     Public Sub FenZuDieJiaKeepsTicketsThatMeetAnyGroup()
         Dim g1 = {"03", "07", "13"}, g2 = {"29", "33"}
-        Pick("胆拖", w.RadioButton_fenzhu_diejia, Seven)
+        PickFor("胆拖", w.RadioButton_fenzhu_diejia, Seven)
         Answer(InDialog(Of Form_FenZuDieHaoTouZhu)(Sub(f)
                                                       f.ListBox1.Items.Clear()
                                                       Check(f.Panel_redball, g1)
@@ -116,7 +108,7 @@ Public Class TouZhuTest
 
     <Fact>
     Public Sub WeiHaoDieJiaKeepsEveryTailRuleAtOnce()
-        Pick("胆拖", w.RadioButton_weihao_diejia, Seven)
+        PickFor("胆拖", w.RadioButton_weihao_diejia, Seven)
         Answer(InDialog(Of Form_WeiHaoDieJia)(Sub(f)
                                                  f.ListBox1.Items.Clear()
                                                  For Each rule In {"3:2-3", "89:0-1"}
@@ -137,7 +129,7 @@ Public Class TouZhuTest
 
     <Fact>
     Public Sub QuanPaiGivesEveryFiveOfThePicksWithTheBackPairs()
-        Pick("全排", Nothing, Seven, {"01", "05", "12"})
+        PickFor("全排", Nothing, Seven, {"01", "05", "12"})
         Dim page = Touzhu()
         Assert.Equal(Fives(Seven, Function(t) True).Select(Function(t) t & "|01 05,01 12,05 12"), page)
         Assert.Equal("63注", w.Label_allzhushuo.Text)   ' 21 tickets × 3 back pairs
@@ -167,7 +159,7 @@ Public Class TouZhuTest
     <InlineData("胆拖", "RadioButton_fenzhu_diejia", 5, 0, "分组叠加不能为空！！")>
     <InlineData("胆拖", "RadioButton_weihao_diejia", 5, 0, "尾号叠加不能为空！！")>
     Public Sub TouZhuRefusesIncompleteInput(ByVal tab As String, ByVal opt As String, ByVal fronts As Integer, ByVal backs As Integer, ByVal message As String)
-        Pick(tab, If(opt = "", Nothing, w.Controls.Find(opt, True).Single()), Seven.Take(fronts).ToArray(), {"01"}.Take(backs).ToArray())
+        PickFor(tab, If(opt = "", Nothing, w.Controls.Find(opt, True).Single()), Seven.Take(fronts).ToArray(), {"01"}.Take(backs).ToArray())
         Answer(Reply(DialogResult.OK))
         w.Button_touzhu.PerformClick()
         Assert.Equal({message}, Messages)
