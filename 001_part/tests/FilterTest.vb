@@ -1,25 +1,16 @@
 ' Jobs 7–9: 过滤 with the condition panel, its block buttons, and a condition's chart.
 Public Class FilterTest
-    Private Shared Function Lines(ByVal main As redblue) As List(Of String)
-        Return (From r As DataGridViewRow In main.DataGridView_touzhu.Rows Select CStr(r.Cells(1).Value)).ToList()
-    End Function
-
     <Fact>
     Public Sub FilterKeepsTheTicketsAndBackPairsWithinTheConditions()
         Dim main = OpenMain()
         Sql("delete from skj; insert into skj(sqh, redballkj, blueballkj) values ('2009001', '10 12 14 16 18', '01 02'), ('2009002', '01 03 05 20 30', '04 09')")
         ' 全排 of seven front numbers with three back numbers: 21 tickets, each with the pairs 03 08, 03 11, 08 11.
         main.TabControl2.SelectedTab = main.TabPage6
-        For Each cb As CheckBox In main.Panel_redball.Controls
-            cb.Checked = {"01", "02", "03", "04", "05", "06", "07"}.Contains(cb.Text)
-        Next
-        For Each cb As CheckBox In main.Panel_blueball.Controls
-            cb.Checked = {"03", "08", "11"}.Contains(cb.Text)
-        Next
+        Pick(main, "01 02 03 04 05 06 07", "03 08 11")
         Answer(Reply(DialogResult.OK))
         main.Button_touzhu.PerformClick()
         Dim before = Lines(main)
-        Assert.Equal(21, before.Count)
+        Assert.Equal(21, before.Length)
 
         ' 2 ≤ odd numbers (back pair counted) ≤ 4, and 1 ≤ numbers repeated from the newest draw ≤ 2;
         ' 1 ≤ big numbers, which every ticket misses, is let pass as one error (全部出错 allows 0–1).
@@ -53,7 +44,7 @@ Public Class FilterTest
             If pairs.Count > 0 And repeats >= 1 And repeats <= 2 Then expected.Add(front & "|" & String.Join(",", pairs))
         Next
         Assert.Equal(15, expected.Count)
-        Assert.Equal(expected, Lines(main))
+        Assert.Equal(expected.ToArray(), Lines(main))
         Assert.Equal(expected.Sum(Function(l) l.Split(","c).Length) & "注", main.Label_allzhushuo.Text)
         main.Close()
     End Sub
@@ -120,8 +111,7 @@ Public Class FilterTest
                 f.ComboBox_min_n.Text = "60" : f.ComboBox_max_n.Text = "110"
                 f.Button_set.PerformClick()
             End Sub))
-        Dim click = Sub() GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(main.tiaojianname_3, {EventArgs.Empty})
-        click()
+        Click(main.tiaojianname_3)
         Assert.Equal({"60", "110"}, {main.ComboBox_min_3.Text, main.ComboBox_max_3.Text})
         ' 关闭 leaves the range as it was.
         Answer(InDialog(Of tubiao_K)(
@@ -129,7 +119,7 @@ Public Class FilterTest
                 f.ComboBox_min_n.Text = "70"
                 f.Button_close.PerformClick()
             End Sub))
-        click()
+        Click(main.tiaojianname_3)
         Assert.Equal({"60", "110"}, {main.ComboBox_min_3.Text, main.ComboBox_max_3.Text})
         main.Close()
     End Sub
@@ -146,7 +136,7 @@ Public Class FilterTest
         Dim values As List(Of Double) = Nothing
         Answer(InDialog(Of tubiao_K)(Sub(f) values = (From r As DataGridViewRow In f.DataGridView.Rows Select CDbl(r.Cells(3).Value)).ToList(), DialogResult.Cancel))
         main.TabControl3.SelectedIndex = 1
-        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(main.tiaojianname_17, {EventArgs.Empty})
+        Click(main.tiaojianname_17)
         ' First draw: five front and two back numbers, each one draw since the start; last draw:
         ' 06-09 never drawn (21 each), 35 twenty draws ago, the back pair the draw before.
         Assert.Equal({7.0, 106.0}, {values.First(), values.Last()})

@@ -57,9 +57,7 @@ Public Class PickTest
         w.TabControl_xuanhao.SelectedIndex = 1
         Answer(InDialog(Of form_xuanhao)(Sub(f)
                                             Assert.Equal(12, f.Panel_redball.Controls.Count)
-                                            For Each cb As CheckBox In f.Panel_redball.Controls
-                                                cb.Checked = cb.Text = "03" Or cb.Text = "11"
-                                            Next
+                                            Check(f.Panel_redball, "03", "11")
                                         End Sub))
         w.Button_blueball_1.PerformClick()
         Assert.Equal("03 11", w.TextBox_blueball_1.Text)

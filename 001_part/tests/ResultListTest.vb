@@ -13,17 +13,13 @@ Public Class ResultListTest
         Return main
     End Function
 
-    Private Shared Function Lines(ByVal grid As DataGridView) As String()
-        Return (From r As DataGridViewRow In grid.Rows Select CStr(r.Cells(1).Value)).ToArray()
-    End Function
-
     <Fact>
     Public Sub SplitEditCopyAndDeleteTickets()
         Dim main = Bet()
         Dim grid = main.DataGridView_touzhu
         main.分解复式ToolStripMenuItem.PerformClick()
         Assert.Equal(18, grid.Rows.Count)
-        Assert.Equal({"01 02 03 04 05|01 02", "01 02 03 04 06|01 02"}, Lines(grid).Take(2))
+        Assert.Equal({"01 02 03 04 05|01 02", "01 02 03 04 06|01 02"}, Lines(main).Take(2))
         ' Double-click the first ticket; in Form_Edit_JieGuo 05 becomes 09 and back number 03 is added.
         Answer(InDialog(Of Form_Edit_JieGuo)(Sub(f)
                                                  CType(f.Panel_redball.Controls("r05"), CheckBox).Checked = False
@@ -56,7 +52,7 @@ Public Class ResultListTest
         Answer(InDialog(Of Form)(Sub(f) f.Controls.OfType(Of TextBox)().Single().Text = "5"))
         main.机选号码ToolStripMenuItem.PerformClick()
         Assert.Equal("5注", main.Label_allzhushuo.Text)
-        Assert.Equal(5, Lines(main.DataGridView_touzhu).Sum(Function(l) l.Split("|"c)(1).Split(","c).Length))
+        Assert.Equal(5, Lines(main).Sum(Function(l) l.Split("|"c)(1).Split(","c).Length))
         main.全部删除ToolStripMenuItem.PerformClick()
         Assert.Equal(0, main.DataGridView_touzhu.Rows.Count)
         Assert.Equal("0注", main.Label_allzhushuo.Text)
@@ -75,7 +71,7 @@ Public Class ResultListTest
         main.全部删除ToolStripMenuItem.PerformClick()
         Answer(FileName(file))
         main.调出投注结果ToolStripMenuItem.PerformClick()
-        Assert.Equal(saved, Lines(main.DataGridView_touzhu))
+        Assert.Equal(saved, Lines(main))
         Assert.Equal("18注", main.Label_allzhushuo.Text)
         main.Close()
     End Sub

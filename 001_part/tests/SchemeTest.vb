@@ -22,11 +22,7 @@ Public Class SchemeTest
         Dim main = OpenMain()
         Dim file = Fan("all")
         main.TabControl_xuanhao.SelectedIndex = 1
-        Answer(InDialog(Of form_xuanhao)(Sub(f)
-                                             For Each cb As CheckBox In f.Panel_redball.Controls
-                                                 cb.Checked = cb.Text = "07" Or cb.Text = "09"
-                                             Next
-                                         End Sub))
+        Answer(InDialog(Of form_xuanhao)(Sub(f) Check(f.Panel_redball, "07", "09")))
         main.Button_redball_2.PerformClick()
         SetCondition5(main, "30", "33")
         Answer(FileName(file))

@@ -42,11 +42,7 @@ Public Class SlipsTest
         Pick(main, "01 02 03 04 05 06 07 08", "")
         main.TabControl2.SelectedIndex = 0
         main.CheckBox_add_danma.Checked = True
-        Answer(InDialog(Of form_xuanhao)(Sub(f)
-                                             For Each cb As CheckBox In f.Panel_redball.Controls
-                                                 cb.Checked = "10 11 12".Contains(cb.Text)
-                                             Next
-                                         End Sub), Reply(DialogResult.OK))
+        Answer(InDialog(Of form_xuanhao)(Sub(f) Check(f.Panel_redball, "10", "11", "12")), Reply(DialogResult.OK))
         main.Button_add_danma.PerformClick()
         Assert.Equal("10 11", main.TextBox_add_danma.Text)
         main.TextBox_add_danma.Text = "08"

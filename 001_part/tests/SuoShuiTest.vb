@@ -11,23 +11,14 @@ Public Class SuoShuiTest
     Private Sub Touzhu(picks As String(), fushi As String, zhongbao As String, dans As String())
         w.TabControl_xuanhao.SelectedIndex = 0
         w.TabControl2.SelectedIndex = 0
-        For Each cb As CheckBox In w.Panel_redball.Controls
-            cb.Checked = picks.Contains(cb.Text)
-        Next
-        For Each cb As CheckBox In w.Panel_blueball.Controls
-            cb.Checked = False
-        Next
+        Pick(w, String.Join(" ", picks), "")
         w.RadioButton_fushi_suoshui.Checked = fushi <> ""
         w.RadioButton_base_suoshui.Checked = fushi = ""
         If fushi <> "" Then w.ComboBox_fushi.Text = fushi
         CType(If(fushi = "", w.ComboBox_base_suoshui, w.ComboBox_fushi_suoshui), ComboBox).Text = zhongbao
         w.CheckBox_add_danma.Checked = dans.Length > 0
         If dans.Length > 0 Then
-            Answer(InDialog(Of form_xuanhao)(Sub(f)
-                                                 For Each cb As CheckBox In f.Panel_redball.Controls
-                                                     cb.Checked = dans.Contains(cb.Text)
-                                                 Next
-                                             End Sub))
+            Answer(InDialog(Of form_xuanhao)(Sub(f) Check(f.Panel_redball, dans)))
             w.Button_add_danma.PerformClick()
         End If
         Answer(Reply(DialogResult.OK))
@@ -42,7 +33,7 @@ Public Class SuoShuiTest
         Dim picks = {"03", "07", "11", "15", "19", "23", "27", "31", "35"}
         Dim dans = dan.Split({" "c}, StringSplitOptions.RemoveEmptyEntries)
         Touzhu(picks, fushi, zhongbao, dans)
-        Dim tickets = (From r As DataGridViewRow In w.DataGridView_touzhu.Rows Select CStr(r.Cells(1).Value).Split(" "c)).ToList()
+        Dim tickets = Lines(w).Select(Function(t) t.Split(" "c)).ToList()
         Dim z = CInt(zhongbao.Substring(1, 1)), b = CInt(zhongbao.Substring(3, 1))
         Assert.NotEmpty(tickets)
         Assert.Equal(tickets.Count * bets & "注", w.Label_allzhushuo.Text)

@@ -17,18 +17,12 @@ Public Class TouZhuTest
     End Sub
 
     ' Checks the given numbers in a dialog's number panel.
-    Private Shared Sub Check(ByVal panel As Panel, ByVal ParamArray nums() As String)
-        For Each cb As CheckBox In panel.Controls
-            cb.Checked = nums.Contains(cb.Text)
-        Next
-    End Sub
-
     ' Clicks 投注, answers its closing message and returns the lines of the first page, sorted.
     Private Function Touzhu() As String()
         Answer(Reply(DialogResult.OK))
         w.Button_touzhu.PerformClick()
         Assert.StartsWith("处理后共：" & w.Label_allzhushuo.Text, Messages.Single())
-        Return (From r As DataGridViewRow In w.DataGridView_touzhu.Rows Let t = CStr(r.Cells(1).Value) Order By t Select t).ToArray()
+        Return Lines(w).OrderBy(Function(t) t).ToArray()
     End Function
 
     ' Every five of the numbers (given ascending) that keep the rule, as a ticket line.

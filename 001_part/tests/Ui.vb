@@ -56,12 +56,25 @@ Module Ui
 
     ''' <summary>Toggles the main window's number buttons so that just these front and back numbers are picked.</summary>
     Sub Pick(ByVal main As redblue, ByVal front As String, ByVal back As String)
-        For Each cb As CheckBox In main.Panel_redball.Controls
-            cb.Checked = Array.IndexOf(front.Split(" "c), cb.Text.Trim) >= 0
+        Check(main.Panel_redball, front.Split(" "c))
+        Check(main.Panel_blueball, back.Split(" "c))
+    End Sub
+
+    ''' <summary>Checks just the number buttons of a panel whose text is one of these numbers.</summary>
+    Sub Check(ByVal panel As Panel, ByVal ParamArray nums() As String)
+        For Each cb As CheckBox In panel.Controls
+            cb.Checked = nums.Contains(cb.Text.Trim)
         Next
-        For Each cb As CheckBox In main.Panel_blueball.Controls
-            cb.Checked = Array.IndexOf(back.Split(" "c), cb.Text.Trim) >= 0
-        Next
+    End Sub
+
+    ''' <summary>The ticket lines of the main window's result grid, as shown.</summary>
+    Function Lines(ByVal main As redblue) As String()
+        Return (From r As DataGridViewRow In main.DataGridView_touzhu.Rows Select CStr(r.Cells(1).Value)).ToArray()
+    End Function
+
+    ''' <summary>Clicks a control that has no PerformClick, such as a condition's name label.</summary>
+    Sub Click(ByVal c As Control)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
     End Sub
 
     ''' <summary>Runs an action in a modal window of type T, then closes it with the result.</summary>
