@@ -35,7 +35,6 @@ Namespace Global.System.Data.OleDb
 
         Public Sub Close()
             Inner.Close()
-            SqliteConnection.ClearAllPools()
         End Sub
     End Class
 
