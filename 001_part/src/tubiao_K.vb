@@ -8,7 +8,7 @@ Public Class tubiao_K
     Public blue As Boolean = False ''按篮筐来统计
 
     ''' <summary>
-    ''' These counters keep running from one row to the next. Index i stands for number i+1, giving
+    ''' These counters keep running from one row to the next; data_create resets them. Index i stands for number i+1, giving
     ''' 35 slots for the front area and 12 for the back. Cases 17 and 20 depend on rows arriving
     ''' oldest first.
     ''' </summary>
@@ -52,8 +52,10 @@ Public Class tubiao_K
     Private Sub data_create()
         Dim sqlstr As String = "select sqh as 开奖期号,redballkj as 前区号码,blueballkj as 后区号码 from skj where sqh>=? and sqh<=? order by sqh asc"
         tiaojian_say = ""
-        ' Cleared so a refresh starts a new summary instead of appending to the last one.
+        ' Cleared so a refresh starts a new summary, and new counters, instead of appending to the last one.
         tiaojian.Remove(0, tiaojian.Length)
+        Array.Clear(redball, 0, redball.Length)
+        Array.Clear(blueball, 0, blueball.Length)
 
         Dim cmd As OleDb.OleDbCommand
         Dim adpter As OleDb.OleDbDataAdapter

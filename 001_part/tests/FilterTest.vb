@@ -133,13 +133,20 @@ Public Class FilterTest
             Sql(String.Format("insert into skj(sqh, redballkj, blueballkj) values ('{0}', '{1}', '01 02')", 2009000 + k, red))
         Next
         main.CheckBox_blue17.Checked = True    ' 遗漏总值, back numbers counted
-        Dim values As List(Of Double) = Nothing
-        Answer(InDialog(Of tubiao_K)(Sub(f) values = (From r As DataGridViewRow In f.DataGridView.Rows Select CDbl(r.Cells(3).Value)).ToList(), DialogResult.Cancel))
+        Dim values, refreshed As List(Of Double)
+        Dim shown = Function(f As tubiao_K) (From r As DataGridViewRow In f.DataGridView.Rows Select CDbl(r.Cells(3).Value)).ToList()
+        Answer(InDialog(Of tubiao_K)(
+            Sub(f)
+                values = shown(f)
+                f.Button_fresh.PerformClick()    ' 刷新 over the same range gives the same values
+                refreshed = shown(f)
+            End Sub, DialogResult.Cancel))
         main.TabControl3.SelectedIndex = 1
         Click(main.tiaojianname_17)
         ' First draw: five front and two back numbers, each one draw since the start; last draw:
         ' 06-09 never drawn (21 each), 35 twenty draws ago, the back pair the draw before.
         Assert.Equal({7.0, 106.0}, {values.First(), values.Last()})
+        Assert.Equal(values, refreshed)
         main.Close()
     End Sub
 End Class
