@@ -347,20 +347,9 @@ Partial Public Class redblue
 						End If
 					Else
 						' With tolerance, error_num counts this pair's failed filters. Exceeding
-						' error_max drops at once, and staying below error_min drops after the
-						' last filter. Whether the pair or the ticket goes depends on whether the
-						' current filter uses back numbers.
+						' error_max drops at once; whether the pair or the ticket goes depends on
+						' whether the current filter uses back numbers.
 						If outline_number <> "" And guolv_blue(k1) = "True" Then
-							If k1 = guolv_select.Count - 1 Then
-								If error_num < error_min Then
-									guolv_red_jihe = guolv_red_jihe.Replace(outline_number & ",", "")
-									If guolv_red_jihe.Trim = "" Then
-										guolv_total = 1
-										Exit For
-									End If
-									Exit For
-								End If
-							End If
 							If error_num > error_max Then
 								guolv_red_jihe = guolv_red_jihe.Replace(outline_number & ",", "")
 								If guolv_red_jihe.Trim = "" Then
@@ -370,16 +359,20 @@ Partial Public Class redblue
 								Exit For
 							End If
 						Else
-							If k1 = guolv_select.Count - 1 Then
-								If error_num < error_min Then
-									guolv_total = 1
-									Exit For
-								End If
-							End If
 							If error_num > error_max Then
 								guolv_total = 1
 								Exit For
 							End If
+						End If
+					End If
+					' With tolerance, staying below error_min after the last filter, whether or not
+					' that filter may err, drops the pair, or the ticket when it has no back pair.
+					If guolv_error_yesno = True And k1 = guolv_select.Count - 1 And error_num < error_min Then
+						If outline_number <> "" Then
+							guolv_red_jihe = guolv_red_jihe.Replace(outline_number & ",", "")
+							If guolv_red_jihe.Trim = "" Then guolv_total = 1
+						Else
+							guolv_total = 1
 						End If
 					End If
 				Next

@@ -27,12 +27,7 @@ Public Class FilterTest
         Assert.Contains("软件没有注册", Messages.Last())
         Assert.Equal(before, Lines(main))
 
-        redblue.reg_succ = 1    ' the test begins behind the registration check
-        main.Button_guolv.PerformClick()
-        Dim until = Now.AddSeconds(30)
-        While Application.OpenForms.OfType(Of progress)().Any() And Now < until
-            Application.DoEvents() : Threading.Thread.Sleep(10)
-        End While
+        Guolv(main)
 
         Dim drawn = {"01", "03", "05", "20", "30"}
         Dim odd = Function(numbers As String) numbers.Split(" "c).Count(Function(x) CInt(x) Mod 2 = 1)
@@ -46,6 +41,48 @@ Public Class FilterTest
         Assert.Equal(15, expected.Count)
         Assert.Equal(expected.ToArray(), Lines(main))
         Assert.Equal(expected.Sum(Function(l) l.Split(","c).Length) & "注", main.Label_allzhushuo.Text)
+        main.Close()
+    End Sub
+
+    ''' <summary>Presses 过滤 behind the registration check and waits for its worker to end.</summary>
+    Private Sub Guolv(ByVal main As redblue)
+        redblue.reg_succ = 1    ' the test begins behind the registration check
+        main.Button_guolv.PerformClick()
+        Dim until = Now.AddSeconds(30)
+        While Application.OpenForms.OfType(Of progress)().Any() And Now < until
+            Application.DoEvents() : Threading.Thread.Sleep(10)
+        End While
+    End Sub
+
+    <Fact>
+    Public Sub ErrorMinimumDropsTheBackPairsWithTooFewErrorsWhateverTheLastCondition()
+        Dim main = OpenMain()
+        Sql("delete from skj; insert into skj(sqh, redballkj, blueballkj) values ('2009001', '10 12 14 16 18', '01 02')")
+        main.TabControl2.SelectedTab = main.TabPage6
+        Pick(main, "01 02 03 04 05 06 07", "03 08 11")
+        Answer(Reply(DialogResult.OK))
+        main.Button_touzhu.PerformClick()
+        Dim before = Lines(main)
+
+        ' 全部出错 with 1 ≤ errors ≤ 2; 30 ≤ 和值 (back pair counted) ≤ 38 may err; the last chosen
+        ' condition, 0 ≤ 新码个数 ≤ 5, may not and never fails. A pair whose sum is within 30–38 has no
+        ' error, below the minimum, and goes.
+        main.清空过滤条件ToolStripMenuItem.PerformClick()
+        main.CheckBox_allerror.Checked = True
+        main.ComboBox_error_min.Text = "1" : main.ComboBox_error_max.Text = "2"
+        main.CheckBox_select_3.Checked = True : main.ComboBox_min_3.Text = "30" : main.ComboBox_max_3.Text = "38"
+        main.CheckBox_blue3.Checked = True : main.CheckBox_error3.Checked = True
+        main.CheckBox_select_22.Checked = True : main.ComboBox_min_22.Text = "0" : main.ComboBox_max_22.Text = "5"
+        Guolv(main)
+
+        Dim expected As New List(Of String)
+        For Each line In before
+            Dim front = line.Split("|"c)(0)
+            Dim sum = Function(p As String) (front & " " & p).Split(" "c).Sum(Function(x) CInt(x))
+            Dim pairs = line.Split("|"c)(1).Split(","c).Where(Function(p) sum(p) < 30 Or sum(p) > 38).ToList()
+            If pairs.Count > 0 Then expected.Add(front & "|" & String.Join(",", pairs))
+        Next
+        Assert.Equal(expected.ToArray(), Lines(main))
         main.Close()
     End Sub
 
