@@ -266,13 +266,13 @@ Partial Public Class redblue
                     Dim ball() As String = (parts(0).ToString.Split(" "))
                     lu = 1
                     Dim stringArray As String()
-                    If parts.Length > 1 Then
-                        stringArray = (parts(1).ToString.Split(","))
-                        zhongzhushuo = zhongzhushuo + lu * stringArray.Length
-                    Else
-                        zhongzhushuo = zhongzhushuo + lu
-                    End If
                     If ball.Length = 5 Then
+                        If parts.Length > 1 Then
+                            stringArray = (parts(1).ToString.Split(","))
+                            zhongzhushuo = zhongzhushuo + lu * stringArray.Length
+                        Else
+                            zhongzhushuo = zhongzhushuo + lu
+                        End If
                         arrList.Add(s)
                     End If
                 Next

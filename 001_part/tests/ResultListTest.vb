@@ -73,6 +73,12 @@ Public Class ResultListTest
         main.调出投注结果ToolStripMenuItem.PerformClick()
         Assert.Equal(saved, Lines(main))
         Assert.Equal("18注", main.Label_allzhushuo.Text)
+        ' A line without five front numbers is neither kept nor counted.
+        IO.File.AppendAllLines(file, {"21 22 23|01 02"})
+        Answer(FileName(file))
+        main.调出投注结果ToolStripMenuItem.PerformClick()
+        Assert.Equal(saved, Lines(main))
+        Assert.Equal("18注", main.Label_allzhushuo.Text)
         main.Close()
     End Sub
 
