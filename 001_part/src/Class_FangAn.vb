@@ -235,7 +235,7 @@ Public Class Class_FangAn
     End Sub
     ''' <summary>
     ''' Conditions are matched by name, not by the saved index attribute. Any of the 30 conditions
-    ''' missing from the file are unchecked, and only present ones get min, max and blue.
+    ''' missing from the file are unchecked, and only present ones get min, max, blue and error.
     ''' </summary>
     Private Sub load_guoLvFangAn(ByVal form1 As redblue, ByVal xmldoc As XmlDocument)
         Dim 过滤 As XmlNode = xmldoc.LastChild.SelectSingleNode("过滤")
@@ -253,6 +253,7 @@ Public Class Class_FangAn
                     ' Only the exact text "true" checks the box. A missing attribute reads as ""
                     ' and unchecks it.
                     CType(selectcontrol.findcontrol("CheckBox_blue" + 每一个过滤条件.ToString(), form1.TabControl3), CheckBox).Checked = (readArrtribute(条件, "blue").Trim() = "true")
+                    CType(selectcontrol.findcontrol("CheckBox_error" + 每一个过滤条件.ToString(), form1.TabControl3), CheckBox).Checked = (readArrtribute(条件, "error").Trim() = "true")
                 End If
 
             Next

@@ -10,10 +10,11 @@ Public Class SchemeTest
         main.CheckBox_select_5.Checked = True
         main.ComboBox_min_5.Text = min : main.ComboBox_max_5.Text = max
         main.CheckBox_blue5.Checked = True
+        main.CheckBox_allerror.Checked = True : main.CheckBox_error5.Checked = True
     End Sub
 
     Private Shared Sub AssertCondition5(ByVal main As redblue, ByVal min As String, ByVal max As String)
-        Assert.True(main.CheckBox_select_5.Checked And main.CheckBox_blue5.Checked)
+        Assert.True(main.CheckBox_select_5.Checked And main.CheckBox_blue5.Checked And main.CheckBox_error5.Checked)
         Assert.Equal({min, max}, {main.ComboBox_min_5.Text, main.ComboBox_max_5.Text})
     End Sub
 
