@@ -25,6 +25,8 @@ Public Class Form_Print
     ''' <remarks></remarks>
     Private Sub 打印ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 打印ToolStripMenuItem.Click
         If PrintDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            ' The preview may leave its own controller on the document; this one sends it to the printer.
+            PrintDocument1.PrintController = New System.Drawing.Printing.StandardPrintController
             PrintDocument1.Print()
 
         End If

@@ -82,21 +82,37 @@ Public Class ResultListTest
         main.Close()
     End Sub
 
+    ''' <summary>The number of jobs that the default printer (the stand-in PDF queue) has completed.</summary>
+    Private Shared Function PrintedJobs() As Integer
+        Dim lpstat = Process.Start(New ProcessStartInfo("lpstat", "-W completed -o") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        Dim jobs = lpstat.StandardOutput.ReadToEnd().Split({vbLf}, StringSplitOptions.RemoveEmptyEntries).Length
+        lpstat.WaitForExit()
+        Return jobs
+    End Function
+
     <Fact>
-    Public Sub PrintPreviewHasALinePerTicket()
+    Public Sub PrintPreviewHasALinePerTicketAndPrintReachesThePrinter()
         Dim main = Bet()
         Dim printed As ArrayList = Nothing, pages = 0
+        Dim jobs = PrintedJobs()
         Answer(InDialog(Of Form_Print)(Sub(f)
                                            printed = GetType(Form_Print).GetField("arrList", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)
                                            While f.ToolStripComboBox_pageIndex.Items.Count = 0   ' until the preview has drawn its pages
                                                Application.DoEvents()
                                            End While
                                            pages = f.ToolStripComboBox_pageIndex.Items.Count
+                                           Answer(InDialog(Of Form)(Sub(d) CType(d.AcceptButton, Button).PerformClick()))   ' OK in the print dialog
+                                           f.打印ToolStripMenuItem.PerformClick()
                                        End Sub))
         main.打印ToolStripMenuItem.PerformClick()
         Assert.Equal(18, printed.Count)
         Assert.Equal({"01 02 03 04 05|01 02", "01 02 03 04 05|01 03", "01 02 03 04 05|02 03"}, printed.Cast(Of String).Take(3))
         Assert.Equal(1, pages)
+        Dim until = Now.AddSeconds(30)
+        While PrintedJobs() = jobs And Now < until
+            Threading.Thread.Sleep(200)
+        End While
+        Assert.Equal(jobs + 1, PrintedJobs())
         main.Close()
     End Sub
 End Class
