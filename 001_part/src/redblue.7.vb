@@ -345,17 +345,19 @@ Partial Public Class redblue
     End Sub
 
     Private Sub down_kjhm()
+        Dim stream As IO.FileStream = Nothing
+        Dim response As System.Net.HttpWebResponse = Nothing
         Try
 
             Dim path As String = Application.StartupPath & "\data\"
             Dim webclient As New System.Net.WebClient()
             Dim request As System.Net.HttpWebRequest = CType(System.Net.WebRequest.Create("http://www.lotto-soft.example"), System.Net.HttpWebRequest)
-            Dim response As System.Net.HttpWebResponse = CType(request.GetResponse(), System.Net.HttpWebResponse)
+            response = CType(request.GetResponse(), System.Net.HttpWebResponse)
             Application.DoEvents()
 
 
             '创建本地文件写入流
-            Dim stream As New IO.FileStream(path & "daletou.zip", System.IO.FileMode.OpenOrCreate, IO.FileAccess.Write)
+            stream = New IO.FileStream(path & "daletou.zip", System.IO.FileMode.OpenOrCreate, IO.FileAccess.Write)
             progress = New progress
             progress.Label.Text = "正在下载最新开奖数据！！！"
             progress.Show()
@@ -384,7 +386,11 @@ Partial Public Class redblue
             MsgBox("历史开奖号码下载成功!!!!", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "系统提示")
         Catch
             MsgBox("在线下载数据过程中出错，可能进网络连接失败或者" & vbCrLf & "防火墙阻止了数据下载,请查正后再次重试!!", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "系统提示")
-
+        Finally
+            ' Closed on the failure path too, so that a later try can connect and open daletou.zip again.
+            If stream IsNot Nothing Then stream.Close()
+            If response IsNot Nothing Then response.Close()
+            If progress IsNot Nothing Then progress.Close()
         End Try
 
     End Sub

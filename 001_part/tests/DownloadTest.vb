@@ -38,6 +38,12 @@ Public Class DownloadTest
         Dim main = OpenMain()
         Serve()
         Try
+            ' No daletou.zip served yet (404): the download reports the failure and closes its window.
+            Answer(Reply(DialogResult.OK))
+            main.ToolStripButton_开奖数据下载.PerformClick()
+            Assert.Contains("下载数据过程中出错", Messages.Last())
+            Assert.Empty(Application.OpenForms.OfType(Of progress)())
+
             ' The served daletou.zip holds the program's database with one draw that the local one lacks.
             Dim zipped = IO.Path.Combine(site, "mdb")
             IO.Directory.CreateDirectory(zipped)
@@ -48,14 +54,14 @@ Public Class DownloadTest
 
             Answer(Reply(DialogResult.OK))
             main.ToolStripButton_开奖数据下载.PerformClick()
-            Assert.Contains("下载成功", Messages(0))
+            Assert.Contains("下载成功", Messages.Last())
             Assert.Equal({"02", "11", "17", "28", "33"}, New Class_kjhm_yilou().kjhm_new())
 
             ' No server: the download reports the failure and the database stays.
             server.Kill() : server.WaitForExit()
             Answer(Reply(DialogResult.OK))
             main.ToolStripButton_开奖数据下载.PerformClick()
-            Assert.Contains("下载数据过程中出错", Messages(1))
+            Assert.Contains("下载数据过程中出错", Messages.Last())
             Assert.Equal({"02", "11", "17", "28", "33"}, New Class_kjhm_yilou().kjhm_new())
         Finally
             StopServing(main)
