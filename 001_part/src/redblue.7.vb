@@ -430,6 +430,7 @@ Partial Public Class redblue
     Private Sub Timer_update_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer_update.Tick
         WebBrowser_zhixun.Navigate(My.Settings.资讯网址.ToString)
         Timer_update.Stop()
+        update_auto_click()
     End Sub
 
     Private Sub update_click()

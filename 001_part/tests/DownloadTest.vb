@@ -93,4 +93,29 @@ Public Class DownloadTest
             StopServing(main)
         End Try
     End Sub
+
+    <Fact>
+    Public Sub UpdateTimerAsksToUpgradeOnlyWhenTheSiteOffersANewerVersion()
+        Dim main = OpenMain()
+        Serve()
+        Try
+            Dim tick = Sub()
+                           main.Timer_update.Interval = 50 : main.Timer_update.Start()
+                           While main.Timer_update.Enabled
+                               Application.DoEvents()
+                           End While
+                       End Sub
+            ' One answer for both ticks: with no site reachable the timer asks nothing, and the answer is left for the newer version.
+            Answer(Reply(DialogResult.No))
+            server.Kill() : server.WaitForExit()
+            tick()
+            Assert.Empty(Messages)
+            Serve()
+            IO.File.WriteAllText(IO.Path.Combine(site, "dltsoft", "update.xml"), "<?xml version=""1.0"" encoding=""utf-8""?><update><版本>1.02</版本></update>")
+            tick()
+            Assert.Contains("是否升级", Messages.Single())
+        Finally
+            StopServing(main)
+        End Try
+    End Sub
 End Class
