@@ -69,6 +69,27 @@ Public Class DownloadTest
     End Sub
 
     <Fact>
+    Public Sub CompressFolderCountsTheFilesOfEverySubfolder()
+        Dim folder = IO.Path.Combine(site, "in"), unzipped = IO.Path.Combine(site, "out")
+        Dim files = {"a.txt", "b.bin", IO.Path.Combine("sub", "c.txt"), IO.Path.Combine("sub", "deep", "d.txt")}
+        IO.Directory.CreateDirectory(IO.Path.Combine(folder, "sub", "deep"))
+        IO.Directory.CreateDirectory(unzipped)
+        Try
+            For Each f In files
+                IO.File.WriteAllText(IO.Path.Combine(folder, f), f)
+            Next
+            Dim zip = IO.Path.Combine(site, "files.zip")
+            Assert.Equal(4, New zipUnzip.ZipFileManager(folder, zip).CompressFolder(True))
+            Call New zipUnzip.ZipFileManager(unzipped, zip).DeCompressFile(unzipped)
+            For Each f In files
+                Assert.Equal(f, IO.File.ReadAllText(IO.Path.Combine(unzipped, f)))
+            Next
+        Finally
+            IO.Directory.Delete(site, True)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub UpgradeCheckTellsANewerVersionFromAnEqualOneAndReportsAFailedDownload()
         Dim main = OpenMain()
         Serve()

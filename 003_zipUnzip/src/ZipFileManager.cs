@@ -115,7 +115,7 @@ namespace zipUnzip
 				{					
 					Files = Directory.GetDirectories(basePath);
 					foreach (string FileToZip in Files)
-						_CompressFolder( FileToZip, recursive);				
+						FileCount += _CompressFolder( FileToZip, recursive);				
 				}	
 				return FileCount;
 			}
