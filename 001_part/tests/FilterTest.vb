@@ -4,12 +4,7 @@ Public Class FilterTest
     Public Sub FilterKeepsTheTicketsAndBackPairsWithinTheConditions()
         Dim main = OpenMain()
         Sql("delete from skj; insert into skj(sqh, redballkj, blueballkj) values ('2009001', '10 12 14 16 18', '01 02'), ('2009002', '01 03 05 20 30', '04 09')")
-        ' 全排 of seven front numbers with three back numbers: 21 tickets, each with the pairs 03 08, 03 11, 08 11.
-        main.TabControl2.SelectedTab = main.TabPage6
-        Pick(main, "01 02 03 04 05 06 07", "03 08 11")
-        Answer(Reply(DialogResult.OK))
-        main.Button_touzhu.PerformClick()
-        Dim before = Lines(main)
+        Dim before = Bet(main)
         Assert.Equal(21, before.Length)
 
         ' 2 ≤ odd numbers (back pair counted) ≤ 4, and 1 ≤ numbers repeated from the newest draw ≤ 2;
@@ -44,6 +39,15 @@ Public Class FilterTest
         main.Close()
     End Sub
 
+    ''' <summary>全排 of seven front numbers with three back numbers: 21 tickets, each with the pairs 03 08, 03 11, 08 11.</summary>
+    Private Function Bet(ByVal main As redblue) As String()
+        main.TabControl2.SelectedTab = main.TabPage6
+        Pick(main, "01 02 03 04 05 06 07", "03 08 11")
+        Answer(Reply(DialogResult.OK))
+        main.Button_touzhu.PerformClick()
+        Return Lines(main)
+    End Function
+
     ''' <summary>Presses 过滤 behind the registration check and waits for its worker to end.</summary>
     Private Sub Guolv(ByVal main As redblue)
         redblue.reg_succ = 1    ' the test begins behind the registration check
@@ -58,11 +62,7 @@ Public Class FilterTest
     Public Sub ErrorMinimumDropsTheBackPairsWithTooFewErrorsWhateverTheLastCondition()
         Dim main = OpenMain()
         Sql("delete from skj; insert into skj(sqh, redballkj, blueballkj) values ('2009001', '10 12 14 16 18', '01 02')")
-        main.TabControl2.SelectedTab = main.TabPage6
-        Pick(main, "01 02 03 04 05 06 07", "03 08 11")
-        Answer(Reply(DialogResult.OK))
-        main.Button_touzhu.PerformClick()
-        Dim before = Lines(main)
+        Dim before = Bet(main)
 
         ' 全部出错 with 1 ≤ errors ≤ 2; 30 ≤ 和值 (back pair counted) ≤ 38 may err; the last chosen
         ' condition, 0 ≤ 新码个数 ≤ 5, may not and never fails. A pair whose sum is within 30–38 has no
