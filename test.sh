@@ -1,5 +1,6 @@
 #!/usr/bin/env bash
-# Builds every part and runs all tests under Mono, in one Xvfb display (the tests open Windows Forms).
+# Builds every part and runs all tests under Mono, in one Xvfb display (the tests open Windows Forms);
+# -noreset keeps the display open while one runner leaves and the next connects.
 # Each assembly runs in the runner's own AppDomain (-noappdomain): unloading a test AppDomain can
 # abort in libgdiplus while it frees fonts. The verdict comes from each runner's results.xml; a
 # runner that ends abnormally after writing complete results is reported, not counted as a failure.
@@ -10,7 +11,7 @@ dotnet build 002_AxMSVidCtlLib/tests/AxMSVidCtlLib.Tests.csproj -nologo -v q
 dotnet build 002_AxMSVidCtlLib/example/Example.csproj -nologo -v q
 tests="001_part/tests/bin/Debug/part.Tests.dll 002_AxMSVidCtlLib/tests/bin/Debug/AxMSVidCtlLib.Tests.dll"
 for t in $tests; do rm -f "$(dirname "$t")/results.xml"; done
-xvfb-run -a -s "-screen 0 1280x1024x24" bash -c '
+xvfb-run -a -s "-screen 0 1280x1024x24 -noreset" bash -c '
   for dll in "$@"; do
     (cd "$(dirname "$dll")" && MONO_IOMAP=all timeout 1200 mono xunit.console.exe "$(basename "$dll")" -parallel none -noappdomain -xml results.xml) \
       || echo "note: the runner for $dll ended with status $?"
