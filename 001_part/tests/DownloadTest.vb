@@ -90,6 +90,35 @@ Public Class DownloadTest
     End Sub
 
     <Fact>
+    Public Sub CompressFolderNamesEachEntryByItsPathInTheFolder()
+        Dim folder = IO.Path.Combine(site, "in"), unzipped = IO.Path.Combine(site, "out"), zip = IO.Path.Combine(site, "files.zip")
+        IO.Directory.CreateDirectory(IO.Path.Combine(folder, "sub"))
+        Try
+            IO.File.WriteAllText(IO.Path.Combine(folder, "a.txt"), "a")
+            IO.File.WriteAllText(IO.Path.Combine(folder, "sub", "b.txt"), "b")
+            ' The folder given with a trailing separator, as the program gives its data folder.
+            For Each given In {folder & IO.Path.DirectorySeparatorChar, folder & "\"}
+                Assert.Equal(2, New zipUnzip.ZipFileManager(given, zip).CompressFolder(True))
+                Call New zipUnzip.ZipFileManager(unzipped, zip).DeCompressFile(unzipped)
+                Assert.Equal("a", IO.File.ReadAllText(IO.Path.Combine(unzipped, "a.txt")))
+                Assert.Equal("b", IO.File.ReadAllText(IO.Path.Combine(unzipped, "sub", "b.txt")))
+                IO.Directory.Delete(unzipped, True)
+            Next
+            ' The folder setting naming a single file: the entry is that file's name.
+            Assert.Equal(1, New zipUnzip.ZipFileManager(IO.Path.Combine(folder, "sub", "b.txt"), zip).CompressFolder(False))
+            Call New zipUnzip.ZipFileManager(unzipped, zip).DeCompressFile(unzipped)
+            Assert.Equal("b", IO.File.ReadAllText(IO.Path.Combine(unzipped, "b.txt")))
+
+            ' A file that cannot be read is reported, not left out of the zip.
+            Using IO.File.Open(IO.Path.Combine(folder, "a.txt"), IO.FileMode.Open, IO.FileAccess.ReadWrite, IO.FileShare.None)
+                Assert.ThrowsAny(Of IO.IOException)(Function() New zipUnzip.ZipFileManager(folder, zip).CompressFolder(True))
+            End Using
+        Finally
+            IO.Directory.Delete(site, True)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub UpgradeCheckTellsANewerVersionFromAnEqualOneAndReportsAFailedDownload()
         Dim main = OpenMain()
         Serve()

@@ -30,15 +30,14 @@ namespace zipUnzip
 
 		private void CreateZipFile(string FileToZip)
 		{
+			//  Define read stream
+			FileStream StreamToZip = new FileStream(FileToZip, FileMode.Open, FileAccess.Read);
 			try
 			{
-				//  Define read stream
-				FileStream StreamToZip = new FileStream(FileToZip, FileMode.Open, FileAccess.Read);
-
 				//  extract file name
 				string strippedName = FileToZip;
-				string strippingValue = ZipFolderName;
-				strippedName = strippedName.Replace(strippingValue, "").Substring(1); 
+				string strippingValue = File.Exists(ZipFolderName) ? Path.GetDirectoryName(ZipFolderName) : ZipFolderName;
+				strippedName = strippedName.Substring(strippingValue.Length).TrimStart('\\', '/'); 
 
 				//  Add file to zip
 				ZipEntry ZipEntry = new  ZipEntry(strippedName);
@@ -51,23 +50,17 @@ namespace zipUnzip
 				int count = StreamToZip.Read(buffer, 0, buffer.Length); 
 
 				ZipStream.Write(buffer, 0, count);
-				try
-				{
-					while (count < StreamToZip.Length)
-					{ 
-						int length = StreamToZip.Read(buffer, 0, buffer.Length); 
-						ZipStream.Write(buffer, 0, length);
-						count += length;
-					} 
-				}
-				catch
-				{
-				}
+				while (count < StreamToZip.Length)
+				{ 
+					int length = StreamToZip.Read(buffer, 0, buffer.Length); 
+					ZipStream.Write(buffer, 0, length);
+					count += length;
+				} 
+			}
+			finally
+			{
 				//Wrap up operation		
 				StreamToZip.Close();
-		}
-			catch
-			{
 			}
 		}
 
@@ -88,9 +81,15 @@ namespace zipUnzip
 		{
 			int FileCount = 0;
 			OpenStream();
-			if (ZipFolderName!= string.Empty)
-				FileCount = _CompressFolder(ZipFolderName, recursive);
-			CloseStream();
+			try
+			{
+				if (ZipFolderName!= string.Empty)
+					FileCount = _CompressFolder(ZipFolderName, recursive);
+			}
+			finally
+			{
+				CloseStream();
+			}
 			
 			return FileCount;
 		}
