@@ -119,6 +119,25 @@ Public Class DownloadTest
     End Sub
 
     <Fact>
+    Public Sub DeCompressFileWritesEachEntryInsideTheTargetFolderOnly()
+        Dim unzipped = IO.Path.Combine(site, "out"), zip = IO.Path.Combine(site, "files.zip")
+        IO.Directory.CreateDirectory(site)
+        Try
+            Using z As New ICSharpCode.SharpZipLib.Zip.ZipOutputStream(IO.File.Create(zip))
+                For Each name In {"../x.txt", "y.txt"}
+                    z.PutNextEntry(New ICSharpCode.SharpZipLib.Zip.ZipEntry(name))
+                    z.Write({65}, 0, 1)
+                Next
+            End Using
+            Call New zipUnzip.ZipFileManager(unzipped, zip).DeCompressFile(unzipped)
+            Assert.Equal("A", IO.File.ReadAllText(IO.Path.Combine(unzipped, "y.txt")))
+            Assert.False(IO.File.Exists(IO.Path.Combine(site, "x.txt")))
+        Finally
+            IO.Directory.Delete(site, True)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub UpgradeCheckTellsANewerVersionFromAnEqualOneAndReportsAFailedDownload()
         Dim main = OpenMain()
         Serve()

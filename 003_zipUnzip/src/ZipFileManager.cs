@@ -142,47 +142,55 @@ namespace zipUnzip
 			
 			FileStream streamToUnzip = File.OpenRead(ZipFileName);
 			ZipInputStream ZipStream = new ZipInputStream(streamToUnzip);
-			string strTargetDir = Path.GetDirectoryName(TargetFolder);
-			//Create the target folder if it doesn't exist
-			if (!Directory.Exists(TargetFolder))
-				Directory.CreateDirectory(strTargetDir);
-			ZipEntry ZipEntry;
-
-			while ((ZipEntry = ZipStream.GetNextEntry()) != null)
+			try
 			{
-				string fileName;
-				fileName = Path.GetFileName(ZipEntry.Name);
-				string strNewDir;
-				strNewDir = TargetFolder+ @"\" + Path.GetDirectoryName(ZipEntry.Name);
-				if (!Directory.Exists(strNewDir))
-					Directory.CreateDirectory(strNewDir);
-				if ( fileName != null && fileName != String.Empty )
+				string strTargetDir = Path.GetFullPath(TargetFolder + @"\");
+				//Create the target folder if it doesn't exist
+				if (!Directory.Exists(TargetFolder))
+					Directory.CreateDirectory(TargetFolder);
+				ZipEntry ZipEntry;
+
+				while ((ZipEntry = ZipStream.GetNextEntry()) != null)
 				{
-					//  create the output file stream and decompress the file to it
-					FileStream streamWriter;
-
-					streamWriter = File.Create(TargetFolder+ @"\" + ZipEntry.Name);
-
-					int size = 2048; 
-					byte[] data = new byte[2048]; 
-					try
+					//  an entry whose path leads out of the target folder is not extracted
+					if (!Path.GetFullPath(TargetFolder + @"\" + ZipEntry.Name).StartsWith(strTargetDir, StringComparison.Ordinal))
+						continue;
+					string fileName;
+					fileName = Path.GetFileName(ZipEntry.Name);
+					string strNewDir;
+					strNewDir = TargetFolder+ @"\" + Path.GetDirectoryName(ZipEntry.Name);
+					if (!Directory.Exists(strNewDir))
+						Directory.CreateDirectory(strNewDir);
+					if ( fileName != null && fileName != String.Empty )
 					{
-						while (true) 
-						{ 
-							size = ZipStream.Read(data, 0, data.Length);
-							streamWriter.Write(data, 0, size); 
-							if (size <= 0)
-								break;
+						//  create the output file stream and decompress the file to it
+						FileStream streamWriter;
+
+						streamWriter = File.Create(TargetFolder+ @"\" + ZipEntry.Name);
+
+						int size = 2048; 
+						byte[] data = new byte[2048]; 
+						try
+						{
+							while (true) 
+							{ 
+								size = ZipStream.Read(data, 0, data.Length);
+								streamWriter.Write(data, 0, size); 
+								if (size <= 0)
+									break;
+							}
+						}
+						finally
+						{
+							streamWriter.Close();
 						}
 					}
-					catch(Exception e)
-					{
-						throw e;
-					}
-					streamWriter.Close();
 				}
 			}
-			ZipStream.Close();
+			finally
+			{
+				ZipStream.Close();
+			}
 
 		}
 	}
