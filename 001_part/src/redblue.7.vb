@@ -357,7 +357,7 @@ Partial Public Class redblue
 
 
             '创建本地文件写入流
-            stream = New IO.FileStream(path & "daletou.zip", System.IO.FileMode.OpenOrCreate, IO.FileAccess.Write)
+            stream = New IO.FileStream(path & "daletou.zip", System.IO.FileMode.Create, IO.FileAccess.Write)
             progress = New progress
             progress.Label.Text = "正在下载最新开奖数据！！！"
             progress.Show()
@@ -385,6 +385,8 @@ Partial Public Class redblue
             conn.Open()
             MsgBox("历史开奖号码下载成功!!!!", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "系统提示")
         Catch
+            ' A failed unzip leaves conn closed: open it again for the jobs that follow.
+            If conn.State = ConnectionState.Closed Then conn.Open()
             MsgBox("在线下载数据过程中出错，可能进网络连接失败或者" & vbCrLf & "防火墙阻止了数据下载,请查正后再次重试!!", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "系统提示")
         Finally
             ' Closed on the failure path too, so that a later try can connect and open daletou.zip again.

@@ -57,6 +57,13 @@ Public Class DownloadTest
             Assert.Contains("下载成功", Messages.Last())
             Assert.Equal({"02", "11", "17", "28", "33"}, New Class_kjhm_yilou().kjhm_new())
 
+            ' A daletou.zip that is no zip, shorter than the last one: the download reports the failure, and the database stays and is still read.
+            IO.File.WriteAllText(IO.Path.Combine(site, "dltsoft", "daletou.zip"), "no zip")
+            Answer(Reply(DialogResult.OK))
+            main.ToolStripButton_开奖数据下载.PerformClick()
+            Assert.Contains("下载数据过程中出错", Messages.Last())
+            Assert.Equal({"02", "11", "17", "28", "33"}, New Class_kjhm_yilou().kjhm_new())
+
             ' No server: the download reports the failure and the database stays.
             server.Kill() : server.WaitForExit()
             Answer(Reply(DialogResult.OK))
