@@ -1,7 +1,7 @@
 Public Class Form_ShuRu
 
     Private Sub TextBox1_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox1.KeyPress
-        If Not IsNumeric(e.KeyChar.ToString) And " -,".IndexOf(e.KeyChar) < 0 Then
+        If Not IsNumeric(e.KeyChar.ToString) And " -,".IndexOf(e.KeyChar) < 0 And Not Char.IsControl(e.KeyChar) Then
 
             e.Handled = True
         End If
@@ -24,12 +24,12 @@ Public Class Form_ShuRu
             Loop
         Else
             Dim sss() As String
-            sss = TextBox1.Text.Trim.Split(" .-,".ToCharArray)
+            sss = TextBox1.Text.Trim.Split(" .-,".ToCharArray, StringSplitOptions.RemoveEmptyEntries)
             For i = 0 To sss.Length - 1
                 If sss(i).Length > 2 Then
                     ' Runs longer than two digits are cut into pairs; an odd length leaves the
                     ' last digit unpadded.
-                    For j As Integer = 1 To sss(i).Length - 1 Step 2
+                    For j As Integer = 1 To sss(i).Length Step 2
                         ss.Append(Mid(sss(i), j, 2) & " ")
                     Next
                 Else

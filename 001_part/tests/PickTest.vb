@@ -40,6 +40,20 @@ Public Class PickTest
     End Sub
 
     <Fact>
+    Public Sub InputWindowTakesBackspaceRepeatedSeparatorsAndOddRuns()
+        Answer(InDialog(Of Form_ShuRu)(Sub(f)
+                                          Dim back As New KeyPressEventArgs(ChrW(Keys.Back))
+                                          GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.TextBox1, {back})
+                                          Assert.False(back.Handled)                ' Backspace deletes
+                                          f.TextBox1.Text = "01, 02,123"
+                                          f.Button1.PerformClick()
+                                          Assert.Equal("01 02 12 3", f.TextBox1.Text)   ' the odd run keeps its last digit
+                                      End Sub))
+        w.Button_redball_input.PerformClick()
+        Assert.Equal({"01", "02", "12"}, Picked(w.Panel_redball))
+    End Sub
+
+    <Fact>
     Public Sub TouZhuMenuPicksAllNoneOrAtRandom()
         w.选择全部号码ToolStripMenuItem.PerformClick()
         Assert.Equal(35, Picked(w.Panel_redball).Length)
