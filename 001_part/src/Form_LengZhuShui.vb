@@ -12,7 +12,7 @@ Public Class Form_LengZhuShui
     Dim ary As Array
 
     Private Sub Form_LengZhuShui_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
-        noselect_max = noselect_min = 0
+        noselect_max = 0 : noselect_min = 0
         zhshui_nos.Clear()
 
 
@@ -67,9 +67,9 @@ Public Class Form_LengZhuShui
             '分析条件
             If tiaojian.Trim <> "" Then
                 If ary.Length > 0 Then
-                    ' Numbers are matched as two-digit text anywhere inside the part before the
-                    ' colon, so that part is expected to hold zero-padded numbers such as "05".
-                    If ary(0).ToString.IndexOf(i.ToString("00")) <> -1 Then
+                    ' Numbers are matched as the two-digit pairs of the part before the colon, spaces
+                    ' dropped, so that part is expected to hold zero-padded numbers such as "05".
+                    If System.Text.RegularExpressions.Regex.IsMatch(ary(0).ToString.Replace(" ", ""), "^(\d\d)*" & i.ToString("00")) Then
                         ckbox.Checked = True
                     End If
                 End If

@@ -179,9 +179,8 @@ Partial Public Class redblue
 
                 End If
             Next
-            ' The text must contain ':' or index (1) throws. Without a '-' part, mz and lenghao
-            ' stay 0.
-            If Split(Split(TextBox_linghao_zhushui.Text, ":")(1).Trim, "-").Length > 1 Then
+            ' Without a ':' or a '-' part, mz and lenghao stay 0.
+            If InStr(TextBox_linghao_zhushui.Text, ":") > 0 AndAlso Split(Split(TextBox_linghao_zhushui.Text, ":")(1).Trim, "-").Length > 1 Then
                 lenghao = CInt(Split(Split(TextBox_linghao_zhushui.Text, ":")(1).Trim, "-")(1))
                 mz = CInt(Split(Split(TextBox_linghao_zhushui.Text, ":")(1).Trim, "-")(0))
             End If

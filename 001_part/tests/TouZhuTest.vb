@@ -69,6 +69,27 @@ Public Class TouZhuTest
     End Sub
 
     <Fact>
+    Public Sub LengHaoRuleWithNumbersRunTogetherOrWithoutRange()
+        Dim picks = Seven.Take(5).ToArray()
+        PickFor("注水", w.RadioButton_lenghao_zhushui, picks)
+        ' Numbers run together: 12 and 25 are the cold numbers, not the 22 between them.
+        w.TextBox_linghao_zhushui.Text = "1225:1-1"
+        Answer(InDialog(Of Form_LengZhuShui)(Sub(f) f.Button3.PerformClick()))
+        w.Button_lenghaozhushui.PerformClick()
+        Assert.Equal("12 25 :1-1", w.TextBox_linghao_zhushui.Text)
+        ' With a count box emptied, the window gives the range 0-0.
+        Answer(InDialog(Of Form_LengZhuShui)(Sub(f)
+                                                f.ComboBox_lengCountMax.Text = ""
+                                                f.Button3.PerformClick()
+                                            End Sub))
+        w.Button_lenghaozhushui.PerformClick()
+        Assert.Equal("12 25 :0-0", w.TextBox_linghao_zhushui.Text)
+        ' Cold numbers without a range add none.
+        w.TextBox_linghao_zhushui.Text = "12 25"
+        Assert.Equal(Fives(picks, Function(t) True), Touzhu())
+    End Sub
+
+    <Fact>
     Public Sub PuTongDanTuoPutTheDanInEveryTicket()
         PickFor("胆拖", w.RadioButton_putong_dantuo, Seven)
         Answer(InDialog(Of Form_PuTongDanTuo)(Sub(f)
