@@ -123,8 +123,8 @@ Public Class fushitodanshi
             ' Only the part before "|" is treated as reds; new_a keeps the whole text.
             ady2 = arrlist(i).ToString.Split("|")
             ady1 = ady2(0).ToString.Trim.Split(" ")
-            If ady1.Length > 6 Then
-                zhmunb(ady1.Length, 6, ady1)
+            If ady1.Length > 5 Then
+                zhmunb(ady1.Length, 5, ady1)
             Else
                 If blue_ary.Count > 0 Then
                     danshi_zhankai.Add(new_a & "|" & blue_str)

@@ -42,6 +42,15 @@ Public Class ResultListTest
     End Sub
 
     <Fact>
+    Public Sub SplitWithOneBackPairGivesEveryFiveOfALongLine()
+        ' The 5+2 form of fuzhitodanshi, its back numbers given as one pair.
+        Dim lines = New fushitodanshi().fuzhitodanshi(New ArrayList From {"01 02 03 04 05 06 07"}, True, New ArrayList From {"03", "07"}, True, 0)
+        Assert.Equal(21, lines.Count)   ' C(7,5)
+        Assert.Contains("01 02 03 04 05|03 07", lines.Cast(Of String))
+        Assert.Contains("03 04 05 06 07|03 07", lines.Cast(Of String))
+    End Sub
+
+    <Fact>
     Public Sub DistributionRandomPickAndDeleteAll()
         Dim main = Bet()
         Dim text = ""
