@@ -397,8 +397,11 @@ Partial Public Class redblue
         progress.Show()
         progress.Visible = True
         progress.PB.Style = ProgressBarStyle.Marquee
+        ' 投注 is off during the run: zhmunb pumps messages, and a second run would replace arrList.
+        Button_touzhu.Enabled = False
         ' Collection is 1-based, so the indices 1 to Count cover every checked front number.
         Call zhmunb(letou_ge1.Count, 5, letou_ge1)
+        Button_touzhu.Enabled = True
         progress.Dispose()
         progress.Close()
     End Sub
