@@ -84,14 +84,15 @@ Public Class Form_FenZuDieHaoTouZhu
         Next
         If Form_JiXuan.ShowDialog() = Windows.Forms.DialogResult.OK Then
             Dim rand As New Random
-            ' The number of picks is random, from 0 up to the entered value inclusive.
+            ' The number of picks is random, from 0 up to the entered value inclusive; each
+            ' enabled box is picked at most once.
             Dim max As Integer = rand.Next(0, CInt(Form_JiXuan.TextBox1.Text) + 1)
             Dim n As Integer = 0
             Dim i As Integer
-            While (True)
+            While n < max And n < Form_JiXuan.max
                 i = rand.Next(0, Panel_redball.Controls.Count)
                 Dim cb As CheckBox = CType(Panel_redball.Controls(i), CheckBox)
-                If cb.Enabled Then
+                If cb.Enabled And Not cb.Checked Then
                     cb.Checked = True
                     n += 1
                 End If
