@@ -39,6 +39,8 @@ Public Class Form_WeiHaoDieJia
 
     Private Sub Button_delete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_delete.Click
         ListBox1.Items.Remove(ListBox1.SelectedItem)
+        ' The first remaining entry is shown, with the counter.
+        If ListBox1.Items.Count > 0 Then ListBox1.SelectedIndex = 0
         ' Called directly so the counter shows 0/0 once the list is empty.
         ListBox1_SelectedIndexChanged(sender, e)
     End Sub
