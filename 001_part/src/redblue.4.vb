@@ -179,9 +179,8 @@ Partial Public Class redblue
 
                 End If
             Next
-            ' The text must contain ':' or index (1) throws. Without a '-' part, mz and lenghao
-            ' stay 0.
-            If Split(Split(TextBox_linghao_zhushui.Text, ":")(1).Trim, "-").Length > 1 Then
+            ' Without a ':' or a '-' part, mz and lenghao stay 0.
+            If InStr(TextBox_linghao_zhushui.Text, ":") > 0 AndAlso Split(Split(TextBox_linghao_zhushui.Text, ":")(1).Trim, "-").Length > 1 Then
                 lenghao = CInt(Split(Split(TextBox_linghao_zhushui.Text, ":")(1).Trim, "-")(1))
                 mz = CInt(Split(Split(TextBox_linghao_zhushui.Text, ":")(1).Trim, "-")(0))
             End If
@@ -398,8 +397,11 @@ Partial Public Class redblue
         progress.Show()
         progress.Visible = True
         progress.PB.Style = ProgressBarStyle.Marquee
+        ' 投注 is off during the run: zhmunb pumps messages, and a second run would replace arrList.
+        Button_touzhu.Enabled = False
         ' Collection is 1-based, so the indices 1 to Count cover every checked front number.
         Call zhmunb(letou_ge1.Count, 5, letou_ge1)
+        Button_touzhu.Enabled = True
         progress.Dispose()
         progress.Close()
     End Sub
