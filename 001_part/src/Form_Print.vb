@@ -81,11 +81,12 @@ Public Class Form_Print
         Dim y As Single = 0.0
         x = ev.MarginBounds.Left
         y = ev.MarginBounds.Top
-        ' Lines per page is the margin height divided by the line height, rounded up: 900 / 20
-        ' gives 45, and 910 / 20 gives 46.
-        Dim pageSiz As Single = ev.MarginBounds.Height \ FontDialog1.Font.GetHeight(ev.Graphics)
-        If ev.MarginBounds.Height Mod FontDialog1.Font.GetHeight(ev.Graphics) > 0 Then
-            pageSiz = pageSiz + 1
+        ' Lines per page is the margin height divided by the line height, rounded down, less the
+        ' line left free above the first, so the last line ends above the bottom margin: 900 / 20
+        ' and 910 / 20 both give 44. A margin lower than two lines still takes one line a page.
+        Dim pageSiz As Single = Math.Floor(ev.MarginBounds.Height / FontDialog1.Font.GetHeight(ev.Graphics)) - 1
+        If pageSiz < 1 Then
+            pageSiz = 1
         End If
         Dim yAxis As Single = 0
         Dim n As Integer = 0
@@ -99,8 +100,10 @@ Public Class Form_Print
                 ' The line height is added before drawing, so the first line sits one line below
                 ' the top margin.
                 yAxis = yAxis + FontDialog1.Font.GetHeight(ev.Graphics)
-                ev.Graphics.DrawString(arrList.Item(arrIndex).ToString.Trim(), _
-               FontDialog1.Font, New SolidBrush(FontDialog1.Color), x, yAxis, New StringFormat())
+                Using brush As New SolidBrush(FontDialog1.Color), format As New StringFormat()
+                    ev.Graphics.DrawString(arrList.Item(arrIndex).ToString.Trim(), _
+                   FontDialog1.Font, brush, x, yAxis, format)
+                End Using
                 arrIndex = arrIndex + 1
                 n = n + 1
             End While
@@ -138,9 +141,9 @@ Public Class Form_Print
                             If j >= arrList.Count Then
                                 Exit For
                             End If
-                            ' Each item is right-aligned in a 30-character field so the columns
-                            ' line up.
-                            outStr &= String.Format("{0,30:G}", arrList(j))
+                            ' Each item is left-aligned in a 30-character field, so each column
+                            ' starts at the same place on every row.
+                            outStr &= String.Format("{0,-30:G}", arrList(j))
                             j += pageSiz
                         Next
                         ' A row with no text means its first item is past the end of the list, so

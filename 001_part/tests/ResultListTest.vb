@@ -115,4 +115,49 @@ Public Class ResultListTest
         Assert.Equal(jobs + 1, PrintedJobs())
         main.Close()
     End Sub
+
+    <Fact>
+    Public Sub PrintedColumnsLineUpWithinTheMargins()
+        ' The 252 tickets of ten front numbers with back pair 01 02; the first has the one back number 07.
+        Dim tickets As New ArrayList
+        For a = 1 To 6 : For b = a + 1 To 7 : For c = b + 1 To 8 : For d = c + 1 To 9 : For e = d + 1 To 10
+                            tickets.Add(String.Join(" ", {a, b, c, d, e}.Select(Function(n) n.ToString("00"))) & "|01 02")
+                        Next : Next : Next : Next : Next
+        tickets(0) = "01 02 03 04 05|07"
+        Dim f As New Form_Print
+        f.set_arr(tickets)
+        f.Show()
+        f.FontDialog1.Font = New Drawing.Font(Drawing.FontFamily.GenericMonospace, 10)    ' fixed width, as 楷体 is
+        Dim bottom = 0
+        AddHandler f.PrintDocument1.PrintPage, Sub(s, ev) bottom = ev.MarginBounds.Bottom
+        Dim preview As New Drawing.Printing.PreviewPrintController
+        f.PrintDocument1.PrintController = preview
+        f.PrintDocument1.Print()
+        Dim pages = preview.GetPreviewPageInfo().Select(Function(p) InkLines(CType(p.Image, Drawing.Bitmap))).ToArray()
+        ' Three columns a line: the first line, led by the shorter ticket, ends where the second ends.
+        Assert.Equal(2, pages.Length)
+        Assert.Equal(pages(0)(1).Right, pages(0)(0).Right)
+        Assert.InRange(pages.Max(Function(lines) lines.Last().Bottom), 0, bottom)
+        f.Close()
+    End Sub
+
+    ''' <summary>The bounds of each printed line on a page: a run of pixel rows with dark pixels.</summary>
+    Private Shared Function InkLines(ByVal page As Drawing.Bitmap) As List(Of Drawing.Rectangle)
+        Dim lines As New List(Of Drawing.Rectangle)
+        Dim top = -1, right = -1
+        For y = 0 To page.Height    ' the row past the end closes the last line
+            Dim ink = -1
+            For x = 0 To If(y < page.Height, page.Width - 1, -1)
+                If page.GetPixel(x, y).A > 0 AndAlso page.GetPixel(x, y).GetBrightness() < 0.5 Then ink = x
+            Next
+            If ink >= 0 Then
+                If top < 0 Then top = y
+                right = Math.Max(right, ink)
+            ElseIf top >= 0 Then
+                lines.Add(Drawing.Rectangle.FromLTRB(0, top, right + 1, y))
+                top = -1 : right = -1
+            End If
+        Next
+        Return lines
+    End Function
 End Class
