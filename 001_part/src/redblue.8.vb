@@ -177,12 +177,13 @@ Partial Public Class redblue
                     If Form_LanQiuTiHuan.CheckBox1.Checked = True Then
                         '按顺序替换
                         Dim j As Int16 = 0
-                        int_get_zhu = 0
+                        zhongzhushuo = 0
                         Dim redball As String
                         For i = 0 To arrList.Count - 1
                             ' The front part is the text before the first "|" or "+".
                             redball = arrList(i).ToString.Split("|+".ToCharArray)(0)
                             arrList(i) = redball.Trim & "|" & Form_LanQiuTiHuan.blue_nos(j).ToString
+                            zhongzhushuo = zhongzhushuo + fun_zhu(arrList(i).ToString)
                             j = j + 1
                             ' Round-robin: with 3 back numbers, entries 0, 1, 2 and 3 get numbers
                             ' 0, 1, 2 and 0.
@@ -191,12 +192,12 @@ Partial Public Class redblue
                     Else
                         '替换成一个
                         Dim blue_nos_string As String = fun_arr_string(Form_LanQiuTiHuan.blue_nos)
-                        int_get_zhu = 0
+                        zhongzhushuo = 0
                         Dim redball As String
                         For i = 0 To arrList.Count - 1
                             redball = arrList(i).ToString.Split("|+".ToCharArray)(0)
                             arrList(i) = redball.Trim & "|" & blue_nos_string
-                            int_get_zhu = int_get_zhu + fun_zhu(arrList(i).ToString)
+                            zhongzhushuo = zhongzhushuo + fun_zhu(arrList(i).ToString)
                         Next
                     End If
 
@@ -224,7 +225,7 @@ Partial Public Class redblue
                                 arrList(xuhao) = redball.Trim & "|" & Form_LanQiuTiHuan.blue_nos(j).ToString
                                 dgvRow.Cells(1).Value = arrList(xuhao)
                                 '更新总注数
-                                int_get_zhu = int_get_zhu + (fun_zhu(arrList(xuhao).ToString) - int_single_zhu)
+                                zhongzhushuo = zhongzhushuo + (fun_zhu(arrList(xuhao).ToString) - int_single_zhu)
                                 j = j + 1
                                 If j >= Form_LanQiuTiHuan.blue_nos.Count Then j = 0
                             End If
@@ -240,12 +241,13 @@ Partial Public Class redblue
                                 Dim redball As String = arrList(xuhao).ToString.Split("|+".ToCharArray)(0)
                                 arrList(xuhao) = redball.Trim & "|" & blue_nos_string
                                 dgvRow.Cells(1).Value = arrList(xuhao)
-                                int_get_zhu = int_get_zhu + (fun_zhu(arrList(xuhao).ToString) - int_single_zhu)
+                                zhongzhushuo = zhongzhushuo + (fun_zhu(arrList(xuhao).ToString) - int_single_zhu)
                             End If
                         Next
                     End If
 
                 End If
+                Label_allzhushuo.Text = zhongzhushuo & "注"
             End If
         End If
     End Sub

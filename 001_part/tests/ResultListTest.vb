@@ -117,6 +117,30 @@ Public Class ResultListTest
     End Sub
 
     <Fact>
+    Public Sub BackNumbersReplacedInTurnRecountTheTotal()
+        Dim main = Bet()
+        ' In Form_LanQiuTiHuan: back numbers 07 and 09, handed out in turn, to the selected tickets or to all.
+        Dim replace = Sub(all As Boolean)
+                          Answer(InDialog(Of Form_LanQiuTiHuan)(Sub(f)
+                                                                     f.RadioButton1.Checked = all : f.RadioButton2.Checked = Not all
+                                                                     f.CheckBox1.Checked = True
+                                                                     Check(f.Panel_blueball, "07", "09")
+                                                                     f.Button1.PerformClick()
+                                                                 End Sub))
+                          main.蓝球批量替换ToolStripMenuItem.PerformClick()
+                      End Sub
+        main.DataGridView_touzhu.ClearSelection()
+        main.DataGridView_touzhu.Rows(1).Selected = True
+        replace(False)
+        Assert.Equal("01 02 03 04 06|07", Lines(main)(1))
+        Assert.Equal("16注", main.Label_allzhushuo.Text)   ' 18 less that line's 3 pairs, plus its 1
+        replace(True)
+        Assert.Equal({"07", "09", "07", "09", "07", "09"}, Lines(main).Select(Function(l) l.Split("|"c)(1)))
+        Assert.Equal("6注", main.Label_allzhushuo.Text)
+        main.Close()
+    End Sub
+
+    <Fact>
     Public Sub PrintedColumnsLineUpWithinTheMargins()
         ' The 252 tickets of ten front numbers with back pair 01 02; the first has the one back number 07.
         Dim tickets As New ArrayList
