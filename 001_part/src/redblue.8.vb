@@ -208,15 +208,15 @@ Partial Public Class redblue
                         dgv.Cells(1).Value = arrList(xuhao).ToString.Trim
                     Next
                 Else '选择单个进行替换
-                    Dim blue_index As Int16 = -1
+                    Dim blue_index As New List(Of Integer)
                     If Form_LanQiuTiHuan.CheckBox1.Checked = True Then
                         '按顺序替换
                         Dim j As Int16 = 0
                         For Each dgv As DataGridViewCell In DataGridView_touzhu.SelectedCells
-                            ' Several selected cells can belong to one row. Only repeats that come
-                            ' one after another are skipped.
-                            If dgv.RowIndex <> blue_index Then
-                                blue_index = dgv.RowIndex
+                            ' Several selected cells can belong to one row, and need not come one
+                            ' after another; each row is taken once.
+                            If Not blue_index.Contains(dgv.RowIndex) Then
+                                blue_index.Add(dgv.RowIndex)
                                 Dim dgvRow As DataGridViewRow = dgv.OwningRow
                                 Dim xuhao As Int32 = CInt(dgvRow.Cells(0).Value.ToString) - 1
                                 '元素单注注数
@@ -233,8 +233,8 @@ Partial Public Class redblue
                     Else '替换成一个
                         Dim blue_nos_string As String = fun_arr_string(Form_LanQiuTiHuan.blue_nos)
                         For Each dgv As DataGridViewCell In DataGridView_touzhu.SelectedCells
-                            If dgv.RowIndex <> blue_index Then
-                                blue_index = dgv.RowIndex
+                            If Not blue_index.Contains(dgv.RowIndex) Then
+                                blue_index.Add(dgv.RowIndex)
                                 Dim dgvRow As DataGridViewRow = dgv.OwningRow
                                 Dim xuhao As Int32 = CInt(dgvRow.Cells(0).Value.ToString) - 1
                                 Dim int_single_zhu As Int16 = fun_zhu(dgvRow.Cells(1).Value.ToString)
@@ -253,11 +253,11 @@ Partial Public Class redblue
     End Sub
 
     Private Sub 复制选中注ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 复制选中注ToolStripMenuItem.Click
-        Dim irowindex As Int16 = -1
+        Dim irowindex As New List(Of Integer)
         Dim sb As System.Text.StringBuilder = New System.Text.StringBuilder()
         For Each dgv As DataGridViewCell In DataGridView_touzhu.SelectedCells
-            If irowindex <> dgv.RowIndex Then '说明是一行
-                irowindex = dgv.RowIndex
+            If Not irowindex.Contains(dgv.RowIndex) Then '说明是一行
+                irowindex.Add(dgv.RowIndex)
                 sb.AppendLine(dgv.OwningRow.Cells(1).Value.ToString)
             End If
         Next
@@ -266,11 +266,11 @@ Partial Public Class redblue
     End Sub
 
     Private Sub 删除选中注ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 删除选中注ToolStripMenuItem.Click
-        Dim irowindex As Int16 = -1
+        Dim irowindex As New List(Of Integer)
         Dim del_list As List(Of Integer) = New List(Of Integer)()
         For Each dgv As DataGridViewCell In DataGridView_touzhu.SelectedCells
-            If irowindex <> dgv.RowIndex Then '说明是一行
-                irowindex = dgv.RowIndex
+            If Not irowindex.Contains(dgv.RowIndex) Then '说明是一行
+                irowindex.Add(dgv.RowIndex)
                 Dim dgvRow As DataGridViewRow = dgv.OwningRow
                 Dim xuhao As Int32 = CInt(dgvRow.Cells(0).Value.ToString) - 1
                 '元素单注注数
