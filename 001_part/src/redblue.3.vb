@@ -438,8 +438,8 @@ Partial Public Class redblue
             Else
 
                 If i > 30 Then
-                    '针对任三，任四指定的条件按钮可用
-                    CType(s_c.findcontrol("TextBox_" & i, TabControl3), TextBox).Enabled = True
+                    '针对任三，任四指定的条件按钮不可用
+                    CType(s_c.findcontrol("TextBox_" & i, TabControl3), TextBox).Enabled = False
                 Else
                     CType(s_c.findcontrol("ComboBox_min_" & i, TabControl3), ComboBox).Enabled = False
                     CType(s_c.findcontrol("ComboBox_max_" & i, TabControl3), ComboBox).Enabled = False
