@@ -177,12 +177,13 @@ Partial Public Class redblue
                     If Form_LanQiuTiHuan.CheckBox1.Checked = True Then
                         '按顺序替换
                         Dim j As Int16 = 0
-                        int_get_zhu = 0
+                        zhongzhushuo = 0
                         Dim redball As String
                         For i = 0 To arrList.Count - 1
                             ' The front part is the text before the first "|" or "+".
                             redball = arrList(i).ToString.Split("|+".ToCharArray)(0)
                             arrList(i) = redball.Trim & "|" & Form_LanQiuTiHuan.blue_nos(j).ToString
+                            zhongzhushuo = zhongzhushuo + fun_zhu(arrList(i).ToString)
                             j = j + 1
                             ' Round-robin: with 3 back numbers, entries 0, 1, 2 and 3 get numbers
                             ' 0, 1, 2 and 0.
@@ -191,12 +192,12 @@ Partial Public Class redblue
                     Else
                         '替换成一个
                         Dim blue_nos_string As String = fun_arr_string(Form_LanQiuTiHuan.blue_nos)
-                        int_get_zhu = 0
+                        zhongzhushuo = 0
                         Dim redball As String
                         For i = 0 To arrList.Count - 1
                             redball = arrList(i).ToString.Split("|+".ToCharArray)(0)
                             arrList(i) = redball.Trim & "|" & blue_nos_string
-                            int_get_zhu = int_get_zhu + fun_zhu(arrList(i).ToString)
+                            zhongzhushuo = zhongzhushuo + fun_zhu(arrList(i).ToString)
                         Next
                     End If
 
@@ -207,15 +208,15 @@ Partial Public Class redblue
                         dgv.Cells(1).Value = arrList(xuhao).ToString.Trim
                     Next
                 Else '选择单个进行替换
-                    Dim blue_index As Int16 = -1
+                    Dim blue_index As New List(Of Integer)
                     If Form_LanQiuTiHuan.CheckBox1.Checked = True Then
                         '按顺序替换
                         Dim j As Int16 = 0
                         For Each dgv As DataGridViewCell In DataGridView_touzhu.SelectedCells
-                            ' Several selected cells can belong to one row. Only repeats that come
-                            ' one after another are skipped.
-                            If dgv.RowIndex <> blue_index Then
-                                blue_index = dgv.RowIndex
+                            ' Several selected cells can belong to one row, and need not come one
+                            ' after another; each row is taken once.
+                            If Not blue_index.Contains(dgv.RowIndex) Then
+                                blue_index.Add(dgv.RowIndex)
                                 Dim dgvRow As DataGridViewRow = dgv.OwningRow
                                 Dim xuhao As Int32 = CInt(dgvRow.Cells(0).Value.ToString) - 1
                                 '元素单注注数
@@ -224,7 +225,7 @@ Partial Public Class redblue
                                 arrList(xuhao) = redball.Trim & "|" & Form_LanQiuTiHuan.blue_nos(j).ToString
                                 dgvRow.Cells(1).Value = arrList(xuhao)
                                 '更新总注数
-                                int_get_zhu = int_get_zhu + (fun_zhu(arrList(xuhao).ToString) - int_single_zhu)
+                                zhongzhushuo = zhongzhushuo + (fun_zhu(arrList(xuhao).ToString) - int_single_zhu)
                                 j = j + 1
                                 If j >= Form_LanQiuTiHuan.blue_nos.Count Then j = 0
                             End If
@@ -232,30 +233,31 @@ Partial Public Class redblue
                     Else '替换成一个
                         Dim blue_nos_string As String = fun_arr_string(Form_LanQiuTiHuan.blue_nos)
                         For Each dgv As DataGridViewCell In DataGridView_touzhu.SelectedCells
-                            If dgv.RowIndex <> blue_index Then
-                                blue_index = dgv.RowIndex
+                            If Not blue_index.Contains(dgv.RowIndex) Then
+                                blue_index.Add(dgv.RowIndex)
                                 Dim dgvRow As DataGridViewRow = dgv.OwningRow
                                 Dim xuhao As Int32 = CInt(dgvRow.Cells(0).Value.ToString) - 1
                                 Dim int_single_zhu As Int16 = fun_zhu(dgvRow.Cells(1).Value.ToString)
                                 Dim redball As String = arrList(xuhao).ToString.Split("|+".ToCharArray)(0)
                                 arrList(xuhao) = redball.Trim & "|" & blue_nos_string
                                 dgvRow.Cells(1).Value = arrList(xuhao)
-                                int_get_zhu = int_get_zhu + (fun_zhu(arrList(xuhao).ToString) - int_single_zhu)
+                                zhongzhushuo = zhongzhushuo + (fun_zhu(arrList(xuhao).ToString) - int_single_zhu)
                             End If
                         Next
                     End If
 
                 End If
+                Label_allzhushuo.Text = zhongzhushuo & "注"
             End If
         End If
     End Sub
 
     Private Sub 复制选中注ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 复制选中注ToolStripMenuItem.Click
-        Dim irowindex As Int16 = -1
+        Dim irowindex As New List(Of Integer)
         Dim sb As System.Text.StringBuilder = New System.Text.StringBuilder()
         For Each dgv As DataGridViewCell In DataGridView_touzhu.SelectedCells
-            If irowindex <> dgv.RowIndex Then '说明是一行
-                irowindex = dgv.RowIndex
+            If Not irowindex.Contains(dgv.RowIndex) Then '说明是一行
+                irowindex.Add(dgv.RowIndex)
                 sb.AppendLine(dgv.OwningRow.Cells(1).Value.ToString)
             End If
         Next
@@ -264,11 +266,11 @@ Partial Public Class redblue
     End Sub
 
     Private Sub 删除选中注ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 删除选中注ToolStripMenuItem.Click
-        Dim irowindex As Int16 = -1
+        Dim irowindex As New List(Of Integer)
         Dim del_list As List(Of Integer) = New List(Of Integer)()
         For Each dgv As DataGridViewCell In DataGridView_touzhu.SelectedCells
-            If irowindex <> dgv.RowIndex Then '说明是一行
-                irowindex = dgv.RowIndex
+            If Not irowindex.Contains(dgv.RowIndex) Then '说明是一行
+                irowindex.Add(dgv.RowIndex)
                 Dim dgvRow As DataGridViewRow = dgv.OwningRow
                 Dim xuhao As Int32 = CInt(dgvRow.Cells(0).Value.ToString) - 1
                 '元素单注注数
