@@ -134,6 +134,18 @@ Public Class updatekjhm
             cmd.ExecuteNonQuery()
             cmd.Dispose()
             Call kjhm()
+            ' The miss counts are counted anew over the reloaded draws, newest first, so the
+            ' corrected numbers count: each is the number of draws since the number last appeared.
+            For n As Integer = 1 To 35
+                Dim k As Integer = 0
+                Do While k < DGrid.Rows.Count AndAlso Array.IndexOf(Split(Trim(DGrid.Item(1, k).Value), " "), Format(n, "00")) = -1
+                    k = k + 1
+                Loop
+                cmd = New OleDbCommand("update ylvalue set rbcount=? where rblue=?", redblue.conn)
+                cmd.Parameters.AddWithValue("@rbcount", k)
+                cmd.Parameters.AddWithValue("@rblue", Format(n, "00"))
+                cmd.ExecuteNonQuery()
+            Next
         End If
     End Sub
 

@@ -35,6 +35,8 @@ Public Class DatabaseTest
         Assert.Equal({"03", "10", "20", "30", "34"}, New Class_kjhm_yilou().kjhm_new())
         Assert.Equal(1L, CLng(Sql("select rbcount from ylvalue where rblue = '01'")))   ' drawn in 2009001, not in 2009002
         Assert.Equal(0L, CLng(Sql("select rbcount from ylvalue where rblue = '10'")))
+        ' 2009002 was corrected from 35 to 34: 34 is drawn in it, 35 in neither draw.
+        Assert.Equal({0L, 2L}, {CLng(Sql("select rbcount from ylvalue where rblue = '34'")), CLng(Sql("select rbcount from ylvalue where rblue = '35'"))})
         main.Close()
     End Sub
 End Class
