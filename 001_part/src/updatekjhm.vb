@@ -70,7 +70,7 @@ Public Class updatekjhm
             For i As Integer = 0 To Tmp.Length - 1
                 ' Or does not short-circuit, but Val gives 0 for text that is not a number, so
                 ' this test does not throw.
-                If Not IsNumeric(Tmp(i)) Or Val(Tmp(i)) > 35 Then
+                If Not IsNumeric(Tmp(i)) Or Val(Tmp(i)) < 1 Or Val(Tmp(i)) > 35 Then
                     MsgBox("你输入的前区号码不正确!!!请查正!!", MsgBoxStyle.Information, "系统提示")
                     Exit Sub
                 End If
@@ -117,7 +117,7 @@ Public Class updatekjhm
             myReader.Close()
             Tmp = Split(Trim(redball.Text), " ")       '定义要使用 Split 函数的字符串,格式：00 11 22 11 22 
             For i As Integer = 0 To Tmp.Length - 1
-                If Not IsNumeric(Tmp(i)) Or Val(Tmp(i)) > 35 Then
+                If Not IsNumeric(Tmp(i)) Or Val(Tmp(i)) < 1 Or Val(Tmp(i)) > 35 Then
                     MsgBox("你输入的开奖前区号码不正确!!!请查正!!", MsgBoxStyle.Information, "系统提示")
                     Exit Sub
                 End If
