@@ -110,7 +110,7 @@ Public Class other : Implements IDisposable
         Dim xattr As XmlAttribute
         Dim i As Integer
         For i = 0 To xlis.Count - 1
-            xattr = xlis.Item(i).Attributes(key)
+            xattr = xlis.Item(i).Attributes("key")
             If xattr.Value = key Then
                 xattr = xlis.Item(i).Attributes("value")
                 mainnodestring = xattr.Value

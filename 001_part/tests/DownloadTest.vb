@@ -139,4 +139,15 @@ Public Class DownloadTest
             StopServing(main)
         End Try
     End Sub
+
+    <Fact>
+    Public Sub ConfigReadsTheValueOfTheNodeWhoseKeyIsAsked()
+        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".xml")
+        IO.File.WriteAllText(file, "<update><root key=""版本"" value=""1.01"" /><root key=""网址"" value=""www.lotto-soft.example"" /></update>")
+        Try
+            Assert.Equal("www.lotto-soft.example", New other().ReadConfig(file, "root", "网址"))
+        Finally
+            IO.File.Delete(file)
+        End Try
+    End Sub
 End Class
