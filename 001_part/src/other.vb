@@ -156,9 +156,12 @@ Public Class other : Implements IDisposable
         Dim br As New BinaryReader(fs, Encoding.Unicode)
         Dim str As String
 
-        str = br.ReadString
-        br.Close()
-        fs.Close()
+        Try
+            str = br.ReadString
+        Finally
+            br.Close()
+            fs.Close()
+        End Try
         Return str
 
     End Function
