@@ -11,5 +11,6 @@ Public Class Loading_tiaojian
         While (dr.Read())
 
         End While
+        dr.Close()
     End Sub
 End Class
