@@ -35,6 +35,8 @@ Public Class zhineng
                     Dim ioStr As New IO.StreamReader(httpResponse.GetResponseStream, System.Text.Encoding.Default)
 
                     xml = ioStr.ReadToEnd
+                    ioStr.Close()
+                    httpResponse.Close()
 
                     Application.DoEvents()
                     Application.DoEvents()
