@@ -641,7 +641,7 @@ Public Class tubiao_K
         Dim userClickedOK As Boolean = (saveFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK)
         ' Process input if the user clicked OK.
         If userClickedOK Then
-            PictureBox.Image.Save(saveFileDialog1.FileName)
+            PictureBox.Image.Save(saveFileDialog1.FileName, If(saveFileDialog1.FilterIndex = 1, Imaging.ImageFormat.Gif, Imaging.ImageFormat.Bmp))
         End If
     End Sub
 End Class
