@@ -527,6 +527,7 @@ Public Class tubiao_K
         ' exact text.
         Dim line(0 To dg.Rows.Count - 1) As Integer
         qushi = "超级大乐透" & "-" & tiaojianname & "-趋势K线图"
+        If pb.Image IsNot Nothing Then pb.Image.Dispose()
         bmp = New Bitmap(pb.Width, pb.Height)
         pb.Image = bmp
         myg = Graphics.FromImage(bmp)
@@ -597,6 +598,7 @@ Public Class tubiao_K
                 myg.DrawLine(pengray, CInt((pb.Width - 100) / (dg.Rows.Count) * i) + 50, pb.Height - 40, CInt((pb.Width - 100) / (dg.Rows.Count) * i) + 50, pb.Height - 35)
             End If
             ' Colours cycle every three points; brRed is reused for the value labels and dots.
+            penLine.Dispose() : brRed.Dispose()
             Select Case (i Mod 3)
                 Case 0
                     penLine = New Pen(Color.Red, 1)
@@ -613,9 +615,10 @@ Public Class tubiao_K
             If i < dg.Rows.Count - 1 Then
                 myg.DrawString(CStr(dg.Item(y, i + 1).Value), fontSmall, brRed, CInt((pb.Width - 100) / (dg.Rows.Count) * (i + 1) + 50) - 6, CInt(pb.Height - 40 - ((pb.Height - 80) / (line(line.Length - 1) - line(0))) * (dg.Item(y, i + 1).Value - line(0))) - 14)
                 myg.FillRectangle(brRed, CInt((pb.Width - 100) / (dg.Rows.Count) * (i + 1) + 50) - 2, CInt(pb.Height - 40 - ((pb.Height - 80) / (line(line.Length - 1) - line(0))) * (dg.Item(y, i + 1).Value - line(0))) - 2, 4, 4)
-                myg.DrawLine(New Pen(Color.Blue, 1), CInt((pb.Width - 100) / (dg.Rows.Count) * i + 50), CInt(pb.Height - 40 - ((pb.Height - 80) / (line(line.Length - 1) - line(0))) * (dg.Item(y, i).Value - line(0))), CInt((pb.Width - 100) / (dg.Rows.Count) * (i + 1) + 50), CInt(pb.Height - 40 - ((pb.Height - 80) / (line(line.Length - 1) - line(0))) * (dg.Item(y, i + 1).Value - line(0))))
+                myg.DrawLine(Pens.Blue, CInt((pb.Width - 100) / (dg.Rows.Count) * i + 50), CInt(pb.Height - 40 - ((pb.Height - 80) / (line(line.Length - 1) - line(0))) * (dg.Item(y, i).Value - line(0))), CInt((pb.Width - 100) / (dg.Rows.Count) * (i + 1) + 50), CInt(pb.Height - 40 - ((pb.Height - 80) / (line(line.Length - 1) - line(0))) * (dg.Item(y, i + 1).Value - line(0))))
             End If
         Next
+        myg.Dispose() : penRed.Dispose() : pengray.Dispose() : penLine.Dispose() : brRed.Dispose() : fontSmall.Dispose() : fontbig.Dispose()
 
     End Sub
 
