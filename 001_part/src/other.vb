@@ -110,7 +110,7 @@ Public Class other : Implements IDisposable
         Dim xattr As XmlAttribute
         Dim i As Integer
         For i = 0 To xlis.Count - 1
-            xattr = xlis.Item(i).Attributes(key)
+            xattr = xlis.Item(i).Attributes("key")
             If xattr.Value = key Then
                 xattr = xlis.Item(i).Attributes("value")
                 mainnodestring = xattr.Value
@@ -156,9 +156,12 @@ Public Class other : Implements IDisposable
         Dim br As New BinaryReader(fs, Encoding.Unicode)
         Dim str As String
 
-        str = br.ReadString
-        br.Close()
-        fs.Close()
+        Try
+            str = br.ReadString
+        Finally
+            br.Close()
+            fs.Close()
+        End Try
         Return str
 
     End Function
