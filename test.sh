@@ -11,7 +11,10 @@ dotnet build 002_AxMSVidCtlLib/tests/AxMSVidCtlLib.Tests.csproj -nologo -v q
 dotnet build 002_AxMSVidCtlLib/example/Example.csproj -nologo -v q
 tests="001_part/tests/bin/Debug/part.Tests.dll 002_AxMSVidCtlLib/tests/bin/Debug/AxMSVidCtlLib.Tests.dll"
 for t in $tests; do rm -f "$(dirname "$t")/results.xml"; done
-xvfb-run -a -s "-screen 0 1280x1024x24 -noreset" bash -c '
+# A home of their own: Mono's file dialogs reopen the last folder kept in ~/.mono/mwf_config, and one
+# since deleted (an earlier clone's) makes the save dialog stop on a message the tests don't answer.
+home=$(mktemp -d) && trap 'rm -rf "$home"' EXIT
+HOME="$home" xvfb-run -a -s "-screen 0 1280x1024x24 -noreset" bash -c '
   for dll in "$@"; do
     (cd "$(dirname "$dll")" && MONO_IOMAP=all timeout 1200 mono xunit.console.exe "$(basename "$dll")" -parallel none -noappdomain -xml results.xml) \
       || echo "note: the runner for $dll ended with status $?"
