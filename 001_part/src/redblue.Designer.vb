@@ -1024,12 +1024,12 @@ Partial Class redblue
         Me.GroupBox1.Size = New System.Drawing.Size(262, 443)
         Me.GroupBox1.TabIndex = 2
         Me.GroupBox1.TabStop = False
-        Me.InitializeComponentPart2()
-        Me.InitializeComponentPart3()
-        Me.InitializeComponentPart4()
-        Me.InitializeComponentPart5()
-        Me.InitializeComponentPart6()
-        Me.InitializeComponentPart7()
+        Me.InitializeBetAndPickTabs()
+        Me.InitializeConditions4To15()
+        Me.InitializeConditions1To3And27To30()
+        Me.InitializeConditions16To27()
+        Me.InitializeConditions31To45And49To55()
+        Me.InitializeConditions46To49AndResults()
 
     End Sub
 

@@ -2,7 +2,7 @@ Partial Class redblue
     Inherits System.Windows.Forms.Form
 
     <System.Diagnostics.DebuggerStepThrough()>
-    Private Sub InitializeComponentPart6()
+    Private Sub InitializeConditions31To45And49To55()
         '
         'TabPage9
         '

@@ -3,7 +3,7 @@ Partial Class redblue
 
     'Windows 窗体设计器所必需的
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart3()
+    Private Sub InitializeConditions4To15()
         '
         'GroupBox2
         '

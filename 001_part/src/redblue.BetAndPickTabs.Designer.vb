@@ -3,7 +3,7 @@ Partial Public Class redblue
 
     'Windows 窗体设计器所必需的
     <System.Diagnostics.DebuggerStepThrough()>
-    Private Sub InitializeComponentPart2()
+    Private Sub InitializeBetAndPickTabs()
 
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(redblue))
         '
