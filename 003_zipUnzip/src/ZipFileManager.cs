@@ -35,9 +35,8 @@ namespace zipUnzip
 			try
 			{
 				//  extract file name
-				string strippedName = FileToZip;
 				string strippingValue = File.Exists(ZipFolderName) ? Path.GetDirectoryName(ZipFolderName) : ZipFolderName;
-				strippedName = strippedName.Substring(strippingValue.Length).TrimStart('\\', '/'); 
+				string strippedName = FileToZip.Substring(strippingValue.Length).TrimStart('\\', '/'); 
 
 				//  Add file to zip
 				ZipEntry ZipEntry = new  ZipEntry(strippedName);
@@ -131,9 +130,9 @@ namespace zipUnzip
 		{
 			UnZipFile( ZipFileName, ZipFolderName );
 		}
-		public void DeCompressFile( string TargerFolder)
+		public void DeCompressFile( string TargetFolder)
 		{
-			UnZipFile( ZipFileName, TargerFolder );
+			UnZipFile( ZipFileName, TargetFolder );
 		}
 
 		private void UnZipFile(string ZipFileName, string TargetFolder)
