@@ -7,7 +7,7 @@ namespace zipUnzip
 {
 	public class ZipFileManager
 	{
-		FileStream ZipFile;
+		FileStream ZipFileStream;
 		ZipOutputStream ZipStream;
 		string ZipFolderName;
 		string ZipFileName;
@@ -66,8 +66,8 @@ namespace zipUnzip
 
 		private void OpenStream()
 		{
-			ZipFile = File.Create( ZipFileName );
-			ZipStream = new ZipOutputStream( ZipFile );
+			ZipFileStream = File.Create( ZipFileName );
+			ZipStream = new ZipOutputStream( ZipFileStream );
 		}
 
 		private void CloseStream()
@@ -140,7 +140,7 @@ namespace zipUnzip
 			if (! File.Exists(ZipFileName)) return;
 			
 			FileStream streamToUnzip = File.OpenRead(ZipFileName);
-			ZipInputStream ZipStream = new ZipInputStream(streamToUnzip);
+			ZipInputStream UnzipStream = new ZipInputStream(streamToUnzip);
 			try
 			{
 				string strTargetDir = Path.GetFullPath(TargetFolder + @"\");
@@ -149,7 +149,7 @@ namespace zipUnzip
 					Directory.CreateDirectory(TargetFolder);
 				ZipEntry ZipEntry;
 
-				while ((ZipEntry = ZipStream.GetNextEntry()) != null)
+				while ((ZipEntry = UnzipStream.GetNextEntry()) != null)
 				{
 					//  an entry whose path leads out of the target folder is not extracted
 					if (!Path.GetFullPath(TargetFolder + @"\" + ZipEntry.Name).StartsWith(strTargetDir, StringComparison.Ordinal))
@@ -173,7 +173,7 @@ namespace zipUnzip
 						{
 							while (true) 
 							{ 
-								size = ZipStream.Read(data, 0, data.Length);
+								size = UnzipStream.Read(data, 0, data.Length);
 								streamWriter.Write(data, 0, size); 
 								if (size <= 0)
 									break;
@@ -188,7 +188,7 @@ namespace zipUnzip
 			}
 			finally
 			{
-				ZipStream.Close();
+				UnzipStream.Close();
 			}
 
 		}
