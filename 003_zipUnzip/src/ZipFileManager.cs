@@ -28,7 +28,7 @@ namespace zipUnzip
 			ZipFolderName = zipFolderPath.Trim();
 		}
 
-		private void CreateZipFile(string FileToZip)
+		private void WriteZipEntry(string FileToZip)
 		{
 			//  Define read stream
 			FileStream StreamToZip = new FileStream(FileToZip, FileMode.Open, FileAccess.Read);
@@ -122,7 +122,7 @@ namespace zipUnzip
 		private void AddFile(string fileName)
 		{
 			if( File.Exists( fileName ) )
-				CreateZipFile( fileName );
+				WriteZipEntry( fileName );
 		}
 
 
