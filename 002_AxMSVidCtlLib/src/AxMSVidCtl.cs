@@ -401,8 +401,7 @@ namespace AxMSVidCtlLib
                 {
                     throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("FeaturesActive", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
                 }
-                // The cast repeats the declared type and does not change the value.
-                return ((MSVidCtlLib.MSVidFeatures)(this.ocx.FeaturesActive));
+                return this.ocx.FeaturesActive;
             }
             set
             {
@@ -410,7 +409,7 @@ namespace AxMSVidCtlLib
                 {
                     throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("FeaturesActive", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
                 }
-                this.ocx.FeaturesActive = ((MSVidCtlLib.MSVidFeatures)(value));
+                this.ocx.FeaturesActive = value;
             }
         }
 
