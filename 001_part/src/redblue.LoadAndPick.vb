@@ -108,7 +108,7 @@ Partial Public Class redblue
 
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_menu_touzhu.Click
+    Private Sub Button_menu_touzhu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_menu_touzhu.Click
         ContextMenuStrip_touzhu.Show(Button_menu_touzhu, 0, 23)
     End Sub
 

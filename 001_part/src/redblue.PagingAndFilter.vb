@@ -156,7 +156,7 @@ Partial Public Class redblue
 
     End Sub
 
-    Private Sub TabControl1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabControl_xuanhao.SelectedIndexChanged
+    Private Sub TabControl_xuanhao_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabControl_xuanhao.SelectedIndexChanged
         ' Tab indexes other than 0 and 1 leave TabControl2 as it is.
         Select Case (CType(sender, TabControl).SelectedIndex)
             Case 0
