@@ -113,7 +113,7 @@ Partial Public Class redblue
     End Sub
 
     '生成红色球
-    Private Sub redball(ByVal ball_count As Int16, ByVal flag As String, ByVal Panel_redball As Panel)
+    Private Sub redball(ByVal ball_count As Int16, ByVal flag As String, ByVal ball_panel As Panel)
 
         Dim mycheckbox As CheckBox
 
@@ -128,7 +128,7 @@ Partial Public Class redblue
             ' Each button is 25 px wide on a 27 px pitch, and the row wraps when the next right
             ' edge would reach the panel width. At a width of 200, the seventh button ends at 187
             ' and the eighth would end at 214, so rows hold 7.
-            If 27 * line + 25 < Panel_redball.Width Then
+            If 27 * line + 25 < ball_panel.Width Then
                 line += 1
             Else
                 line = 1
@@ -144,7 +144,7 @@ Partial Public Class redblue
             mycheckbox.Cursor = Windows.Forms.Cursors.Hand
             mycheckbox.Text = Format(i, "00")
 
-            Panel_redball.Controls.Add(mycheckbox)
+            ball_panel.Controls.Add(mycheckbox)
             AddHandler mycheckbox.CheckedChanged, AddressOf ckboxArray_checkchange
         Next
     End Sub
