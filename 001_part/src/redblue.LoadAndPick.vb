@@ -154,7 +154,7 @@ Partial Public Class redblue
 
         ' sender is late-bound here, so this relies on Option Strict being off.
         If sender.checked Then
-            If CType(sender, CheckBox).Name.ToString.IndexOf("r") = 0 Then
+            If CType(sender, CheckBox).Name.IndexOf("r") = 0 Then
                 sender.ForeColor = Color.Red
             Else
                 sender.ForeColor = Color.Blue
