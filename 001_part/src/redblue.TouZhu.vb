@@ -9,12 +9,12 @@ Partial Public Class redblue
         ' CheckBox_error31 to CheckBox_error45.
         i = (CType(sender, Button).TabIndex) + 1
         j = (CType(sender, Button).TabIndex) + 15
-        Dim nbl As Boolean = True
+        Dim is_select As Boolean = True
         ' Reading Checked on a checkbox that findcontrol cannot find throws, which ends the block
         ' early.
         Try
             For index = i To j
-                If CType(s_c.findcontrol("CheckBox_error" & index, Me.TabControl3), CheckBox).Checked = False Then nbl = False
+                If CType(s_c.findcontrol("CheckBox_error" & index, Me.TabControl3), CheckBox).Checked = False Then is_select = False
             Next
         Catch ex As Exception
             ' index is the first missing checkbox here, so j becomes the last one that exists.
@@ -24,7 +24,7 @@ Partial Public Class redblue
         ' This toggles the block: if every box was checked all are cleared, otherwise all are
         ' checked.
         For index = i To j
-            If nbl = True Then
+            If is_select = True Then
                 CType(s_c.findcontrol("CheckBox_error" & index, Me.TabControl3), CheckBox).Checked = False
             Else
                 CType(s_c.findcontrol("CheckBox_error" & index, Me.TabControl3), CheckBox).Checked = True
