@@ -3,7 +3,7 @@ Partial Public Class redblue
 
 	Private Sub guolv_dxc()
 		Dim arrResult2 As Array
-		Dim abyte As Short = 0
+		Dim pair_index As Short = 0
 		Dim outline_star() As String = New String(0) {}
 		Dim outline_number As String = ""
 		Dim guolv_red_jihe As String = ""
@@ -41,11 +41,11 @@ Partial Public Class redblue
 			a = rb(0).ToString.Trim.Split(" ".ToCharArray())
 			' With no "|" part, outline_star holds one empty string, so the filters run once with
 			' no back pair.
-			For abyte = 0 To CShort(outline_star.Length - 1)
+			For pair_index = 0 To CShort(outline_star.Length - 1)
 				error_num = 0
 				guolv_num = 0
 				outline_number = ""
-				outline_number = outline_star(abyte).Trim
+				outline_number = outline_star(pair_index).Trim
 				'过滤设置循环
 				For k1 = 0 To guolv_select.Count - 1
 					total = 0
