@@ -245,9 +245,7 @@ Partial Public Class redblue
     Private Sub clear_tiaojian()
 
         For i2 As Integer = 1 To 30
-            Dim circonAuDroit As CheckBox = DirectCast(s_c.findcontrol("CheckBox_select_" & i2.ToString, TabControl3), CheckBox)
-
-            circonAuDroit.Checked = False
+            DirectCast(s_c.findcontrol("CheckBox_select_" & i2.ToString, TabControl3), CheckBox).Checked = False
         Next
     End Sub
 
