@@ -261,12 +261,12 @@ Partial Public Class redblue
                 arrList = New ArrayList
                 For Each s As String In str
                     Dim parts() As String = (s.Split("|"))
-                    Dim ball() As String = (parts(0).ToString.Split(" "))
+                    Dim ball() As String = (parts(0).Split(" "))
                     lu = 1
                     Dim stringArray As String()
                     If ball.Length = 5 Then
                         If parts.Length > 1 Then
-                            stringArray = (parts(1).ToString.Split(","))
+                            stringArray = (parts(1).Split(","))
                             zhongzhushuo = zhongzhushuo + lu * stringArray.Length
                         Else
                             zhongzhushuo = zhongzhushuo + lu
@@ -428,7 +428,7 @@ Partial Public Class redblue
     End Sub
 
     Private Sub Timer_update_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer_update.Tick
-        WebBrowser_zhixun.Navigate(My.Settings.资讯网址.ToString)
+        WebBrowser_zhixun.Navigate(My.Settings.资讯网址)
         Timer_update.Stop()
         update_auto_click()
     End Sub
