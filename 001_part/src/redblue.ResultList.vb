@@ -57,31 +57,31 @@ Partial Public Class redblue
         zhongzhushuo = 0
         Dim r As Random = New Random()
         Dim int_rand_hongqiu As Integer = 0
-        Dim redary As ArrayList = New ArrayList()
+        Dim blue_pairs As ArrayList = New ArrayList()
         Dim blue_nos As String = ""
         Dim j As Int16 = 0
         Dim str_ary() As String
         While zhongzhushuo < int_input_zhushuo
-            redary.Clear()
+            blue_pairs.Clear()
             int_rand_hongqiu = r.Next(0, arrList.Count) '随机产生一个索引号
             ' The exact string is checked, so each entry is picked at most once, and identical
             ' entries count as one.
             If arrtemp.Contains(arrList(int_rand_hongqiu).ToString) = False Then
                 str_ary = arrList(int_rand_hongqiu).ToString.Split("-|+".ToCharArray)
-                ' An entry with no separator leaves redary empty and counts as one bet below.
-                If str_ary.Length > 1 Then redary.AddRange(str_ary(1).Split(","c))
+                ' An entry with no separator leaves blue_pairs empty and counts as one bet below.
+                If str_ary.Length > 1 Then blue_pairs.AddRange(str_ary(1).Split(","c))
 
-                If redary.Count > 0 Then
+                If blue_pairs.Count > 0 Then
                     ' Keeps only as many back numbers as are still needed. With 8 kept, a target
                     ' of 10 and an entry of 4 back numbers, the first 2 are kept and the total
                     ' reaches exactly 10.
-                    If (zhongzhushuo + redary.Count) > int_input_zhushuo Then '判断是否大于总的注数
+                    If (zhongzhushuo + blue_pairs.Count) > int_input_zhushuo Then '判断是否大于总的注数
                         blue_nos = ""
                         For j = 0 To int_input_zhushuo - zhongzhushuo - 1
                             If j = 0 Then
-                                blue_nos = redary(j)
+                                blue_nos = blue_pairs(j)
                             Else
-                                blue_nos = blue_nos & "," & redary(j)
+                                blue_nos = blue_nos & "," & blue_pairs(j)
                             End If
 
                         Next j
@@ -90,7 +90,7 @@ Partial Public Class redblue
                         zhongzhushuo = zhongzhushuo + j
                         arrtemp.Add(str_ary(0) & "|" & blue_nos.Trim)
                     Else
-                        zhongzhushuo = zhongzhushuo + redary.Count
+                        zhongzhushuo = zhongzhushuo + blue_pairs.Count
                         arrtemp.Add(arrList(int_rand_hongqiu).ToString)
                     End If
                 Else
