@@ -74,7 +74,7 @@ Public Class Form_Edit_JieGuo
         '用户使用复选框选择
         If sender.checked Then
             '如果选择红色
-            If CType(sender, CheckBox).Name.ToString.IndexOf("r") <> -1 Then
+            If CType(sender, CheckBox).Name.IndexOf("r") <> -1 Then
                 red_nos_count += 1
                 If red_nos_count > 5 Then
                     MessageBox.Show("前区号码个数必须等于5个！！", "系统提示", MessageBoxButtons.OK)
@@ -91,7 +91,7 @@ Public Class Form_Edit_JieGuo
             End If
             '取消选择
         Else
-            If CType(sender, CheckBox).Name.ToString.IndexOf("r") <> -1 Then
+            If CType(sender, CheckBox).Name.IndexOf("r") <> -1 Then
                 red_nos_count -= 1
             Else
                 blue_nos_count -= 1

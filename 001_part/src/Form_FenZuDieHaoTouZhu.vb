@@ -49,7 +49,7 @@ Public Class Form_FenZuDieHaoTouZhu
         If sender.checked Then
             ' The "r" name prefix set in redball marks a front-area box; any other prefix is
             ' coloured as a back-area box.
-            If DirectCast(sender, System.Windows.Forms.CheckBox).Name.ToString().IndexOf("r") = 0 Then
+            If DirectCast(sender, System.Windows.Forms.CheckBox).Name.IndexOf("r") = 0 Then
                 'red
                 sender.ForeColor = Color.Red
             Else

@@ -78,7 +78,7 @@ Public Class Form_LanQiuTiHuan
         If sender.checked Then
             ' Names starting with "r" turn red and all others turn blue, so this dialog's "b"
             ' boxes always show blue.
-            If CType(sender, CheckBox).Name.ToString.IndexOf("r") = 0 Then
+            If CType(sender, CheckBox).Name.IndexOf("r") = 0 Then
                 sender.ForeColor = Color.Red
             Else
                 sender.ForeColor = Color.Blue

@@ -81,7 +81,7 @@ Public Class Form_LengZhuShui
 
     Private Sub ckboxArray_checkchange(ByVal sender As Object, ByVal e As System.EventArgs)
         If sender.checked Then
-            If CType(sender, System.Windows.Forms.CheckBox).Name.ToString.IndexOf("r") = 0 Then
+            If CType(sender, System.Windows.Forms.CheckBox).Name.IndexOf("r") = 0 Then
                 sender.ForeColor = Color.Red
             Else
                 sender.ForeColor = Color.Blue

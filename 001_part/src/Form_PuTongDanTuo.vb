@@ -11,7 +11,7 @@ Public Class Form_PuTongDanTuo
 
     Private Sub ckboxArray_checkchange(ByVal sender As System.Object, ByVal e As System.EventArgs)
         If CBool(sender.checked) = True Then
-            If CType(sender, System.Windows.Forms.CheckBox).Name.ToString.IndexOf("r") = 0 Then
+            If CType(sender, System.Windows.Forms.CheckBox).Name.IndexOf("r") = 0 Then
                 sender.ForeColor = Color.Red
             Else
                 sender.ForeColor = Color.Blue

@@ -84,7 +84,7 @@ Public Class form_xuanhao
     Private Sub ckboxArray_checkchange(ByVal sender As System.Object, ByVal e As System.EventArgs)
         If sender.checked Then
             ' Boxes in this form are named with "x", so a checked box here is always blue.
-            If CType(sender, CheckBox).Name.ToString.IndexOf("r") = 0 Then
+            If CType(sender, CheckBox).Name.IndexOf("r") = 0 Then
                 sender.ForeColor = Color.Red
             Else
                 sender.ForeColor = Color.Blue
