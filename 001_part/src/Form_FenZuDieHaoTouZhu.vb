@@ -109,7 +109,7 @@ Public Class Form_FenZuDieHaoTouZhu
         class_selectno.fun_luru(TextBox_redball_input, Panel_redball)
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_add.Click
+    Private Sub Button_add_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_add.Click
         If fun_get_selectNo() <> "" Then
             ListBox1.Items.Add(fun_get_selectNo())
             ' Adding does not change the selection, so the handler is called directly to refresh
