@@ -29,7 +29,7 @@ Public Class Form_FenZuDieHaoTouZhu
             End If
             redball.Left = 27 * (j - 1)
             redball.Top = 3 + 27 * k
-            redball.Font = New Font("宋体", 9 + 0, FontStyle.Regular, GraphicsUnit.Point, CType(134, Byte))
+            redball.Font = New Font("宋体", 9, FontStyle.Regular, GraphicsUnit.Point, CType(134, Byte))
             redball.TextAlign = ContentAlignment.MiddleCenter
             redball.Appearance = Appearance.Button
             redball.Size = New System.Drawing.Size(25, 24)
