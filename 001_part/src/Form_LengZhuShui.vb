@@ -32,23 +32,23 @@ Public Class Form_LengZhuShui
     End Sub
 
     Private Sub redball(ByVal ball_count As Short, ByVal flag As String, ByVal Panel_redball As Panel)
-        Dim count_x As Integer = 0
-        Dim count_y As Integer = 0
+        Dim vRow As Integer = 0
+        Dim vCol As Integer = 0
         For i As Integer = 1 To ball_count
             Dim ckbox As New CheckBox
             ckbox.Name = flag & Format(i, "00")
             ckbox.TabIndex = i
-            ' This wraps after 9 buttons per row. At count_y = 9, 27*9+25 = 268 >= 248, so 35
+            ' This wraps after 9 buttons per row. At vCol = 9, 27*9+25 = 268 >= 248, so 35
             ' balls fill rows of 9, 9, 9 and 8, with tops at 3, 30, 57 and 84.
-            If 27 * count_y + 25 >= Panel_redball.Width Then
-                count_y = 1
-                count_x += 1
+            If 27 * vCol + 25 >= Panel_redball.Width Then
+                vCol = 1
+                vRow += 1
             Else
-                count_y += 1
+                vCol += 1
             End If
 
-            ckbox.Left = 27 * (count_y - 1)
-            ckbox.Top = 3 + 27 * count_x
+            ckbox.Left = 27 * (vCol - 1)
+            ckbox.Top = 3 + 27 * vRow
             ckbox.Font = New System.Drawing.Font("宋体", 9, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
             ckbox.TextAlign = ContentAlignment.MiddleCenter
             ckbox.Appearance = Appearance.Button
