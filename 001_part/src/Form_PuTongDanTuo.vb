@@ -22,8 +22,8 @@ Public Class Form_PuTongDanTuo
     End Sub
 
     Private Sub redball(ByVal ball_count As Int16, ByVal flag As String, ByVal Panel_redball As Panel)
-        Dim panel_len As Integer = 0    '设置CheckBox控件位置
-        Dim ck_length As Integer = 0
+        Dim vRow As Integer = 0    '设置CheckBox控件位置
+        Dim vCol As Integer = 0
         ' Requires dan_str to be set before the form loads. This local dan_nos hides the public
         ' field, so the earlier anchors are only read here, not changed.
         Dim dan_nos As Array = Split(dan_str.Trim, " ")
@@ -33,14 +33,14 @@ Public Class Form_PuTongDanTuo
             MyCheckBox.TabIndex = i
             ' Wraps at the panel width: with width 248 a row holds 9 boxes (27*8+25=241 fits,
             ' 27*9+25=268 does not), so 35 numbers give rows of 9, 9, 9 and 8.
-            If 27 * ck_length + 25 >= Panel_redball.Width Then
-                ck_length = 1
-                panel_len = panel_len + 1
+            If 27 * vCol + 25 >= Panel_redball.Width Then
+                vCol = 1
+                vRow = vRow + 1
             Else
-                ck_length = ck_length + 1
+                vCol = vCol + 1
             End If
-            MyCheckBox.Left = 27 * (ck_length - 1)
-            MyCheckBox.Top = 3 + 27 * panel_len
+            MyCheckBox.Left = 27 * (vCol - 1)
+            MyCheckBox.Top = 3 + 27 * vRow
             MyCheckBox.Font = New Font("宋体", 9, FontStyle.Regular, GraphicsUnit.Point, CType(134, Byte))
             MyCheckBox.TextAlign = ContentAlignment.MiddleCenter
             MyCheckBox.Appearance = Appearance.Button
