@@ -21,57 +21,57 @@ Public Class form_xuanhao
     ''' <param name="Panel_redball"></param>
     ''' <remarks></remarks>
     Private Sub redball(ByVal ball_count As Int16, ByVal flag As String, ByVal Panel_redball As Panel)
-        Dim yhang As Integer = 0
-        Dim i1hang As Integer = 0
+        Dim vRow As Integer = 0
+        Dim vCol As Integer = 0
         '循环创建件数
         For i = 1 To ball_count
             '创建
-            Dim BB_LINSHI_ha As New CheckBox()
+            Dim ckbox As New CheckBox()
             '控件名称
-            BB_LINSHI_ha.Name = flag & Format(i, "00")
-            BB_LINSHI_ha.TabIndex = i
+            ckbox.Name = flag & Format(i, "00")
+            ckbox.TabIndex = i
             '计算横向位置
-            If 27 * i1hang + 25 >= Panel_redball.Width Then
-                i1hang = 1
-                yhang = yhang + 1
+            If 27 * vCol + 25 >= Panel_redball.Width Then
+                vCol = 1
+                vRow = vRow + 1
             Else
-                i1hang = i1hang + 1
+                vCol = vCol + 1
             End If
-            BB_LINSHI_ha.Left = 27 * (i1hang - 1)
+            ckbox.Left = 27 * (vCol - 1)
             '计算纵向位置
-            BB_LINSHI_ha.Top = 3 + 27 * yhang
+            ckbox.Top = 3 + 27 * vRow
             '设置按钮字体
-            BB_LINSHI_ha.Font = New System.Drawing.Font("宋体", 9, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CByte(134))
+            ckbox.Font = New System.Drawing.Font("宋体", 9, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CByte(134))
             '设置按钮居中
-            BB_LINSHI_ha.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+            ckbox.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
             '设置按钮外观
-            BB_LINSHI_ha.Appearance = Appearance.Button
+            ckbox.Appearance = Appearance.Button
             '设置按钮大小
-            BB_LINSHI_ha.Size = New System.Drawing.Size(25, 24)
+            ckbox.Size = New System.Drawing.Size(25, 24)
             '设置按钮字体颜色
-            BB_LINSHI_ha.ForeColor = Color.Black
-            BB_LINSHI_ha.Cursor = Cursors.Hand
+            ckbox.ForeColor = Color.Black
+            ckbox.Cursor = Cursors.Hand
             '设置按钮值
-            BB_LINSHI_ha.Text = Format(i, "00")
+            ckbox.Text = Format(i, "00")
             '画出按钮
-            Panel_redball.Controls.Add(BB_LINSHI_ha)
+            Panel_redball.Controls.Add(ckbox)
             ' The handler is attached before the pre-checks below, so pre-selected boxes are
             ' recoloured at once.
-            AddHandler BB_LINSHI_ha.CheckedChanged, AddressOf ckboxArray_checkchange
+            AddHandler ckbox.CheckedChanged, AddressOf ckboxArray_checkchange
             ' Matches only exact two-digit text split on single spaces, so "05" matches and "5"
             ' does not. When select_enable is False a match is disabled and left unchecked, which
             ' locks it out.
-            If Array.IndexOf(select_number.Split(" "), BB_LINSHI_ha.Text) <> -1 Then
+            If Array.IndexOf(select_number.Split(" "), ckbox.Text) <> -1 Then
                 If select_enable Then
-                    BB_LINSHI_ha.Checked = True
+                    ckbox.Checked = True
                 Else
-                    BB_LINSHI_ha.Enabled = False
+                    ckbox.Enabled = False
                 End If
             End If
             ' This box is checked whenever its text occurs anywhere in select_dan_str, even when
             ' select_enable is False.
-            If select_dan_str.IndexOf(BB_LINSHI_ha.Text) <> -1 Then
-                BB_LINSHI_ha.Checked = True
+            If select_dan_str.IndexOf(ckbox.Text) <> -1 Then
+                ckbox.Checked = True
             End If
         Next
     End Sub
