@@ -27,10 +27,10 @@ Public Class Form_Edit_JieGuo
         Dim vRow As Integer = 0
         Dim vCol As Integer = 0
         For i As Integer = 1 To ball_count
-            Dim ckboxArray As New CheckBox()
+            Dim ckbox As New CheckBox()
             ' The handler tells the zones apart by the "r" in this name.
-            ckboxArray.Name = flag & Format(i, "00")
-            ckboxArray.TabIndex = i
+            ckbox.Name = flag & Format(i, "00")
+            ckbox.TabIndex = i
             '控制每行分布数量
             If 27 * vCol + 25 >= Panel_redball.Width Then
                 vCol = 1
@@ -39,34 +39,34 @@ Public Class Form_Edit_JieGuo
                 vCol += 1
             End If
             '控制每一行的前2个按钮之间的左右间距
-            ckboxArray.Left = 27 * (vCol - 1)
+            ckbox.Left = 27 * (vCol - 1)
             '控制行距的相对高度,20,向上移,大于20向下
-            ckboxArray.Top = 3 + 27 * vRow
+            ckbox.Top = 3 + 27 * vRow
             '控制按钮属性
-            ckboxArray.Font = New System.Drawing.Font("宋体", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
-            ckboxArray.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-            ckboxArray.Appearance = System.Windows.Forms.Appearance.Button
-            ckboxArray.Size = New System.Drawing.Size(25, 24)
+            ckbox.Font = New System.Drawing.Font("宋体", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+            ckbox.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+            ckbox.Appearance = System.Windows.Forms.Appearance.Button
+            ckbox.Size = New System.Drawing.Size(25, 24)
             ' A number is preselected if its two-digit text appears anywhere in the saved part, so
             ' the pair list after "|" still marks each back number.
             If search_nos.IndexOf(Format(i, "00")) >= 0 Then
                 If flag = "r" Then
-                    ckboxArray.ForeColor = Color.Red
+                    ckbox.ForeColor = Color.Red
                     red_nos_count += 1
                 ElseIf flag = "b" Then
-                    ckboxArray.ForeColor = Color.Blue
+                    ckbox.ForeColor = Color.Blue
                     blue_nos_count += 1
                 End If
-                ckboxArray.Checked = True
+                ckbox.Checked = True
             Else
-                ckboxArray.ForeColor = Color.Black
+                ckbox.ForeColor = Color.Black
             End If
-            ckboxArray.Cursor = System.Windows.Forms.Cursors.Hand
-            ckboxArray.Text = Format(i, "00")
-            Panel_redball.Controls.Add(ckboxArray)
+            ckbox.Cursor = System.Windows.Forms.Cursors.Hand
+            ckbox.Text = Format(i, "00")
+            Panel_redball.Controls.Add(ckbox)
             ' The handler is attached only after Checked is set, so numbers preselected from the
             ' saved text are counted once, here in this loop, and not again by the handler.
-            AddHandler ckboxArray.CheckedChanged, AddressOf ckboxArray_checkchange
+            AddHandler ckbox.CheckedChanged, AddressOf ckboxArray_checkchange
         Next
     End Sub
     'CheckBox复选框事件，应用于推荐号码
