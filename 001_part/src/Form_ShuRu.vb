@@ -11,34 +11,34 @@ Public Class Form_ShuRu
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim ss As New System.Text.StringBuilder
+        Dim result As New System.Text.StringBuilder
 
         If TextBox1.Text.Trim.IndexOfAny(" .-,") < 0 Then
-            ss.Append(TextBox1.Text.Trim)
+            result.Append(TextBox1.Text.Trim)
             ' Step 3 skips the pair plus the space just inserted, so "01020305" becomes "01 02 03
             ' 05 ".
             Dim i As Integer = 2
-            Do While i <= ss.Length
-                ss.Insert(i, " ", 1)
+            Do While i <= result.Length
+                result.Insert(i, " ", 1)
                 i += 3
             Loop
         Else
-            Dim sss() As String
-            sss = TextBox1.Text.Trim.Split(" .-,".ToCharArray, StringSplitOptions.RemoveEmptyEntries)
-            For i = 0 To sss.Length - 1
-                If sss(i).Length > 2 Then
+            Dim groups() As String
+            groups = TextBox1.Text.Trim.Split(" .-,".ToCharArray, StringSplitOptions.RemoveEmptyEntries)
+            For i = 0 To groups.Length - 1
+                If groups(i).Length > 2 Then
                     ' Runs longer than two digits are cut into pairs; an odd length leaves the
                     ' last digit unpadded.
-                    For j As Integer = 1 To sss(i).Length Step 2
-                        ss.Append(Mid(sss(i), j, 2) & " ")
+                    For j As Integer = 1 To groups(i).Length Step 2
+                        result.Append(Mid(groups(i), j, 2) & " ")
                     Next
                 Else
                     ' Pads single digits, so "5" becomes "05".
-                    ss.Append(Format(CInt(sss(i)), "00") & " ")
+                    result.Append(Format(CInt(groups(i)), "00") & " ")
                 End If
             Next
         End If
-        TextBox1.Text = ss.ToString.Trim
+        TextBox1.Text = result.ToString.Trim
         Me.Close()
     End Sub
 
