@@ -162,14 +162,14 @@ Public Class Form_ZhongJianChaXun
         sb_number.AppendLine("七等奖：" & arr(6).Count.ToString & "注")
         sb_number.AppendLine("八等奖：" & arr(7).Count.ToString & "注")
         sb_number.AppendLine("中奖详细：")
-        Call abc(sb_number, arr(0), "一等奖")
-        Call abc(sb_number, arr(1), "二等奖")
-        Call abc(sb_number, arr(2), "三等奖")
-        Call abc(sb_number, arr(3), "四等奖")
-        Call abc(sb_number, arr(4), "五等奖")
-        Call abc(sb_number, arr(5), "六等奖")
-        Call abc(sb_number, arr(6), "七等奖")
-        Call abc(sb_number, arr(7), "八等奖")
+        Call append_tier(sb_number, arr(0), "一等奖")
+        Call append_tier(sb_number, arr(1), "二等奖")
+        Call append_tier(sb_number, arr(2), "三等奖")
+        Call append_tier(sb_number, arr(3), "四等奖")
+        Call append_tier(sb_number, arr(4), "五等奖")
+        Call append_tier(sb_number, arr(5), "六等奖")
+        Call append_tier(sb_number, arr(6), "七等奖")
+        Call append_tier(sb_number, arr(7), "八等奖")
 
         ' Trim drops the newline left by the last AppendLine.
         TextBox_jieGuo.Text = sb_number.ToString.Trim
@@ -178,7 +178,7 @@ Public Class Form_ZhongJianChaXun
     ''' This empties arr1 while appending its entries. The tier counts must therefore be written
     ''' before these calls.
     ''' </summary>
-    Private Sub abc(ByRef sb1 As System.Text.StringBuilder, ByRef arr1 As ArrayList, ByVal title As String)
+    Private Sub append_tier(ByRef sb1 As System.Text.StringBuilder, ByRef arr1 As ArrayList, ByVal title As String)
         If arr1.Count > 0 Then
             sb1.AppendLine(title)
             While arr1.Count > 0
