@@ -217,18 +217,18 @@ Public Class Form_ZhongJianChaXun
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
 
         If opendialog.ShowDialog = Windows.Forms.DialogResult.OK Then
-            Dim bw As IO.FileStream
-            bw = IO.File.Open(opendialog.FileName, IO.FileMode.Open)
+            Dim fs As IO.FileStream
+            fs = IO.File.Open(opendialog.FileName, IO.FileMode.Open)
 
             Dim t As Date = Now
             Dim arrNum As New ArrayList
             Dim str_one As String = ""
             Dim num_one As Short = 0
-            Dim fileLength As Integer = bw.Length
+            Dim fileLength As Integer = fs.Length
             ' Reads the byte format written by Button4. A 0 byte closes one entry, and each number
             ' is padded to two digits, for example 7 becomes "07".
             For i As Integer = 1 To fileLength
-                Dim block As Byte = bw.ReadByte
+                Dim block As Byte = fs.ReadByte
                 If block = 0 Then
                     arrNum.Add(str_one.Trim)
                     str_one = ""
@@ -245,7 +245,7 @@ Public Class Form_ZhongJianChaXun
             Dim t1 As Date = Now
             MessageBox.Show(arrNum.Count)
             MessageBox.Show(t & vbCr & t1)
-            bw.Close()
+            fs.Close()
         End If
     End Sub
 End Class
