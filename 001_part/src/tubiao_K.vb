@@ -211,27 +211,27 @@ Public Class tubiao_K
 
             Case 8
                 ' Same as case 7, for even numbers.
-                Dim blil As Integer = 0
+                Dim lianma As Integer = 0
                 For Each zm As String In ball
                     If Val(zm) Mod 2 = 0 Then
-                        blil += 1
-                        If blil > 1 Then
+                        lianma += 1
+                        If lianma > 1 Then
                             vali += 1
                         End If
                     Else
-                        blil = 0
+                        lianma = 0
                     End If
 
                 Next
                 If blue Then
                     For Each zm As String In bluball
                         If Val(zm) Mod 2 = 0 Then
-                            blil += 1
-                            If blil > 1 Then
+                            lianma += 1
+                            If lianma > 1 Then
                                 vali += 1
                             End If
                         Else
-                            blil = 0
+                            lianma = 0
                         End If
 
                     Next
