@@ -509,7 +509,7 @@ Public Class tubiao_K
     End Function
 
     Public Sub qxline(ByVal pb As PictureBox, ByVal dg As DataGridView, ByVal y As Integer)
-        Dim penRed As New Pen(Color.Black, 2)
+        Dim penBlack As New Pen(Color.Black, 2)
         Dim pengray As New Pen(Color.Gray, 1)
         Dim penLine As New Pen(Color.Gray, 1)
         Dim fontSmall As New Font("宋体", 8)
@@ -561,10 +561,10 @@ Public Class tubiao_K
             huoshu = 8
         End If
         myg.DrawString(qushi, fontbig, brRed, pb.Width \ 2 - 100, 10)
-        myg.DrawLine(penRed, 50, pb.Height - 40, pb.Width - 45, pb.Height - 40)
-        myg.DrawLine(penRed, 50, pb.Height - 40, 50, 40)
-        myg.DrawLine(penRed, pb.Width - 50, pb.Height - 40, pb.Width - 50, 35)
-        myg.DrawLine(penRed, 50, 40, pb.Width - 45, 40)
+        myg.DrawLine(penBlack, 50, pb.Height - 40, pb.Width - 45, pb.Height - 40)
+        myg.DrawLine(penBlack, 50, pb.Height - 40, 50, 40)
+        myg.DrawLine(penBlack, pb.Width - 50, pb.Height - 40, pb.Width - 50, 35)
+        myg.DrawLine(penBlack, 50, 40, pb.Width - 45, 40)
         ' Widening the range by one at each end keeps the highest and lowest points inside the
         ' frame. Because the top always grows by one, the divisor below is never zero, even when
         ' every value is the same.
@@ -577,7 +577,7 @@ Public Class tubiao_K
             ' maxcolum starts at 0 and counts the ticks drawn; each tick sits one interval above
             ' the previous. Example: a box 317 high leaves 237 px, and a spread of 20 at step 2
             ' gives 10 intervals of 23.7 px.
-            myg.DrawLine(penRed, 50, CInt(pb.Height - 40 - ((pb.Height - 80) / ((line(line.Length - 1) - line(0)) / huoshu) * maxcolum)), 45, CInt(pb.Height - 40 - ((pb.Height - 80) / ((line(line.Length - 1) - line(0)) / huoshu) * maxcolum)))
+            myg.DrawLine(penBlack, 50, CInt(pb.Height - 40 - ((pb.Height - 80) / ((line(line.Length - 1) - line(0)) / huoshu) * maxcolum)), 45, CInt(pb.Height - 40 - ((pb.Height - 80) / ((line(line.Length - 1) - line(0)) / huoshu) * maxcolum)))
             For j As Integer = 50 To pb.Width - 55 Step 6
                 myg.DrawLine(pengray, j, CInt(pb.Height - 40 - ((pb.Height - 80) / ((line(line.Length - 1) - line(0)) / huoshu) * maxcolum)), j + 3, CInt(pb.Height - 40 - ((pb.Height - 80) / ((line(line.Length - 1) - line(0)) / huoshu) * maxcolum)))
             Next
@@ -590,7 +590,7 @@ Public Class tubiao_K
             If i Mod Math.Max(1, CInt(dg.Rows.Count / ((pb.Width - 100) / 60))) = 0 Then
                 Dim s1 As String = Mid(dg.Rows(i).Cells(0).Value, 3, 7)
                 myg.DrawString(s1, fontSmall, brRed, CInt((pb.Width - 100) / (dg.Rows.Count) * i + 35), pb.Height - 30)
-                myg.DrawLine(penRed, CInt((pb.Width - 100) / (dg.Rows.Count) * i + 50), pb.Height - 40, CInt((pb.Width - 100) / (dg.Rows.Count) * i + 50), pb.Height - 32)
+                myg.DrawLine(penBlack, CInt((pb.Width - 100) / (dg.Rows.Count) * i + 50), pb.Height - 40, CInt((pb.Width - 100) / (dg.Rows.Count) * i + 50), pb.Height - 32)
                 For m As Integer = 40 To pb.Height - 45 Step 6
                     myg.DrawLine(pengray, CInt((pb.Width - 100) / (dg.Rows.Count) * i + 50), m, CInt((pb.Width - 100) / (dg.Rows.Count) * i + 50), m + 3)
                 Next
@@ -618,7 +618,7 @@ Public Class tubiao_K
                 myg.DrawLine(Pens.Blue, CInt((pb.Width - 100) / (dg.Rows.Count) * i + 50), CInt(pb.Height - 40 - ((pb.Height - 80) / (line(line.Length - 1) - line(0))) * (dg.Item(y, i).Value - line(0))), CInt((pb.Width - 100) / (dg.Rows.Count) * (i + 1) + 50), CInt(pb.Height - 40 - ((pb.Height - 80) / (line(line.Length - 1) - line(0))) * (dg.Item(y, i + 1).Value - line(0))))
             End If
         Next
-        myg.Dispose() : penRed.Dispose() : pengray.Dispose() : penLine.Dispose() : brRed.Dispose() : fontSmall.Dispose() : fontbig.Dispose()
+        myg.Dispose() : penBlack.Dispose() : pengray.Dispose() : penLine.Dispose() : brRed.Dispose() : fontSmall.Dispose() : fontbig.Dispose()
 
     End Sub
 
