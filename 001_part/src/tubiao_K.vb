@@ -513,7 +513,7 @@ Public Class tubiao_K
         Dim pengray As New Pen(Color.Gray, 1)
         Dim penLine As New Pen(Color.Gray, 1)
         Dim fontSmall As New Font("宋体", 8)
-        Dim brRed As New SolidBrush(Color.Green)
+        Dim brLabel As New SolidBrush(Color.Green)
         Dim fontbig As New Font("宋体", 12)
         Dim maxcolum As Integer
         Dim huoshu As Integer
@@ -560,7 +560,7 @@ Public Class tubiao_K
         Else
             huoshu = 8
         End If
-        myg.DrawString(qushi, fontbig, brRed, pb.Width \ 2 - 100, 10)
+        myg.DrawString(qushi, fontbig, brLabel, pb.Width \ 2 - 100, 10)
         myg.DrawLine(penBlack, 50, pb.Height - 40, pb.Width - 45, pb.Height - 40)
         myg.DrawLine(penBlack, 50, pb.Height - 40, 50, 40)
         myg.DrawLine(penBlack, pb.Width - 50, pb.Height - 40, pb.Width - 50, 35)
@@ -581,7 +581,7 @@ Public Class tubiao_K
             For j As Integer = 50 To pb.Width - 55 Step 6
                 myg.DrawLine(pengray, j, CInt(pb.Height - 40 - ((pb.Height - 80) / ((line(line.Length - 1) - line(0)) / huoshu) * maxcolum)), j + 3, CInt(pb.Height - 40 - ((pb.Height - 80) / ((line(line.Length - 1) - line(0)) / huoshu) * maxcolum)))
             Next
-            myg.DrawString(i, fontSmall, brRed, 30, CInt(pb.Height - 45 - ((pb.Height - 80) / ((line(line.Length - 1) - line(0)) / huoshu) * maxcolum)))
+            myg.DrawString(i, fontSmall, brLabel, 30, CInt(pb.Height - 45 - ((pb.Height - 80) / ((line(line.Length - 1) - line(0)) / huoshu) * maxcolum)))
             maxcolum += 1
         Next
         For i = 0 To dg.Rows.Count - 1
@@ -589,7 +589,7 @@ Public Class tubiao_K
             ' 100 draws label every 8th. Math.Max keeps the step at least 1 so Mod never gets 0.
             If i Mod Math.Max(1, CInt(dg.Rows.Count / ((pb.Width - 100) / 60))) = 0 Then
                 Dim s1 As String = Mid(dg.Rows(i).Cells(0).Value, 3, 7)
-                myg.DrawString(s1, fontSmall, brRed, CInt((pb.Width - 100) / (dg.Rows.Count) * i + 35), pb.Height - 30)
+                myg.DrawString(s1, fontSmall, brLabel, CInt((pb.Width - 100) / (dg.Rows.Count) * i + 35), pb.Height - 30)
                 myg.DrawLine(penBlack, CInt((pb.Width - 100) / (dg.Rows.Count) * i + 50), pb.Height - 40, CInt((pb.Width - 100) / (dg.Rows.Count) * i + 50), pb.Height - 32)
                 For m As Integer = 40 To pb.Height - 45 Step 6
                     myg.DrawLine(pengray, CInt((pb.Width - 100) / (dg.Rows.Count) * i + 50), m, CInt((pb.Width - 100) / (dg.Rows.Count) * i + 50), m + 3)
@@ -597,28 +597,28 @@ Public Class tubiao_K
             Else
                 myg.DrawLine(pengray, CInt((pb.Width - 100) / (dg.Rows.Count) * i) + 50, pb.Height - 40, CInt((pb.Width - 100) / (dg.Rows.Count) * i) + 50, pb.Height - 35)
             End If
-            ' Colours cycle every three points; brRed is reused for the value labels and dots.
-            penLine.Dispose() : brRed.Dispose()
+            ' Colours cycle every three points; brLabel is reused for the value labels and dots.
+            penLine.Dispose() : brLabel.Dispose()
             Select Case (i Mod 3)
                 Case 0
                     penLine = New Pen(Color.Red, 1)
-                    brRed = New SolidBrush(Color.Red)
+                    brLabel = New SolidBrush(Color.Red)
                 Case 1
                     penLine = New Pen(Color.Blue, 1)
-                    brRed = New SolidBrush(Color.Blue)
+                    brLabel = New SolidBrush(Color.Blue)
                 Case 2
                     penLine = New Pen(Color.Green, 1)
-                    brRed = New SolidBrush(Color.Green)
+                    brLabel = New SolidBrush(Color.Green)
             End Select
             ' Each pass marks and labels the next point and joins it to this one, so the last row
             ' draws nothing here.
             If i < dg.Rows.Count - 1 Then
-                myg.DrawString(CStr(dg.Item(y, i + 1).Value), fontSmall, brRed, CInt((pb.Width - 100) / (dg.Rows.Count) * (i + 1) + 50) - 6, CInt(pb.Height - 40 - ((pb.Height - 80) / (line(line.Length - 1) - line(0))) * (dg.Item(y, i + 1).Value - line(0))) - 14)
-                myg.FillRectangle(brRed, CInt((pb.Width - 100) / (dg.Rows.Count) * (i + 1) + 50) - 2, CInt(pb.Height - 40 - ((pb.Height - 80) / (line(line.Length - 1) - line(0))) * (dg.Item(y, i + 1).Value - line(0))) - 2, 4, 4)
+                myg.DrawString(CStr(dg.Item(y, i + 1).Value), fontSmall, brLabel, CInt((pb.Width - 100) / (dg.Rows.Count) * (i + 1) + 50) - 6, CInt(pb.Height - 40 - ((pb.Height - 80) / (line(line.Length - 1) - line(0))) * (dg.Item(y, i + 1).Value - line(0))) - 14)
+                myg.FillRectangle(brLabel, CInt((pb.Width - 100) / (dg.Rows.Count) * (i + 1) + 50) - 2, CInt(pb.Height - 40 - ((pb.Height - 80) / (line(line.Length - 1) - line(0))) * (dg.Item(y, i + 1).Value - line(0))) - 2, 4, 4)
                 myg.DrawLine(Pens.Blue, CInt((pb.Width - 100) / (dg.Rows.Count) * i + 50), CInt(pb.Height - 40 - ((pb.Height - 80) / (line(line.Length - 1) - line(0))) * (dg.Item(y, i).Value - line(0))), CInt((pb.Width - 100) / (dg.Rows.Count) * (i + 1) + 50), CInt(pb.Height - 40 - ((pb.Height - 80) / (line(line.Length - 1) - line(0))) * (dg.Item(y, i + 1).Value - line(0))))
             End If
         Next
-        myg.Dispose() : penBlack.Dispose() : pengray.Dispose() : penLine.Dispose() : brRed.Dispose() : fontSmall.Dispose() : fontbig.Dispose()
+        myg.Dispose() : penBlack.Dispose() : pengray.Dispose() : penLine.Dispose() : brLabel.Dispose() : fontSmall.Dispose() : fontbig.Dispose()
 
     End Sub
 
