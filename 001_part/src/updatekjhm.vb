@@ -51,7 +51,7 @@ Public Class updatekjhm
         Dim sNotInQuery As String
         Dim sInQuery As String
         Dim myReader As OleDbDataReader
-        Dim Tmp As Array
+        Dim red_nos As Array
         sSqlQuery = "select sqh from skj where sqh=?"
         cmd = New OleDbCommand(sSqlQuery, redblue.conn)
         cmd.Parameters.AddWithValue("@sqh", kjqh.Text)
@@ -66,18 +66,18 @@ Public Class updatekjhm
             strRQuery = ""
             ' Only the outer spaces are trimmed, so a double space inside leaves an empty item.
             ' That item fails IsNumeric and rejects the input, as does an empty field.
-            Tmp = Split(Trim(redball.Text), " ")       '定义要使用 Split 函数的字符串,格式：00 11 22 11 22 
-            For i As Integer = 0 To Tmp.Length - 1
+            red_nos = Split(Trim(redball.Text), " ")       '定义要使用 Split 函数的字符串,格式：00 11 22 11 22 
+            For i As Integer = 0 To red_nos.Length - 1
                 ' Or does not short-circuit, but Val gives 0 for text that is not a number, so
                 ' this test does not throw.
-                If Not IsNumeric(Tmp(i)) Or Val(Tmp(i)) < 1 Or Val(Tmp(i)) > 35 Then
+                If Not IsNumeric(red_nos(i)) Or Val(red_nos(i)) < 1 Or Val(red_nos(i)) > 35 Then
                     MsgBox("你输入的前区号码不正确!!!请查正!!", MsgBoxStyle.Information, "系统提示")
                     Exit Sub
                 End If
                 If i = 0 Then
-                    strRQuery = "'" & Tmp(i) & "'"
+                    strRQuery = "'" & red_nos(i) & "'"
                 Else
-                    strRQuery = strRQuery & "," & "'" & Tmp(i) & "'"
+                    strRQuery = strRQuery & "," & "'" & red_nos(i) & "'"
                 End If
             Next
             sSqlQuery = "insert into skj(sqh,redballkj,blueballkj)values(?,?,?)"
@@ -105,7 +105,7 @@ Public Class updatekjhm
         Dim cmd As OleDbCommand
         Dim sSqlQuery As String
         Dim myReader As OleDbDataReader
-        Dim Tmp As Array
+        Dim red_nos As Array
         sSqlQuery = "select sqh from skj where sqh=?"
         cmd = New OleDbCommand(sSqlQuery, redblue.conn)
         cmd.Parameters.AddWithValue("@sqh", kjqh.Text)
@@ -115,9 +115,9 @@ Public Class updatekjhm
             MessageBox.Show("本期数据还没有添加！！！", "系统提示", MessageBoxButtons.OK, MessageBoxIcon.Warning)
         Else
             myReader.Close()
-            Tmp = Split(Trim(redball.Text), " ")       '定义要使用 Split 函数的字符串,格式：00 11 22 11 22 
-            For i As Integer = 0 To Tmp.Length - 1
-                If Not IsNumeric(Tmp(i)) Or Val(Tmp(i)) < 1 Or Val(Tmp(i)) > 35 Then
+            red_nos = Split(Trim(redball.Text), " ")       '定义要使用 Split 函数的字符串,格式：00 11 22 11 22 
+            For i As Integer = 0 To red_nos.Length - 1
+                If Not IsNumeric(red_nos(i)) Or Val(red_nos(i)) < 1 Or Val(red_nos(i)) > 35 Then
                     MsgBox("你输入的开奖前区号码不正确!!!请查正!!", MsgBoxStyle.Information, "系统提示")
                     Exit Sub
                 End If
