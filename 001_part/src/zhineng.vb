@@ -62,24 +62,24 @@ Public Class zhineng
             ' separator makes part 1 throw into the outer handler.
             Dim zhineng_array As Array = xml.Split("|+-".ToCharArray)
 
-            Dim cccc As CheckBox
-            For Each cccc In p_red.Controls
+            Dim ckbox As CheckBox
+            For Each ckbox In p_red.Controls
                 ' Matching is by substring, so a box is ticked when its text appears anywhere in
                 ' the part.
-                If zhineng_array(0).ToString.IndexOf(cccc.Text) <> -1 Then
-                    cccc.Checked = True
-                    cccc.Enabled = True
+                If zhineng_array(0).ToString.IndexOf(ckbox.Text) <> -1 Then
+                    ckbox.Checked = True
+                    ckbox.Enabled = True
                 Else
-                    cccc.Checked = False
+                    ckbox.Checked = False
                 End If
 
             Next
-            For Each cccc In p_blue.Controls
-                If zhineng_array(1).ToString.IndexOf(cccc.Text) <> -1 Then
-                    cccc.Checked = True
-                    cccc.Enabled = True
+            For Each ckbox In p_blue.Controls
+                If zhineng_array(1).ToString.IndexOf(ckbox.Text) <> -1 Then
+                    ckbox.Checked = True
+                    ckbox.Enabled = True
                 Else
-                    cccc.Checked = False
+                    ckbox.Checked = False
                 End If
             Next
 
