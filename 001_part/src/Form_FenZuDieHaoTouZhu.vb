@@ -29,7 +29,7 @@ Public Class Form_FenZuDieHaoTouZhu
             End If
             redball.Left = 27 * (j - 1)
             redball.Top = 3 + 27 * k
-            redball.Font = New Font("宋体", 9 + 0, FontStyle.Regular, GraphicsUnit.Point, CType(134, Byte))
+            redball.Font = New Font("宋体", 9, FontStyle.Regular, GraphicsUnit.Point, CType(134, Byte))
             redball.TextAlign = ContentAlignment.MiddleCenter
             redball.Appearance = Appearance.Button
             redball.Size = New System.Drawing.Size(25, 24)
@@ -49,7 +49,7 @@ Public Class Form_FenZuDieHaoTouZhu
         If sender.checked Then
             ' The "r" name prefix set in redball marks a front-area box; any other prefix is
             ' coloured as a back-area box.
-            If DirectCast(sender, System.Windows.Forms.CheckBox).Name.ToString().IndexOf("r") = 0 Then
+            If DirectCast(sender, System.Windows.Forms.CheckBox).Name.IndexOf("r") = 0 Then
                 'red
                 sender.ForeColor = Color.Red
             Else
@@ -109,7 +109,7 @@ Public Class Form_FenZuDieHaoTouZhu
         class_selectno.fun_luru(TextBox_redball_input, Panel_redball)
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_add.Click
+    Private Sub Button_add_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_add.Click
         If fun_get_selectNo() <> "" Then
             ListBox1.Items.Add(fun_get_selectNo())
             ' Adding does not change the selection, so the handler is called directly to refresh

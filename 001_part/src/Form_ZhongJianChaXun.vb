@@ -162,14 +162,14 @@ Public Class Form_ZhongJianChaXun
         sb_number.AppendLine("七等奖：" & arr(6).Count.ToString & "注")
         sb_number.AppendLine("八等奖：" & arr(7).Count.ToString & "注")
         sb_number.AppendLine("中奖详细：")
-        Call abc(sb_number, arr(0), "一等奖")
-        Call abc(sb_number, arr(1), "二等奖")
-        Call abc(sb_number, arr(2), "三等奖")
-        Call abc(sb_number, arr(3), "四等奖")
-        Call abc(sb_number, arr(4), "五等奖")
-        Call abc(sb_number, arr(5), "六等奖")
-        Call abc(sb_number, arr(6), "七等奖")
-        Call abc(sb_number, arr(7), "八等奖")
+        Call append_tier(sb_number, arr(0), "一等奖")
+        Call append_tier(sb_number, arr(1), "二等奖")
+        Call append_tier(sb_number, arr(2), "三等奖")
+        Call append_tier(sb_number, arr(3), "四等奖")
+        Call append_tier(sb_number, arr(4), "五等奖")
+        Call append_tier(sb_number, arr(5), "六等奖")
+        Call append_tier(sb_number, arr(6), "七等奖")
+        Call append_tier(sb_number, arr(7), "八等奖")
 
         ' Trim drops the newline left by the last AppendLine.
         TextBox_jieGuo.Text = sb_number.ToString.Trim
@@ -178,7 +178,7 @@ Public Class Form_ZhongJianChaXun
     ''' This empties arr1 while appending its entries. The tier counts must therefore be written
     ''' before these calls.
     ''' </summary>
-    Private Sub abc(ByRef sb1 As System.Text.StringBuilder, ByRef arr1 As ArrayList, ByVal title As String)
+    Private Sub append_tier(ByRef sb1 As System.Text.StringBuilder, ByRef arr1 As ArrayList, ByVal title As String)
         If arr1.Count > 0 Then
             sb1.AppendLine(title)
             While arr1.Count > 0
@@ -217,18 +217,18 @@ Public Class Form_ZhongJianChaXun
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
 
         If opendialog.ShowDialog = Windows.Forms.DialogResult.OK Then
-            Dim bw As IO.FileStream
-            bw = IO.File.Open(opendialog.FileName, IO.FileMode.Open)
+            Dim fs As IO.FileStream
+            fs = IO.File.Open(opendialog.FileName, IO.FileMode.Open)
 
             Dim t As Date = Now
             Dim arrNum As New ArrayList
             Dim str_one As String = ""
             Dim num_one As Short = 0
-            Dim fileLength As Integer = bw.Length
+            Dim fileLength As Integer = fs.Length
             ' Reads the byte format written by Button4. A 0 byte closes one entry, and each number
             ' is padded to two digits, for example 7 becomes "07".
             For i As Integer = 1 To fileLength
-                Dim block As Byte = bw.ReadByte
+                Dim block As Byte = fs.ReadByte
                 If block = 0 Then
                     arrNum.Add(str_one.Trim)
                     str_one = ""
@@ -245,7 +245,7 @@ Public Class Form_ZhongJianChaXun
             Dim t1 As Date = Now
             MessageBox.Show(arrNum.Count)
             MessageBox.Show(t & vbCr & t1)
-            bw.Close()
+            fs.Close()
         End If
     End Sub
 End Class
