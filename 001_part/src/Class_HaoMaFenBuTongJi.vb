@@ -7,35 +7,35 @@ Public Class Class_HaoMaFenBuTongJi
 
 
         Dim arrs() As String
-        Dim ts001 As ArrayList
+        Dim nos As ArrayList
         Dim num As Short
 
-        Dim ts(35) As Integer
-        Dim ts001f(12) As Integer
-        Dim count001 As Integer
-        Dim bVal As Boolean = False
-        Dim bVal001 As Boolean = False
-        Dim count As Integer
+        Dim front_counts(35) As Integer
+        Dim back_counts(12) As Integer
+        Dim back_total As Integer
+        Dim has_front As Boolean = False
+        Dim has_back As Boolean = False
+        Dim front_total As Integer
         For Each str_line As String In arrList
             '前区
             arrs = str_line.Split("-+|".ToCharArray())
 
-            ts001 = get_nos(arrs(0))
-            For Each str_num As String In ts001
+            nos = get_nos(arrs(0))
+            For Each str_num As String In nos
                 If Short.TryParse(str_num, num) Then
-                    ts(num - 1) = ts(num - 1) + 1
-                    count = count + 1
-                    bVal = True
+                    front_counts(num - 1) = front_counts(num - 1) + 1
+                    front_total = front_total + 1
+                    has_front = True
                 End If
             Next
 
             If arrs.Length > 1 Then
-                ts001 = get_nos(arrs(1).Replace(",", " "))
-                For Each str_num As String In ts001
+                nos = get_nos(arrs(1).Replace(",", " "))
+                For Each str_num As String In nos
                     If Short.TryParse(str_num, num) Then
-                        ts001f(num - 1) = ts001f(num - 1) + 1
-                        count001 = count001 + 1
-                        bVal001 = True
+                        back_counts(num - 1) = back_counts(num - 1) + 1
+                        back_total = back_total + 1
+                        has_back = True
                     End If
                 Next
 
@@ -46,19 +46,19 @@ Public Class Class_HaoMaFenBuTongJi
         ' The flags print a section only when its count is nonzero, so the rate never divides by
         ' zero. The rate is a share of all numbers in that section: 50 front numbers with one seen
         ' 10 times gives 20.00%.
-        If bVal Then
+        If has_front Then
             sb.AppendLine("前区号码：")
             For i As Short = 0 To 34
-                If ts(i) > 0 Then
-                    sb.AppendLine(String.Format("  {0}   出现{1,10:G}次，出现率{2,2:F}%", Format(i + 1, "00"), ts(i), (ts(i) * 100) / count))
+                If front_counts(i) > 0 Then
+                    sb.AppendLine(String.Format("  {0}   出现{1,10:G}次，出现率{2,2:F}%", Format(i + 1, "00"), front_counts(i), (front_counts(i) * 100) / front_total))
                 End If
             Next
         End If
-        If bVal001 Then
+        If has_back Then
             sb.AppendLine("后区号码：")
             For i As Short = 0 To 11
-                If ts001f(i) > 0 Then
-                    sb.AppendLine(String.Format("  {0}   出现{1,10:G}次，出现率{2,2:F}%", Format(i + 1, "00"), ts001f(i), (ts001f(i) * 100) / count001))
+                If back_counts(i) > 0 Then
+                    sb.AppendLine(String.Format("  {0}   出现{1,10:G}次，出现率{2,2:F}%", Format(i + 1, "00"), back_counts(i), (back_counts(i) * 100) / back_total))
                 End If
             Next
         End If
