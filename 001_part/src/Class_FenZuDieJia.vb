@@ -1,5 +1,5 @@
 Public Class Class_FenZuDieJia
-    Dim x As New ArrayList
+    Dim rule_nos As New ArrayList
     Dim max As New ArrayList
     Dim min As New ArrayList
     Dim get_array As New ArrayList
@@ -12,17 +12,17 @@ Public Class Class_FenZuDieJia
     Dim count As Integer
     Dim rule_idx As Integer
     ''' <summary>
-    ''' Each rule in str1 reads "numbers:min-max" and rules are joined by ";"; a rule without ":" or
+    ''' Each rule in rules reads "numbers:min-max" and rules are joined by ";"; a rule without ":" or
     ''' "-" throws. Only ticked, enabled boxes supply the candidate numbers.
     ''' </summary>
-    Public Function build(ByVal panel1 As Panel, ByVal str1 As String) As ArrayList
+    Public Function build(ByVal panel1 As Panel, ByVal rules As String) As ArrayList
         '获取生成规则
-        Dim strs As Array = str1.Split(";")
+        Dim strs As Array = rules.Split(";")
         Dim col As New Collection
         Dim chk As CheckBox
         Dim i2 As Short = 0
         For i2 = 0 To strs.Length - 1
-            x.Add(Split(strs(i2), ":")(0).Trim)
+            rule_nos.Add(Split(strs(i2), ":")(0).Trim)
             max.Add(Val(Split(Split(strs(i2), ":")(1), "-")(1).Trim))
             min.Add(Val(Split(Split(strs(i2), ":")(1), "-")(0).Trim))
         Next
@@ -55,12 +55,12 @@ Public Class Class_FenZuDieJia
             If k > 1 Then
                 zhmunb(i - 1, k - 1, b)
             Else
-                For rule_idx = 0 To x.Count - 1
+                For rule_idx = 0 To rule_nos.Count - 1
                     sb.Remove(0, sb.Length)
                     count = 0
                     For j = 1 To 5
                         sb.Append(cur_nos(j) & " ")
-                        If x(rule_idx).IndexOf(cur_nos(j)) <> -1 Then
+                        If rule_nos(rule_idx).IndexOf(cur_nos(j)) <> -1 Then
                             count = count + 1
                         End If
                     Next
