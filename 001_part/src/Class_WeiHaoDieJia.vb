@@ -3,49 +3,49 @@
 ''' each group's pick count within its min-max range.
 ''' </summary>
 Public Class Class_WeiHaoDieJia
-    Public Function build(ByVal panel1 As Panel, ByVal str1 As String) As ArrayList
+    Public Function build(ByVal panel1 As Panel, ByVal rules As String) As ArrayList
         Dim datas As New ArrayList
-        Dim j_dates As New ArrayList
+        Dim other_nos As New ArrayList
 
         ' Each ";" segment must be "digits:min-max", for example "37:1-2"; a segment without ":"
         ' or "-" throws on the index that follows.
-        Dim arr1 As String() = str1.Split(";")
-        Dim arr2(arr1.Length - 1) As ArrayList
-        Dim arr3(arr1.Length - 1) As Short
-        Dim arr4(arr1.Length - 1) As Short
-        Dim arr10(arr1.Length - 1) As Short
+        Dim rule_texts As String() = rules.Split(";")
+        Dim zu_nos(rule_texts.Length - 1) As ArrayList
+        Dim mins(rule_texts.Length - 1) As Short
+        Dim maxs(rule_texts.Length - 1) As Short
+        Dim zu_counts(rule_texts.Length - 1) As Short
 
 
-        Dim arr5(arr1.Length - 1) As Short
+        Dim zu_indexes(rule_texts.Length - 1) As Short
         '红球最大值
-        Dim value1 As Short = 5
+        Dim max_other As Short = 5
         '红球最小值
-        Dim value2 As Short = 5
+        Dim min_other As Short = 5
 
         For Each c As CheckBox In panel1.Controls
-            If c.Enabled And c.Checked Then j_dates.Add(c.Text.Trim())
+            If c.Enabled And c.Checked Then other_nos.Add(c.Text.Trim())
         Next
 
         ' Snapshot of all checked numbers taken before fun_get_nos removes group members from
-        ' j_dates, so membership tests still see the full pick.
-        Dim arr_other As String() = j_dates.ToArray(Type.GetType("System.String"))
+        ' other_nos, so membership tests still see the full pick.
+        Dim checked_nos As String() = other_nos.ToArray(Type.GetType("System.String"))
 
-        For a As Short = 0 To arr2.Length - 1
-            Dim arr9 As String() = arr1(a).Split(":")
-            arr2(a) = fun_get_nos(arr9(0), j_dates, arr_other)
-            Dim arr8 As String() = arr9(1).Split("-")
-            arr3(a) = CInt(arr8(0))
-            arr4(a) = CInt(arr8(1))
+        For a As Short = 0 To zu_nos.Length - 1
+            Dim rule_parts As String() = rule_texts(a).Split(":")
+            zu_nos(a) = fun_get_nos(rule_parts(0), other_nos, checked_nos)
+            Dim range_parts As String() = rule_parts(1).Split("-")
+            mins(a) = CInt(range_parts(0))
+            maxs(a) = CInt(range_parts(1))
 
-            ' Example: groups 1-2 and 0-1 give value1 = 5-1 = 4 (most "other" numbers) and value2
-            ' = 5-3 = 2 (fewest); value2 can go negative.
-            value1 = value1 - arr3(a)
-            value2 = value2 - arr4(a)
+            ' Example: groups 1-2 and 0-1 give max_other = 5-1 = 4 (most "other" numbers) and min_other
+            ' = 5-3 = 2 (fewest); min_other can go negative.
+            max_other = max_other - mins(a)
+            min_other = min_other - maxs(a)
 
-            arr5(a) = -1
+            zu_indexes(a) = -1
         Next
 
-        getdate(datas, j_dates, arr2, value1, value2, -1, -1, arr5, arr4, arr3, 0, arr10, "")
+        getdate(datas, other_nos, zu_nos, max_other, min_other, -1, -1, zu_indexes, maxs, mins, 0, zu_counts, "")
         Return datas
 
     End Function
@@ -65,96 +65,93 @@ Public Class Class_WeiHaoDieJia
     Public Sub getdate(ByRef arr_value As ArrayList, ByRef arr_other As ArrayList, ByRef arr_zu() As ArrayList, ByVal max_other As Short, ByVal min_other As Short, ByVal _index_other As Short, ByVal _index_zu As Short, ByVal _index_zus() As Short, ByVal maxs() As Short, ByVal mins() As Short, ByVal _count As Short, ByVal _count_zu() As Short, ByVal _nos As String)
         ' Arrays are reference types, so index_nos and zhushu are the same arrays at every
         ' recursion level; resets and restores below change the caller's state too.
-        Dim j1 As Short = _index_other '当前其他号码索引
-        Dim j2 As Short = _index_zu '当前指定号码索引
-        Dim j3() As Short = _index_zus '各组当前索引
         '获取组内索引
-        Dim str1 As String = _nos '号码字符串
-        Dim j5 As Short = _count
+        Dim nos As String = _nos '号码字符串
+        Dim count As Short = _count
         Dim index_nos() As Short = _index_zus '各组内索引
         Dim zhushu() As Short = _count_zu '组内注数
         '主部分
-        If j1 < arr_other.Count Then
-            If j2 < 0 Then
-                ' j1 = -1 on the first call means no other number has been added yet.
-                If j1 >= 0 Then
-                    str1 = str1 & arr_other(j1).ToString & " "
-                    j5 = j5 + 1
+        If _index_other < arr_other.Count Then
+            If _index_zu < 0 Then
+                ' _index_other = -1 on the first call means no other number has been added yet.
+                If _index_other >= 0 Then
+                    nos = nos & arr_other(_index_other).ToString & " "
+                    count = count + 1
                 End If
-                If j5 < max_other Then
-                    ' Starting after j1 keeps others in ascending index order, so no number
+                If count < max_other Then
+                    ' Starting after _index_other keeps others in ascending index order, so no number
                     ' repeats and no combination appears twice.
-                    For y As Short = j1 + 1 To arr_other.Count - 1
+                    For y As Short = _index_other + 1 To arr_other.Count - 1
                         fun_arr_reset(zhushu, 0)
                         fun_arr_reset(index_nos, -1)
-                        getdate(arr_value, arr_other, arr_zu, max_other, min_other, y, j2, index_nos, maxs, mins, j5, zhushu, str1)
+                        getdate(arr_value, arr_other, arr_zu, max_other, min_other, y, _index_zu, index_nos, maxs, mins, count, zhushu, nos)
                     Next
                 End If
                 ' Once the other count is in range, group selection starts at group 0.
-                If j5 >= min_other And j5 <= max_other Then
+                If count >= min_other And count <= max_other Then
                     fun_arr_reset(zhushu, 0)
                     fun_arr_reset(index_nos, -1)
-                    getdate(arr_value, arr_other, arr_zu, max_other, min_other, j1, 0, index_nos, maxs, mins, j5, zhushu, str1)
+                    getdate(arr_value, arr_other, arr_zu, max_other, min_other, _index_other, 0, index_nos, maxs, mins, count, zhushu, nos)
                 End If
 
             Else
-                ' j2 + 1 steps past the last group, which ends this branch.
-                If j2 >= index_nos.Length Then Return
-                If index_nos(j2) >= 0 Then
-                    str1 = str1 & arr_zu(j2)(index_nos(j2)) & " "
-                    zhushu(j2) = zhushu(j2) + 1
-                    j5 = j5 + 1
+                ' _index_zu + 1 steps past the last group, which ends this branch.
+                If _index_zu >= index_nos.Length Then Return
+                If index_nos(_index_zu) >= 0 Then
+                    nos = nos & arr_zu(_index_zu)(index_nos(_index_zu)) & " "
+                    zhushu(_index_zu) = zhushu(_index_zu) + 1
+                    count = count + 1
                 End If
-                If zhushu(j2) >= mins(j2) And j2 < arr_zu.Length Then '在这个组内如果选择的个数大于其最小数
+                If zhushu(_index_zu) >= mins(_index_zu) And _index_zu < arr_zu.Length Then '在这个组内如果选择的个数大于其最小数
                     ' The deeper call changes the shared counts, so this group's count is restored
                     ' afterwards.
-                    Dim getCount As Short = zhushu(j2)
-                    getdate(arr_value, arr_other, arr_zu, max_other, min_other, j1, j2 + 1, index_nos, maxs, mins, j5, zhushu, str1)
-                    zhushu(j2) = getCount
+                    Dim saved_count As Short = zhushu(_index_zu)
+                    getdate(arr_value, arr_other, arr_zu, max_other, min_other, _index_other, _index_zu + 1, index_nos, maxs, mins, count, zhushu, nos)
+                    zhushu(_index_zu) = saved_count
                 End If
 
-                If zhushu(j2) < maxs(j2) Then
+                If zhushu(_index_zu) < maxs(_index_zu) Then
                     ' Picks within a group also ascend from the current index to avoid repeats.
-                    For x As Short = index_nos(j2) + 1 To arr_zu(j2).Count - 1
-                        Dim get_index_mos As Short = index_nos(j2)
-                        Dim get_index_moy As Short = zhushu(j2)
-                        index_nos(j2) = x
-                        getdate(arr_value, arr_other, arr_zu, max_other, min_other, j1, j2, index_nos, maxs, mins, j5, zhushu, str1)
-                        index_nos(j2) = get_index_mos
-                        zhushu(j2) = get_index_moy
+                    For x As Short = index_nos(_index_zu) + 1 To arr_zu(_index_zu).Count - 1
+                        Dim saved_index As Short = index_nos(_index_zu)
+                        Dim saved_count As Short = zhushu(_index_zu)
+                        index_nos(_index_zu) = x
+                        getdate(arr_value, arr_other, arr_zu, max_other, min_other, _index_other, _index_zu, index_nos, maxs, mins, count, zhushu, nos)
+                        index_nos(_index_zu) = saved_index
+                        zhushu(_index_zu) = saved_count
                     Next
                 End If
             End If
         End If
         ' Only a full five-number line whose every group count lies within its min-max range is
         ' kept, once: at the step of the last group.
-        If j5 = 5 And j2 = arr_zu.Length - 1 Then
+        If count = 5 And _index_zu = arr_zu.Length - 1 Then
             Dim flag As Boolean = True
             For y As Short = 0 To arr_zu.Length - 1
                 If zhushu(y) < mins(y) Or zhushu(y) > maxs(y) Then flag = False : Exit For
             Next
             If flag Then
 
-                arr_value.Add(Module_Public.fun_paixu(str1))
+                arr_value.Add(Module_Public.fun_paixu(nos))
             End If
         End If
 
 
     End Sub
-    Public Function fun_get_nos(ByVal str1 As String, ByRef arr_other As ArrayList, ByVal arr4 As String()) As ArrayList
-        Dim arr As New ArrayList
+    Public Function fun_get_nos(ByVal digits As String, ByRef arr_other As ArrayList, ByVal checked_nos As String()) As ArrayList
+        Dim nos As New ArrayList
 
-        Dim str2 As String
+        Dim digit As String
         Dim i As Int16
         ' Each digit character is a tail digit; other characters are skipped.
-        For x As Integer = 0 To str1.Length - 1
-            str2 = str1(x)
-            If IsNumeric(str2) Then
-                i = CInt(str2)
+        For x As Integer = 0 To digits.Length - 1
+            digit = digits(x)
+            If IsNumeric(digit) Then
+                i = CInt(digit)
                 ' Example: digit 5 gives 05, 15, 25, 35; digit 7 stops at 27, since 37 exceeds 35.
                 Do While i <= 35
-                    If Array.IndexOf(arr4, Format(i, "00")) >= 0 Then
-                        arr.Add(Format(i, "00"))
+                    If Array.IndexOf(checked_nos, Format(i, "00")) >= 0 Then
+                        nos.Add(Format(i, "00"))
                         ' Removing group numbers from the other pool keeps them from being picked
                         ' twice as non-group numbers.
                         arr_other.Remove(Format(i, "00"))
@@ -163,11 +160,11 @@ Public Class Class_WeiHaoDieJia
                 Loop
             End If
         Next
-        Return arr
+        Return nos
     End Function
-    Public Sub fun_arr_reset(ByRef arr1() As Short, ByVal default_value As Short)
-        For c As Int16 = 0 To arr1.Length - 1
-            arr1(c) = default_value
+    Public Sub fun_arr_reset(ByRef arr() As Short, ByVal default_value As Short)
+        For c As Int16 = 0 To arr.Length - 1
+            arr(c) = default_value
         Next
     End Sub
 End Class
