@@ -19,17 +19,17 @@ Public Class Class_ZhuShui
         ' The unselected range mirrors the selected one: selected 1-3 gives unselected 2-4.
         nofanweimax = 5 - fanweimin
         nofanweimin = 5 - fanweimax
-        Dim ss As New Collection
+        Dim all_reds As New Collection
         ' Zero-padded so the text matches the two-digit entries in selectreds.
         For i = 1 To 35
-            ss.Add(i.ToString("00"))
+            all_reds.Add(i.ToString("00"))
         Next
         progress.Label.Text = "现正在进行标准注水投注，请投注完成后，再进行其它操作！！"
         progress.Show()
         progress.Visible = True
         ' Marquee style, because no total is tracked during enumeration.
         progress.PB.Style = ProgressBarStyle.Marquee
-        zhmunb(ss.Count, 5, ss)
+        zhmunb(all_reds.Count, 5, all_reds)
         progress.Dispose()
         progress.Close()
         Return get_array
@@ -43,17 +43,17 @@ Public Class Class_ZhuShui
         nofanweimax = 5 - fanweimin
         nofanweimin = 5 - fanweimax
 
-        Dim sss As String = ""
+        Dim all_nos As String = ""
 
         For Each s As String In select_reds
-            sss = sss + " " + s
+            all_nos = all_nos + " " + s
         Next
         For Each s As String In no_select_reds
-            sss = sss + " " + s
+            all_nos = all_nos + " " + s
         Next
         ' All numbers joined and sorted as two-digit strings; text order equals numeric order
         ' here.
-        Dim arr As Array = Split(sss.Trim, " ")
+        Dim arr As Array = Split(all_nos.Trim, " ")
         Array.Sort(arr)
 
         progress.Label.Text = "现正在进行冷号注水投注，请投注完成后，再进行其它操作！！"
