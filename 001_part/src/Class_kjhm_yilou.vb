@@ -19,13 +19,13 @@ Public Class Class_kjhm_yilou
             istrue(i) = False
         Next
 
-        Dim str_str As String
-        str_str = "select redballkj from skj order by sqh desc"
-        Dim comm As New OleDbCommand(str_str, redblue.conn)
+        Dim sql As String
+        sql = "select redballkj from skj order by sqh desc"
+        Dim comm As New OleDbCommand(sql, redblue.conn)
         Dim read As OleDbDataReader = comm.ExecuteReader
 
         While read.Read
-            str_red = read.GetString(0).ToString
+            str_red = read.GetString(0)
 
             For i = 0 To miss.Length - 1 Step 1
                 If Not istrue(i) Then
@@ -52,12 +52,12 @@ read_end:
     Public Function kjhm_new() As Array
         Dim str_red As String
         Dim arr(0) As String
-        Dim str_str As String
-        str_str = "select top 1 redballkj from skj order by sqh desc"
-        Dim comm As New OleDbCommand(str_str, redblue.conn)
+        Dim sql As String
+        sql = "select top 1 redballkj from skj order by sqh desc"
+        Dim comm As New OleDbCommand(sql, redblue.conn)
         Dim read As OleDbDataReader = comm.ExecuteReader
         If read.Read Then
-            str_red = read.GetString(0).ToString
+            str_red = read.GetString(0)
             arr = str_red.Split(New Char() {Chr(32)})
         End If
         read.Close()
