@@ -60,7 +60,7 @@ Public Class Class_TouZhu
 
     End Sub
     Private Sub zhuhao()
-        For i As Long = CInt(star_int) To CInt(end_int) - 1
+        For i As Long = star_int To end_int - 1
             If strs_lines(i).Trim <> "" Then
                 arrList.Add(fun_paixu((danstr.Trim & " " & fun_weiyi(strs_lines(i).Trim))))
 
@@ -83,7 +83,7 @@ Public Class Class_TouZhu
                 back = back & " " & red_ball_col(Val(str.Substring(N, 2)))
             End If
         Next
-        Return back.ToString.Trim
+        Return back.Trim
     End Function
     ''' <summary>
     ''' Sorts by value rather than as text and pads each number to two digits, so the dan and
