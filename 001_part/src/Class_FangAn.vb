@@ -367,8 +367,7 @@ Public Class Class_FangAn
         '添加节点的属性
         If Not (value_name.Trim = "") Then
             Dim xmlattr As XmlAttribute = xmldoc.CreateAttribute(value_name)
-            Dim xmlattr_value As String = value
-            xmlattr.Value = xmlattr_value '属性值
+            xmlattr.Value = value '属性值
             ' SetNamedItem replaces an attribute of the same name rather than adding a duplicate.
             xmlnode.Attributes.SetNamedItem(xmlattr)
         End If
