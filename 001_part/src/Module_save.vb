@@ -9,8 +9,8 @@ Module Module_save
             ' False overwrites any existing file; each item goes on its own line, which
             ' load_zhushui reads back.
             f = New StreamWriter(sfile.FileName, False)
-            For Each path As String In listbox1.Items
-                f.WriteLine(path)
+            For Each line As String In listbox1.Items
+                f.WriteLine(line)
             Next
             f.Close()
         End If
