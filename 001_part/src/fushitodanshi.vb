@@ -39,19 +39,19 @@ Public Class fushitodanshi
             Next
         End If
         blue_str = blue_str.Trim
-        Dim ady1 As Array
-        Dim new_a As String
+        Dim reds As Array
+        Dim line As String
         For i As Integer = 0 To arrlist.Count - 1
-            new_a = arrlist(i).ToString
-            ady1 = arrlist(i).ToString.Trim.Split(" ")
-            If ady1.Length > 5 Then
+            line = arrlist(i).ToString
+            reds = arrlist(i).ToString.Trim.Split(" ")
+            If reds.Length > 5 Then
                 ' Seven reds expand into C(7,5) = 21 lines.
-                zhmunb(ady1.Length, 5, ady1)
+                zhmunb(reds.Length, 5, reds)
             Else
                 If blue_ary.Count > 0 Then
-                    danshi_zhankai.Add(new_a & "|" & blue_str)
+                    danshi_zhankai.Add(line & "|" & blue_str)
                 Else
-                    danshi_zhankai.Add(new_a)
+                    danshi_zhankai.Add(line)
                 End If
             End If
             ' Also true at i = 0, so the UI is pumped once at the start.
@@ -112,25 +112,25 @@ Public Class fushitodanshi
             blue_str += s + " "
         Next
         blue_str = blue_str.Trim
-        Dim ady1 As Array
+        Dim reds As Array
 
-        Dim new_a As String
-        Dim ady2 As Array
+        Dim line As String
+        Dim parts As Array
 
         For i As Integer = 0 To arrlist.Count - 1
 
-            new_a = arrlist(i).ToString()
-            ' Only the part before "|" is treated as reds; new_a keeps the whole text.
-            ady2 = arrlist(i).ToString.Split("|")
-            ady1 = ady2(0).ToString.Trim.Split(" ")
-            If ady1.Length > 5 Then
-                zhmunb(ady1.Length, 5, ady1)
+            line = arrlist(i).ToString()
+            ' Only the part before "|" is treated as reds; line keeps the whole text.
+            parts = arrlist(i).ToString.Split("|")
+            reds = parts(0).ToString.Trim.Split(" ")
+            If reds.Length > 5 Then
+                zhmunb(reds.Length, 5, reds)
             Else
                 If blue_ary.Count > 0 Then
-                    danshi_zhankai.Add(new_a & "|" & blue_str)
+                    danshi_zhankai.Add(line & "|" & blue_str)
 
                 Else
-                    danshi_zhankai.Add(new_a)
+                    danshi_zhankai.Add(line)
 
                 End If
             End If
