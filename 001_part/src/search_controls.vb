@@ -4,16 +4,14 @@ Public Class search_controls
     ''' Nothing.
     ''' </summary>
     Public Function findcontrol(ByVal control_name As String, ByVal tab_control As TabControl) As Control
-        Dim c As Control = Nothing
         For Each item As Control In tab_control.Controls '遍历tabcontrol中所有page
             For Each sub_item As Control In item.Controls '遍历page中所有的控件
                 If sub_item.Name = control_name Then
-                    c = sub_item
-                    Return c
+                    Return sub_item
                 End If
             Next
         Next
-        Return c
+        Return Nothing
     End Function
 
 End Class
