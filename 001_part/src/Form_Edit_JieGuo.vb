@@ -118,7 +118,7 @@ Public Class Form_Edit_JieGuo
     End Sub
 
     Private Sub Button_redball_Instead_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_redball_Instead.Click
-        class_selectno.fun_select_fun(Panel_redball)
+        class_selectno.fun_select_invert(Panel_redball)
     End Sub
 
     Private Sub Button_redball_Stochastic_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_redball_Stochastic.Click
@@ -134,7 +134,7 @@ Public Class Form_Edit_JieGuo
     End Sub
 
     Private Sub Button_blueball_Instead_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_blueball_Instead.Click
-        class_selectno.fun_select_fun(Panel_blueball)
+        class_selectno.fun_select_invert(Panel_blueball)
     End Sub
 
     Private Sub Button_blueball_Stochastic_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_blueball_Stochastic.Click

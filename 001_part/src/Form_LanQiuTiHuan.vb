@@ -60,7 +60,7 @@ Public Class Form_LanQiuTiHuan
 
     '后区反选按钮
     Private Sub Button_blueball_Instead_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_blueball_Instead.Click
-        class_selectno.fun_select_fun(Panel_blueball)
+        class_selectno.fun_select_invert(Panel_blueball)
     End Sub
 
     '后区自动选择

@@ -83,7 +83,7 @@ Public Class Form_PuTongDanTuo
     End Sub
 
     Private Sub Button_redball_Instead_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_redball_Instead.Click
-        class_selectno.fun_select_fun(Panel_redball)
+        class_selectno.fun_select_invert(Panel_redball)
     End Sub
 
     Private Sub Button_redball_Stochastic_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_redball_Stochastic.Click '选定号码

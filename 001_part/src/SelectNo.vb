@@ -54,7 +54,7 @@ Public Class SelectNo
         Next
 
     End Sub
-    Public Sub fun_select_fun(ByRef panel1 As Panel)
+    Public Sub fun_select_invert(ByRef panel1 As Panel)
         Dim ch_checkbox As CheckBox
         For Each ch_checkbox In panel1.Controls
             If ch_checkbox.Enabled = True Then ch_checkbox.Checked = Not ch_checkbox.Checked

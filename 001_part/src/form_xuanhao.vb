@@ -118,7 +118,7 @@ Public Class form_xuanhao
     ''' <param name="e"></param>
     ''' <remarks></remarks>
     Private Sub Button_redball_Instead_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_redball_Instead.Click
-        class_selectno.fun_select_fun(Panel_redball)
+        class_selectno.fun_select_invert(Panel_redball)
     End Sub
     ''' <summary>
     ''' 机选

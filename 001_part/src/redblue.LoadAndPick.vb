@@ -202,7 +202,7 @@ Partial Public Class redblue
     End Sub
 
     Private Sub Button_redball_Instead_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button_redball_Instead.Click
-        class_selectno.fun_select_fun(Panel_redball)
+        class_selectno.fun_select_invert(Panel_redball)
     End Sub
 
     Private Sub Button_redball_Stochastic_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button_redball_Stochastic.Click
@@ -218,7 +218,7 @@ Partial Public Class redblue
     End Sub
 
     Private Sub Button_blueball_Instead_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button_blueball_Instead.Click
-        class_selectno.fun_select_fun(Panel_blueball)
+        class_selectno.fun_select_invert(Panel_blueball)
     End Sub
 
     Private Sub Button_blueball_Stochastic_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button_blueball_Stochastic.Click
