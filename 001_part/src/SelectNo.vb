@@ -66,10 +66,10 @@ Public Class SelectNo
     ''' </summary>
     Public Sub fun_select_jixuan(ByRef panel1 As Panel)
         Dim max As Integer, ch_checkbox As CheckBox, r As Random, r_num As Integer, Length As Integer
-        Dim c As Integer = 0
+        Dim enabled_count As Integer = 0
         For Each ch_checkbox In panel1.Controls
             If ch_checkbox.Enabled = True Then
-                c = c + 1
+                enabled_count = enabled_count + 1
             End If
         Next
         max = panel1.Controls.Count
@@ -81,7 +81,7 @@ Public Class SelectNo
                 Length = CInt(Form_JiXuan.TextBox1.Text)
                 If Length > max Then Length = max
                 ' Capping at the enabled count keeps the loop below from running forever.
-                If Length > c Then Length = c
+                If Length > enabled_count Then Length = enabled_count
                 Randomize()
                 r = New Random
                 Dim i As Integer = 0
