@@ -104,8 +104,7 @@ Public Class other : Implements IDisposable
     Overloads Function ReadConfig(ByVal filename As String, ByVal mainstr As String, ByVal key As String) As String
         Dim mainnodestring As String
         Dim xdoc As XmlDocument = New XmlDocument
-        Dim configfile As String = filename
-        xdoc.Load(configfile)
+        xdoc.Load(filename)
         Dim xlis As XmlNodeList = xdoc.GetElementsByTagName(mainstr)
         Dim xattr As XmlAttribute
         Dim i As Integer
@@ -123,8 +122,7 @@ Public Class other : Implements IDisposable
     Overloads Function ReadConfig(ByVal filename As String, ByVal mainstr As String) As String
         Dim mainnodestring As String
         Dim xdoc As XmlDocument = New XmlDocument
-        Dim configfile As String = filename
-        xdoc.Load(configfile)
+        xdoc.Load(filename)
         Dim xlis As XmlNodeList = xdoc.GetElementsByTagName(mainstr)
         mainnodestring = xdoc.LastChild.SelectSingleNode(mainstr).InnerText
         Return mainnodestring
